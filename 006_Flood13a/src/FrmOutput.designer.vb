@@ -1,0 +1,164 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmOutput
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal Disposing As Boolean)
+            If Disposing Then
+                If components IsNot Nothing Then
+                    components.Dispose()
+                End If
+            End If
+            MyBase.Dispose(Disposing)
+    End Sub
+    Private components As System.ComponentModel.IContainer
+    Public ToolTip1 As System.Windows.Forms.ToolTip
+    Public WithEvents Text1 As System.Windows.Forms.TextBox
+    Public WithEvents Command3 As System.Windows.Forms.Button
+    Public WithEvents Command2 As System.Windows.Forms.Button
+    Public WithEvents Command1 As System.Windows.Forms.Button
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(FrmOutput))
+        Me.components = New System.ComponentModel.Container()
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.Text1 = New System.Windows.Forms.TextBox()
+        Me.Command3 = New System.Windows.Forms.Button()
+        Me.Command2 = New System.Windows.Forms.Button()
+        Me.Command1 = New System.Windows.Forms.Button()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.SuspendLayout()
+        '
+        'ToolTip1
+        '
+        Me.ToolTip1.Active = True
+        '
+        'FrmOutput
+        '
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Text = "Output"
+        Me.ClientSize = New System.Drawing.Size(763, 595)
+        Me.Location = New System.Drawing.Point(131, 84)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.SystemColors.Control
+        Me.ControlBox = True
+        Me.Enabled = True
+        Me.KeyPreview = False
+        Me.Cursor = System.Windows.Forms.Cursors.Default
+        Me.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ShowInTaskbar = True
+        Me.HelpButton = False
+        Me.WindowState = System.Windows.Forms.FormWindowState.Normal
+        Me.Name = "FrmOutput"
+        '
+        'Text1
+        '
+        Me.Text1.AutoSize = False
+        Me.Text1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Text1.Size = New System.Drawing.Size(705, 425)
+        Me.Text1.Location = New System.Drawing.Point(16, 80)
+        Me.Text1.Multiline = True
+        Me.Text1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.Text1.TabIndex = 4
+        Me.Text1.AcceptsReturn = True
+        Me.Text1.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.Text1.BackColor = System.Drawing.SystemColors.Window
+        Me.Text1.CausesValidation = True
+        Me.Text1.Enabled = True
+        Me.Text1.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.Text1.HideSelection = True
+        Me.Text1.ReadOnly = False
+        Me.Text1.Maxlength = 0
+        Me.Text1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.Text1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Text1.TabStop = True
+        Me.Text1.Visible = True
+        Me.Text1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Text1.Name = "Text1"
+        '
+        'Command3
+        '
+        Me.Command3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Command3.Text = "Exit Program"
+        Me.Command3.Size = New System.Drawing.Size(129, 33)
+        Me.Command3.Location = New System.Drawing.Point(496, 536)
+        Me.Command3.TabIndex = 3
+        Me.Command3.BackColor = System.Drawing.SystemColors.Control
+        Me.Command3.CausesValidation = True
+        Me.Command3.Enabled = True
+        Me.Command3.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Command3.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Command3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Command3.TabStop = True
+        Me.Command3.Name = "Command3"
+        '
+        'Command2
+        '
+        Me.Command2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Command2.Text = "Reject Results"
+        Me.Command2.Size = New System.Drawing.Size(129, 33)
+        Me.Command2.Location = New System.Drawing.Point(264, 536)
+        Me.Command2.TabIndex = 2
+        Me.Command2.BackColor = System.Drawing.SystemColors.Control
+        Me.Command2.CausesValidation = True
+        Me.Command2.Enabled = True
+        Me.Command2.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Command2.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Command2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Command2.TabStop = True
+        Me.Command2.Name = "Command2"
+        '
+        'Command1
+        '
+        Me.Command1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Command1.Text = "Accept Results"
+        Me.Command1.Size = New System.Drawing.Size(129, 33)
+        Me.Command1.Location = New System.Drawing.Point(32, 536)
+        Me.Command1.TabIndex = 1
+        Me.Command1.BackColor = System.Drawing.SystemColors.Control
+        Me.Command1.CausesValidation = True
+        Me.Command1.Enabled = True
+        Me.Command1.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Command1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Command1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Command1.TabStop = True
+        Me.Command1.Name = "Command1"
+        '
+        'Label1
+        '
+        Me.Label1.Text = "Flood Hydrograph Results:"
+        Me.Label1.Size = New System.Drawing.Size(233, 25)
+        Me.Label1.Location = New System.Drawing.Point(16, 32)
+        Me.Label1.TabIndex = 0
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label1.BackColor = System.Drawing.SystemColors.Control
+        Me.Label1.Enabled = True
+        Me.Label1.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label1.UseMnemonic = True
+        Me.Label1.Visible = True
+        Me.Label1.AutoSize = False
+        Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Label1.Name = "Label1"
+        '
+        'FrmOutput
+        '
+        Me.Controls.Add(Me.Text1)
+        Me.Controls.Add(Me.Command3)
+        Me.Controls.Add(Me.Command2)
+        Me.Controls.Add(Me.Command1)
+        Me.Controls.Add(Me.Label1)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+End Class

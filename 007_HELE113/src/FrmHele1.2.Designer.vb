@@ -1,0 +1,59 @@
+Partial Class FrmHele1
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    Public WithEvents fraJ1TextJcDepth1 As System.Windows.Forms.TextBox
+    Public WithEvents fraJ1TextJcQQ3 As System.Windows.Forms.TextBox
+    Public WithEvents fraJ1TextJcAng3 As System.Windows.Forms.TextBox
+    Public WithEvents fraJ1TextJcFl3 As System.Windows.Forms.TextBox
+    Public WithEvents fraJ1TextJcS3 As System.Windows.Forms.TextBox
+    Public WithEvents fraJ1TextJcXn3 As System.Windows.Forms.TextBox
+    Public WithEvents fraJ1TextJcD3 As System.Windows.Forms.TextBox
+    Public WithEvents fraJ1CmmJcNext As System.Windows.Forms.Button
+    Public WithEvents fraJ1LabelDepth1 As System.Windows.Forms.Label
+    Public WithEvents fraJ1LabelD1 As System.Windows.Forms.Label
+    Public WithEvents fraJ1LabelXn1 As System.Windows.Forms.Label
+    Public WithEvents fraJ1LabeJcS1 As System.Windows.Forms.Label
+    Public WithEvents fraJ1LabelUserInput As System.Windows.Forms.Label
+    Public WithEvents fraJ1LabelDepth2 As System.Windows.Forms.Label
+    Public WithEvents fraJ1Label1 As System.Windows.Forms.Label
+    Public WithEvents fraJ1Label2 As System.Windows.Forms.Label
+    Public WithEvents fraJ1Label4 As System.Windows.Forms.Label
+    Public WithEvents fraJ1Label3 As System.Windows.Forms.Label
+    Public WithEvents fraJ1Label5 As System.Windows.Forms.Label
+    Public WithEvents fraJ1Label6 As System.Windows.Forms.Label
+    Public WithEvents fraJ1LabelQQ1 As System.Windows.Forms.Label
+    Public WithEvents fraJ1LableDemo As System.Windows.Forms.Label
+    Public WithEvents fraJ1LabelJcFl1 As System.Windows.Forms.Label
+    Public WithEvents fraJ1Label8 As System.Windows.Forms.Label
+    Public WithEvents fraJ1LabelJcAng1 As System.Windows.Forms.Label
+    Public WithEvents fraJ1Label7 As System.Windows.Forms.Label
+    Public WithEvents fraJ1LabelJcQQ3 As System.Windows.Forms.Label
+    Public WithEvents fraJ1Label9 As System.Windows.Forms.Label
+    Public WithEvents fraJ1LabelJcXn3 As System.Windows.Forms.Label
+    Public WithEvents fraJ1Label11 As System.Windows.Forms.Label
+    Public WithEvents fraJ1LabelJcS3 As System.Windows.Forms.Label
+    Public WithEvents fraJ1Label12 As System.Windows.Forms.Label
+    Public WithEvents fraJ1LabelJcFl3 As System.Windows.Forms.Label
+    Public WithEvents fraJ1Label15 As System.Windows.Forms.Label
+    Public WithEvents fraJ1LabelJcAng3 As System.Windows.Forms.Label
+    Public WithEvents fraJ1Label17 As System.Windows.Forms.Label
+    Public WithEvents fraJ1Label18 As System.Windows.Forms.Label
+    Public WithEvents fraJ1Label19 As System.Windows.Forms.Label
+    Public WithEvents fraJ1Label20 As System.Windows.Forms.Label
+    Public WithEvents fraJ1Label10 As System.Windows.Forms.Label
+    Public WithEvents fraJ1LabelJcD3 As System.Windows.Forms.Label
+    Public WithEvents fraJ1Label13 As System.Windows.Forms.Label
+    Public WithEvents fraJ1Label14 As System.Windows.Forms.Label
+    Public WithEvents fraJ1 As System.Windows.Forms.GroupBox
+    Public WithEvents fraSTFTextStManning As System.Windows.Forms.TextBox
+    Public WithEvents fraSTFTextStHwidth As System.Windows.Forms.TextBox
+    Public WithEvents fraSTFTextStXwidth As System.Windows.Forms.TextBox
+    Public WithEvents fraSTFCalculateStFlow As System.Windows.Forms.Button
+    Public WithEvents fraSTFTextStDepth As System.Windows.Forms.TextBox
+    Public WithEvents fraSTFBacktoMainSt As System.Windows.Forms.Button
+    Public WithEvents fraSTFBackaPageSt As System.Windows.Forms.Button
+    Public WithEvents fraSTFTextStQ As System.Windows.Forms.TextBox
+    Public WithEvents fraSTFTextStXfalli As System.Windows.Forms.TextBox
+    Public WithEvents fraSTFTextStXfallo As System.Windows.Forms.TextBox
+#End Region 
+End Class

@@ -1,0 +1,62 @@
+Partial Class FrmHele1
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Public WithEvents fraPFLabelPipeFlow As Label
+	Public WithEvents fraPFLabel8 As Label
+	Public WithEvents fraPF As System.Windows.Forms.GroupBox
+	Public WithEvents fraUPcmdDepthP As System.Windows.Forms.Button
+	Public WithEvents fraUPcmdFlowP As System.Windows.Forms.Button
+	Public WithEvents fraUPcmdDiameterP As System.Windows.Forms.Button
+	Public WithEvents fraUPcmdSlopeP As System.Windows.Forms.Button
+	Public WithEvents fraUPcmdBack As System.Windows.Forms.Button
+	Public WithEvents fraUP As System.Windows.Forms.GroupBox
+	Public WithEvents fraChannelFlowTextChannelBase As System.Windows.Forms.TextBox
+	Public WithEvents fraChannelFlowTextChannelDepth As System.Windows.Forms.TextBox
+	Public WithEvents fraChannelFlowTextChannelSlope As System.Windows.Forms.TextBox
+	Public WithEvents fraChannelFlowTextChannelMannings As System.Windows.Forms.TextBox
+	Public WithEvents fraChannelFlowCalculateChannelFlow As System.Windows.Forms.Button
+	Public WithEvents fraChannelFlowTextChannelZ1 As System.Windows.Forms.TextBox
+	Public WithEvents fraChannelFlowBacktoMain As System.Windows.Forms.Button
+	Public WithEvents fraChannelFlowBackaPage As System.Windows.Forms.Button
+	Public WithEvents fraChannelFlowTextChannelZ2 As System.Windows.Forms.TextBox
+	Public WithEvents fraChannelFlowTextChannelQ As System.Windows.Forms.TextBox
+	Public WithEvents fraChannelFlowLabelChannelBase As Label
+	Public WithEvents fraChannelFlowLabelChannelDepth As Label
+	Public WithEvents fraChannelFlowLabelChannelSlope As Label
+	Public WithEvents fraChannelFlowLabelChannelMannings As Label
+	Public WithEvents fraChannelFlowLabelUserInput As Label
+	Public WithEvents fraChannelFlowLabelChannelZ1 As Label
+	Public WithEvents fraChannelFlowLabel1 As Label
+	Public WithEvents fraChannelFlowLabel2 As Label
+	Public WithEvents fraChannelFlowLabel4 As Label
+	Public WithEvents fraChannelFlowLabel3 As Label
+	Public WithEvents fraChannelFlowLabel5 As Label
+	Public WithEvents fraChannelFlowLabel6 As Label
+	Public WithEvents fraChannelFlowLabelChannelZ2 As Label
+	Public WithEvents fraChannelFlowLableDemo As Label
+	Public WithEvents fraChannelFlowLabelChannelQ As Label
+	Public WithEvents fraChannelFlowLabel8 As Label
+	Public WithEvents fraChannelFlow As System.Windows.Forms.GroupBox
+	Public WithEvents cmdUnkB2M As System.Windows.Forms.Button
+	Public WithEvents cmdUnkSlope As System.Windows.Forms.Button
+	Public WithEvents cmdUnkBase As System.Windows.Forms.Button
+	Public WithEvents cmdUnkFlow As System.Windows.Forms.Button
+	Public WithEvents cmdUnkDepth As System.Windows.Forms.Button
+	Public WithEvents cmdUnkCSS As System.Windows.Forms.Button
+	Public WithEvents fraUnknown As System.Windows.Forms.GroupBox
+	Public WithEvents _StatusBar1_Panel1 As System.Windows.Forms.ToolStripStatusLabel
+	Public WithEvents StatusBar1 As System.Windows.Forms.StatusStrip
+	Public WithEvents cmdExit As System.Windows.Forms.Button
+	Public WithEvents optCBFlowby As System.Windows.Forms.RadioButton
+	Public WithEvents optCBSump As System.Windows.Forms.RadioButton
+	Public WithEvents optGVPipe As System.Windows.Forms.RadioButton
+	Public WithEvents optGVV As System.Windows.Forms.RadioButton
+	Public WithEvents optGVTrap As System.Windows.Forms.RadioButton
+	Public WithEvents optGVRect As System.Windows.Forms.RadioButton
+	Public WithEvents optNPJunction As System.Windows.Forms.RadioButton
+	Public WithEvents optNPStreet As System.Windows.Forms.RadioButton
+	Public WithEvents optNPPipe As System.Windows.Forms.RadioButton
+	Public WithEvents optNPV As System.Windows.Forms.RadioButton
+	Public WithEvents optNPTrap As System.Windows.Forms.RadioButton
+#End Region 
+End Class
