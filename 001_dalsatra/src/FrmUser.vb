@@ -30,6 +30,6 @@ Friend Class FrmUser
 		PrintLine(wHan, Text4.Text)
 		FileClose(wHan) ' Save banner
         Me.Hide()
-        FrmRENSAVIA.Show()
+        RensaviaForm.Show()
 	End Sub
 End Class

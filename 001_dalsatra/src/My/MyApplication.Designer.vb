@@ -6,5 +6,15 @@ Namespace My
 
     Partial Friend Class MyApplication
 
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        ' The authorization form runs the program; the User Banner form opens over it once it has read Kban.
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.dalsatra.RensaviaForm
+            AddHandler Me.MainForm.Shown, Sub() Global.dalsatra.FrmUser.Show()
+        End Sub
     End Class
 End Namespace
