@@ -7,7 +7,10 @@ set -e
 REPO=$(cd "$(dirname "$0")" && pwd)
 RUN=${RUN:-$REPO/run}
 [ -n "$1" ] && [ -f "$REPO/$1/layout.sh" ] || { echo "usage: $0 <folder>  (one of: $(cd "$REPO" && ls -d */layout.sh | cut -d/ -f1 | tr '\n' ' '))"; exit 2; }
-[ -n "$NO_BUILD" ] || dotnet build "$REPO/suite.slnx" -nologo -v q
+if [ -z "$NO_BUILD" ]; then
+  dotnet build "$REPO/suite.slnx" -nologo -v q
+  dotnet build "$REPO/$1"/src/*.vbproj -nologo -v q
+fi
 
 # install_program <folder> <dest dir in run/> <exe name>: the program's build output, its exe under the given name.
 install_program() {
@@ -38,7 +41,7 @@ wordpad_standin() {
 
 mkdir -p "$RUN"
 for layout in "$REPO"/*/layout.sh; do
-  [ "$layout" = "$REPO/$1/layout.sh" ] || source "$layout"
+  [ "$layout" = "$REPO/$1/layout.sh" ] || ( source "$layout" ) || echo "start.sh: $layout did not complete" >&2
 done
 source "$REPO/$1/layout.sh"
 cd "$RUN/$START_DIR"
