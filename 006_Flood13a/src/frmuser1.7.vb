@@ -5,39 +5,6 @@ Imports VB = Microsoft.VisualBasic
 
 Partial Friend Class frmuser1
     Inherits System.Windows.Forms.Form
-	''' <summary>
-	''' Shared by every handler below, so each one clears it first. Otherwise a True left by a
-	''' rejected entry in another box would reject a valid value here.
-	''' </summary>
-	Dim Cancel As Boolean
-	''' <summary>
-	''' Holds the interval number stored just before the box being checked. It is reloaded on every
-	''' Enter, so the +1 made for the warning text never carries over to the next check.
-	''' </summary>
-	Dim nn As Short
-	Public WithEvents txtf15 As System.Windows.Forms.TextBox
-	Public WithEvents Txtf14 As System.Windows.Forms.TextBox
-	Public WithEvents txtf11 As System.Windows.Forms.TextBox
-	Public WithEvents txtf12 As System.Windows.Forms.TextBox
-	Public WithEvents txtf16 As System.Windows.Forms.TextBox
-	Public WithEvents txtf13 As System.Windows.Forms.TextBox
-	Public WithEvents txtf17 As System.Windows.Forms.TextBox
-	Public WithEvents txtf18 As System.Windows.Forms.TextBox
-	Public WithEvents txtf19 As System.Windows.Forms.TextBox
-	Public WithEvents txtf20 As System.Windows.Forms.TextBox
-	Public WithEvents txtint20 As System.Windows.Forms.TextBox
-	Public WithEvents txtint19 As System.Windows.Forms.TextBox
-	Public WithEvents txtint18 As System.Windows.Forms.TextBox
-	Public WithEvents txtint17 As System.Windows.Forms.TextBox
-	Public WithEvents txtint13 As System.Windows.Forms.TextBox
-	Public WithEvents txtint16 As System.Windows.Forms.TextBox
-	Public WithEvents txtint15 As System.Windows.Forms.TextBox
-	Public WithEvents txtint14 As System.Windows.Forms.TextBox
-	Public WithEvents txtint12 As System.Windows.Forms.TextBox
-	Public WithEvents txtint11 As System.Windows.Forms.TextBox
-	Public WithEvents txtf9 As System.Windows.Forms.TextBox
-	Public WithEvents txtint10 As System.Windows.Forms.TextBox
-	Public WithEvents txtf10 As System.Windows.Forms.TextBox
 	
 	''' <summary>
 	''' Flow boxes store into userf at the box number plus 50, so txtf9 goes to userf(59). Each flow

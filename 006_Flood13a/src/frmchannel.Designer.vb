@@ -1,0 +1,3 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Friend Class frmchannel
+	Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Friend Class frmview
+	Inherits System.Windows.Forms.Form
+End Class
