@@ -5,9 +5,6 @@ Imports System.Drawing.Drawing2D
 Imports Microsoft.VisualBasic.PowerPacks
 Partial Friend Class frmSIMS
 	Inherits System.Windows.Forms.Form
-	Private Declare Function OpenProcess Lib "kernel32" (ByVal dwDesiredAccess As Integer, ByVal bInheritHandle As Integer, ByVal dwProcessId As Integer) As Integer
-	Private Declare Function CloseHandle Lib "kernel32" (ByVal hObject As Integer) As Integer
-	Private Declare Function WaitForSingleObject Lib "kernel32" (ByVal hHandle As Integer, ByVal dwMilliseconds As Integer) As Integer
 	
 	Private Sub LaunchEXE(ByVal strProgramName As String)
 		Dim intResult As Integer

@@ -5,41 +5,6 @@ Imports Microsoft.VisualBasic.Compatibility
 Partial Friend Class frmSIMS
 	Inherits System.Windows.Forms.Form
 	
-	''' <summary>
-	''' The field order and widths follow the Win32 structure of the same name. Changing them would
-	''' break marshalling to the API.
-	''' </summary>
-	Private Structure PROCESS_INFORMATION
-		Public hProcess As Integer
-		Public hThread As Integer
-		Public dwProcessId As Integer
-		Public dwThreadId As Integer
-	End Structure
-	
-	''' <summary>
-	''' The field order and widths follow the Win32 STARTUPINFO layout, and short fields must stay
-	''' Short.
-	''' </summary>
-	Private Structure STARTUPINFO
-		Public cb As Integer
-		Public lpReserved As String
-		Public lpDesktop As String
-		Public lpTitle As String
-		Public dwX As Integer
-		Public dwY As Integer
-		Public dwXSize As Integer
-		Public dwYSize As Integer
-		Public dwXCountChars As Integer
-		Public dwYCountChars As Integer
-		Public dwFillAttribute As Integer
-		Public dwFlags As Integer
-		Public wShowWindow As Short
-		Public cbReserved2 As Short
-		Public lpReserved2 As Integer
-		Public hStdInput As Integer
-		Public hStdOutput As Integer
-		Public hStdError As Integer
-	End Structure
 	
 	Private Sub MakeAESCOM2()
 		'AESCOM2.vb, MakeAESCOM2 Sub
