@@ -45,7 +45,7 @@ Friend Class Form1
         FrmUH2.Controls.Item("Textr24").Text = ""
         r24 = 0
 
-        FrmUH2.Controls.Item("Txtcn").Text = ""
+        xlag = 0
         FrmUH2.Controls.Item("txtlag").Text = ""
     
         

@@ -10,7 +10,7 @@ Friend Class FrmRENSAVIA
 		' Reads from the current directory; a missing bitmap throws on load.
 		picPath = CurDir()
 		picPath = picPath & "\aesbutton.bmp"
-		picture1.Image = System.Drawing.Image.FromFile(picPath)
+		picture1.Image = System.Drawing.Image.FromFile(Replace(picPath, "\", IO.Path.DirectorySeparatorChar))
 		
 	End Sub
 End Class

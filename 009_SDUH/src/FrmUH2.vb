@@ -178,7 +178,7 @@ Friend Class FrmUH2
         ' the form then fails to load.
         picname = CurDir()
         picname = picname & "\" & "aesbutton1.bmp"
-        Picture1.Image = Image.FromFile(picname)
+        Picture1.Image = Image.FromFile(Replace(picname, "\", IO.Path.DirectorySeparatorChar))
 
         Call FindWordPad()
 
@@ -332,8 +332,6 @@ Friend Class FrmUH2
     ''' an earlier mark is cleared.
     ''' </summary>
     Private Sub dlag(ByRef xxlag As Double)
-
-        Dim xktype As Object
 
         Select Case True
             Case xxlag <= 1

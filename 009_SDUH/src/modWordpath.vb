@@ -11,7 +11,7 @@ Module modWordpath
         ' Preset to -1: if FileLen errors on a missing file, Resume Next skips the assignment and
         ' -1 remains.
         tmp = -1 'temp for file length
-        tmp = FileLen(strFile) 'get the file length
+        tmp = FileLen(Replace(strFile, "\", IO.Path.DirectorySeparatorChar)) 'get the file length
         If tmp = 0 Then FileExists2 = 0 'zero length file exists
         If tmp > 0 Then FileExists2 = 1 'file exists
         If tmp = -1 Then FileExists2 = -1 'file does not exists
@@ -35,6 +35,7 @@ Module modWordpath
                 wordpath = "c:\"
             End If
         End If
+        wordpath = Replace(wordpath, "\", IO.Path.DirectorySeparatorChar)
     End Sub
 
 End Module

@@ -6,5 +6,15 @@ Namespace My
     
     Partial Friend Class MyApplication
         
+        ' FrmUH2 is the input form; "Start a New Problem" closes and re-opens it, so the program ends when every form
+        ' has closed (the exits end it with End).
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterAllFormsClose
+        End Sub
+
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.SDUH.FrmUH2
+        End Sub
     End Class
 End Namespace
