@@ -1,0 +1,3 @@
+Friend Class FrmCBFlow
+	Inherits System.Windows.Forms.Form
+End Class

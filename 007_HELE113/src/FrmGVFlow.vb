@@ -1,0 +1,3 @@
+Friend Class FrmGVFlow
+	Inherits System.Windows.Forms.Form
+End Class
