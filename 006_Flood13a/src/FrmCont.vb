@@ -95,7 +95,7 @@ Partial Friend Class FrmCont
 		
 		
 		'-------This will update the model FLD03.XYZ
-        If ProcessValue = 1 Then  ' Create New Model
+        If ProcessValue = 1 Or ProcessValue = 3 Then  ' Create New Model, or rewrite the control of the edited one
             fname = g_path & "fld03.xyz"
             kvar = 0
             finit = -120299
@@ -123,8 +123,10 @@ Partial Friend Class FrmCont
             PrintLine(fnum, SvJCm03)
             FileClose(fnum)
             Ierr1 = 1
+            If ProcessValue = 3 Then Ierr1 = 32
             ' The file is closed first so FLD03 sees it complete on disk.
             FLD03(Ierr1, Jdum3)
+            If ProcessValue = 3 Then Me.Close() : Frmedit.Show() : Exit Sub
 			
 			Me.Hide()
 			Me.Close()
@@ -163,7 +165,7 @@ Partial Friend Class FrmCont
 		FileClose(fnum)
 		Kill(fname)
 		
-		fname = g_path & "FLD03.xyz"
+		fname = g_path & "fld03.xyz"
 		fnum = FreeFile()
 		FileOpen(fnum, fname, OpenMode.Output)
 		FileClose(fnum)
@@ -204,7 +206,7 @@ Partial Friend Class FrmCont
 		'---------Modifications------------
 		If kko = 32 Then
 			BacktoMainSt.Text = "Abort Changes and Return to Main Menu"
-			fname = g_path & "FLD03.xyz"
+			fname = g_path & "fld03.xyz"
 			kvar = 0
 			fnum = FreeFile()
 			FileOpen(fnum, fname, OpenMode.Input)
@@ -229,6 +231,7 @@ Partial Friend Class FrmCont
             jcom = (Factr11 - svs05) * 10
 			Input(fnum, Factr11)
             svs04 = Factr11
+            iroute = Fix(Factr11)
             svs05 = iroute
             isub = (Factr11 - svs05) * 10
 			FileClose(fnum)

@@ -42,9 +42,9 @@ Friend Class FrmFlood
         SizeMe(Me)
         FindWordPad()
         fname = CurDir()
-        ' The drive comes from the first two characters of the current directory. For example,
-        ' "D:\work" gives "D:\solbetor\hydrosft\floodX\".
-        g_path = Mid(fname, 1, 2) & "\solbetor\hydrosft\floodX\"
+        ' The drive comes from the first two characters of the current directory (c: where it has
+        ' none). For example, "D:\work" gives "D:\rensavia2013\hydrosft\floodx\".
+        g_path = IIf(Mid(fname, 2, 1) = ":", Mid(fname, 1, 2), "c:") & "\rensavia2013\hydrosft\floodx\"
         kedit = 0
         temp = 0
         FLD03(temp, bufh)
@@ -258,7 +258,7 @@ L0:
             FileClose(fnum)
             bufh = 66
             FLD03(bufh, buft)
-            Shell(wordpath & "wordpad c:\solbetor\hydrosft\floodx\1234.tmp", AppWinStyle.NormalFocus)
+            Shell(wordpath & "wordpad " & g_path & "1234.tmp", AppWinStyle.NormalFocus)
             Exit Sub
         End If
 

@@ -6,7 +6,7 @@ Friend Class FrmOutput
 	
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		
-		Dim streamNo As Short = CShort(xna)
+		Dim streamNo As Short = Fix(xna)
 		FLD03(99, streamNo)
 		
 		' zn2 is copied before it is reset, so these two lines must stay in this order.

@@ -92,7 +92,7 @@ Friend Class Frmexec
 				FLD03(kuprint, kdab)
 
 				' End stops this program; WordPad keeps running on its own.
-				Shell(wordpath & "wordpad c:\rensavia2013\hydrosft\floodx\1234.tmp", AppWinStyle.NormalFocus)
+				Shell(wordpath & "wordpad " & g_path & "1234.tmp", AppWinStyle.NormalFocus)
 				End
 			End If
 			

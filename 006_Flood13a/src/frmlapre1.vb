@@ -37,7 +37,7 @@ Friend Class frmlapre1
 		
 		Call FLD03(kk1, kk2)
 		
-		Call Shell(wordpath & "wordpad c:\vendor2013\hydrosft\floodx\1234.tmp", AppWinStyle.NormalFocus)
+		Call Shell(wordpath & "wordpad " & g_path & "1234.tmp", AppWinStyle.NormalFocus)
 		
 	End Sub
 	

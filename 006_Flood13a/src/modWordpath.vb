@@ -16,7 +16,7 @@ Module modWordpath
 		' Under On Error Resume Next, a failing FileLen leaves this value unchanged, so -1 means
 		' the file is missing.
 		lngTemp = -1
-		lngTemp = FileLen(strFile) 'lngTemp will equal -1 if the file does not exist.
+		lngTemp = FileLen(Replace(strFile, "\", IO.Path.DirectorySeparatorChar)) 'lngTemp will equal -1 if the file does not exist.
 		If lngTemp = 0 Then
 			FileExists2 = 0
 		ElseIf lngTemp > 0 Then 
@@ -39,12 +39,12 @@ Module modWordpath
 		strFile = "C:\Program Files\Accessories\wordpad.exe"
 		' Only 1 is accepted, so a zero-length file counts as not found.
 		If FileExists2(strFile) = 1 Then ' = true
-			wordpath = "C:\Program Files\Accessories\"
+			wordpath = Replace("C:\Program Files\Accessories\", "\", IO.Path.DirectorySeparatorChar)
 		Else 
 			'On Windows NT 4, it is located elsewhere.
 			strFile = "C:\Program Files\Windows NT\Accessories\wordpad.exe"
 			If FileExists2(strFile) = 1 Then ' = true
-				wordpath = "C:\Program Files\Windows NT\Accessories\"
+				wordpath = Replace("C:\Program Files\Windows NT\Accessories\", "\", IO.Path.DirectorySeparatorChar)
 			Else 
 				MsgBox("Software cannot locate wordpath for this machine... please contact Hydrolab Support")
 				wordpath = "c:\"
