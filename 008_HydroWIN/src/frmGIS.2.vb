@@ -221,15 +221,15 @@ Partial Friend Class frmGIS
         Me.Top = VB6.TwipsToPixelsY((VB6.PixelsToTwipsY(System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height) - VB6.PixelsToTwipsY(Me.Height)) / 2)
         ' Image.FromFile throws if a bitmap is missing under rensaviaPath, and that stops the rest of
         ' Load. The files stay open for as long as the images are held.
-        cmd3DA.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\cmd3da.bmp")
-        cmd3DB.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\cmd3db.bmp")
-        cmd3DC.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\cmd3dc.bmp")
-        cmd3DD.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\cmd3dd.bmp")
-        cmd3DE.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\cmd3de.bmp")
-        cmd3DF.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\cmd3df.bmp")
-        cmd3DG.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\cmd3dg.bmp")
-        cmd3DH.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\cmd3dh.bmp")
-        cmd3DI.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\cmd3di.bmp")
+        cmd3DA.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\cmd3da.bmp", "\", IO.Path.DirectorySeparatorChar))
+        cmd3DB.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\cmd3db.bmp", "\", IO.Path.DirectorySeparatorChar))
+        cmd3DC.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\cmd3dc.bmp", "\", IO.Path.DirectorySeparatorChar))
+        cmd3DD.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\cmd3dd.bmp", "\", IO.Path.DirectorySeparatorChar))
+        cmd3DE.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\cmd3de.bmp", "\", IO.Path.DirectorySeparatorChar))
+        cmd3DF.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\cmd3df.bmp", "\", IO.Path.DirectorySeparatorChar))
+        cmd3DG.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\cmd3dg.bmp", "\", IO.Path.DirectorySeparatorChar))
+        cmd3DH.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\cmd3dh.bmp", "\", IO.Path.DirectorySeparatorChar))
+        cmd3DI.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\cmd3di.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     ''' <summary>

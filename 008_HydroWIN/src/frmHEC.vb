@@ -366,7 +366,7 @@ Friend Class frmHEC
 				ElseIf HEC5Installed = 1 Then 
 					' The upper-case folder names differ only in case from the other paths.
 					' Windows paths ignore case, so this resolves the same way as "hec\hec5".
-					Pid = Shell(rensaviaPath & "HEC\HEC5\HEC5.exe", AppWinStyle.NormalFocus)
+					Pid = Shell(rensaviaPath & "hec\hec5\HEC5.exe", AppWinStyle.NormalFocus)
 				End If
 		End Select
 	End Sub
@@ -538,18 +538,18 @@ Friend Class frmHEC
 			' Image.FromFile throws if a file is missing, which stops the Load handler. Every
 			' bitmap must therefore exist under rensaviaPath, even for programs that are not installed.
 			' Each file also stays open for as long as its Image is in use.
-			cmdHEC1.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\HEC1.bmp")
-			cmdHEC2.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\HEC2.bmp")
-			cmdHEC3.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\HEC3.bmp")
-			cmdHEC4.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\HEC4.bmp")
-			cmdHEC5.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\HEC5.bmp")
-			cmdHEC6.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\HEC6.bmp")
-			cmdLAPRE1.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\HECLAPRE1.bmp")
-			cmd1HP.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\HEC1HP.bmp")
-			cmdHECDSS.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\HECDSS.bmp")
+			cmdHEC1.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\HEC1.bmp", "\", IO.Path.DirectorySeparatorChar))
+			cmdHEC2.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\HEC2.bmp", "\", IO.Path.DirectorySeparatorChar))
+			cmdHEC3.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\HEC3.bmp", "\", IO.Path.DirectorySeparatorChar))
+			cmdHEC4.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\HEC4.bmp", "\", IO.Path.DirectorySeparatorChar))
+			cmdHEC5.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\HEC5.bmp", "\", IO.Path.DirectorySeparatorChar))
+			cmdHEC6.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\HEC6.bmp", "\", IO.Path.DirectorySeparatorChar))
+			cmdLAPRE1.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\HECLAPRE1.bmp", "\", IO.Path.DirectorySeparatorChar))
+			cmd1HP.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\HEC1HP.bmp", "\", IO.Path.DirectorySeparatorChar))
+			cmdHECDSS.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\HECDSS.bmp", "\", IO.Path.DirectorySeparatorChar))
 			' The DAMBRK and DWOPER bitmaps carry a HEC prefix that their exe folders do not have.
-			cmdDAMBRK.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\HECDAMBRK.bmp")
-			cmdDWOPER.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\HECDWOPER.bmp")
+			cmdDAMBRK.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\HECDAMBRK.bmp", "\", IO.Path.DirectorySeparatorChar))
+			cmdDWOPER.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\HECDWOPER.bmp", "\", IO.Path.DirectorySeparatorChar))
 		End With
 	End Sub
 End Class

@@ -532,11 +532,11 @@ L5:
 		
 		' A missing bitmap raises an error and jumps to L5. The menu options below are then left
 		' unconfigured for this OptMode.
-		cmdOkay.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\okay.bmp")
+		cmdOkay.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\okay.bmp", "\", IO.Path.DirectorySeparatorChar))
 		If OptMode = 2 Or OptMode = 3 Then
-			cmdExit.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\byebye.bmp")
+			cmdExit.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\byebye.bmp", "\", IO.Path.DirectorySeparatorChar))
 		Else
-			cmdExit.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\back.bmp")
+			cmdExit.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\back.bmp", "\", IO.Path.DirectorySeparatorChar))
 		End If
 		
 		If OptMode = 2 Then 

@@ -151,17 +151,17 @@ Friend Class frmRENSAVIA
         ' This paths MUST include the directory prefix ie: HydroSoft\taks.bmp
         ' If they do not include the prefix then the path will not work
         'with the latest version of Win98/Win2000/WinXP
-        cmdHydroSoft.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\hydro.bmp")
+        cmdHydroSoft.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\hydro.bmp", "\", IO.Path.DirectorySeparatorChar))
         ' FromFile throws if a bitmap is missing, which stops the form from loading, and it keeps
         ' the file locked while the image is in use.
-        cmdHEC.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\hec.bmp")
-        cmdHydroLINK.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\ideas.bmp")
-        cmdGIS.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\gis.bmp")
+        cmdHEC.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\hec.bmp", "\", IO.Path.DirectorySeparatorChar))
+        cmdHydroLINK.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\ideas.bmp", "\", IO.Path.DirectorySeparatorChar))
+        cmdGIS.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\gis.bmp", "\", IO.Path.DirectorySeparatorChar))
 
-        cmdExit.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\ciao.bmp")
-        cmdINFO.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\info.bmp")
-        cmdLicense.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\license.bmp")
-        cmdAuthorize.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\Authorize.bmp")
+        cmdExit.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\ciao.bmp", "\", IO.Path.DirectorySeparatorChar))
+        cmdINFO.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\info.bmp", "\", IO.Path.DirectorySeparatorChar))
+        cmdLicense.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\license.bmp", "\", IO.Path.DirectorySeparatorChar))
+        cmdAuthorize.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\Authorize.bmp", "\", IO.Path.DirectorySeparatorChar))
         IdeasMode = 2
         CMode = 0
         MMode = 0

@@ -160,7 +160,7 @@ Partial Friend Class frmSIMS
 	
 	Public Sub greydisplay()
 		' FromFile throws if the bitmap is missing from rensaviaPath.
-		cmdExtra2.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\dsplyoff.bmp")
+		cmdExtra2.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\dsplyoff.bmp", "\", IO.Path.DirectorySeparatorChar))
 		cmdExtra2.Enabled = False
 	End Sub
 	
@@ -226,14 +226,14 @@ Partial Friend Class frmSIMS
 				
 				' ratsc13 runs in creation mode whatever the GIS choice was.
 				LaunchEXE(rensaviaPath & ratscxPath & "ratsc13.exe")
-				cmdButton01.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\Done01.bmp")
+				cmdButton01.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done01.bmp", "\", IO.Path.DirectorySeparatorChar))
 				STPATH = FreeFile
 				FileName = rensaviaPath & XX & "STATUS.TXT"
 				' Opening for Output and closing straight away leaves STATUS.TXT empty.
 				FileOpen(STPATH, FileName, OpenMode.Output)
 				FileClose(STPATH)
 				STPATH = FreeFile
-				FileName = rensaviaPath & ratscxPath & XX & "histzz.idx"
+				FileName = rensaviaPath & ratscxPath & XX & "HISTZZ.IDX"
 				FileOpen(STPATH, FileName, OpenMode.Output)
 				Handle = 0
 				' histzz.idx is rewritten to hold the single value 0.
@@ -348,7 +348,7 @@ ErrHandler:
 				LaunchEXE(rensaviaPath & ratscxPath & "ratsc13.exe")
 			End If
 			PenPal()
-			cmdButton02.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done02.bmp")
+			cmdButton02.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done02.bmp", "\", IO.Path.DirectorySeparatorChar))
 			CheckUp()
 			
 			If Button(WhereItsAt + 1) = 1 Then
@@ -564,7 +564,7 @@ HappyHold:
 			step04()
 			grey05()
 			PenPal()
-			cmdButton04.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done05.bmp")
+			cmdButton04.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done05.bmp", "\", IO.Path.DirectorySeparatorChar))
 			CheckUp()
 			If Button(WhereItsAt + 1) = 1 Then
 				step05()

@@ -68,7 +68,7 @@ Partial Friend Class frmSIMS
             ' value selects step 5 again so it can be rerun.
             If FileData = 99 Then
                 PenPal()
-                cmdButton05.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done11.bmp")
+                cmdButton05.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done11.bmp", "\", IO.Path.DirectorySeparatorChar))
                 CheckUp()
                 ' In the click handlers Button is not the local mouse value of the mouse handlers.
                 ' Entry WhereItsAt + 1 must hold 1 for the next step to be offered. Otherwise the
@@ -180,7 +180,7 @@ foofaw:
             End If
             If stty = 1 Then
                 PenPal()
-                cmdButton11.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done12a.bmp")
+                cmdButton11.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done12a.bmp", "\", IO.Path.DirectorySeparatorChar))
                 CheckUp()
                 If Button(WhereItsAt + 1) = 1 Then
                     step12()
@@ -190,7 +190,7 @@ foofaw:
                 CheckCOM2()
                 If FileData = 99 Then
                     PenPal()
-                    cmdButton11.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done12a.bmp")
+                    cmdButton11.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done12a.bmp", "\", IO.Path.DirectorySeparatorChar))
                     CheckUp()
                     If Button(WhereItsAt + 1) = 1 Then
                         step12()
@@ -293,7 +293,7 @@ foofaw:
             End If
             If stty = 1 Then
                 PenPal()
-                cmdButton12.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done12.bmp")
+                cmdButton12.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done12.bmp", "\", IO.Path.DirectorySeparatorChar))
                 CheckUp()
                 If Button(WhereItsAt + 1) = 1 Then
                     step13()
@@ -302,7 +302,7 @@ foofaw:
                 CheckCOM2()
                 If FileData = 99 Then
                     PenPal()
-                    cmdButton12.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done12.bmp")
+                    cmdButton12.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done12.bmp", "\", IO.Path.DirectorySeparatorChar))
                     CheckUp()
                     If Button(WhereItsAt + 1) = 1 Then
                         step13()
@@ -384,7 +384,7 @@ foofaw:
             MakeAESCOM()
             LaunchEXE(rensaviaPath & ratscxPath & "rppro13.exe")
             PenPal()
-            cmdButton13.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done13.bmp")
+            cmdButton13.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done13.bmp", "\", IO.Path.DirectorySeparatorChar))
             CheckUp()
             If Button(WhereItsAt + 1) = 1 Then
                 step14()
@@ -482,7 +482,7 @@ foofaw:
                 LaunchEXE(rensaviaPath & ratscxPath & "rppro13.exe")
             End If
             If stty = 1 Then
-                cmdButton14.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done14.bmp")
+                cmdButton14.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done14.bmp", "\", IO.Path.DirectorySeparatorChar))
                 PenPal()
                 CheckUp()
                 If Button(WhereItsAt + 1) = 1 Then
@@ -494,7 +494,7 @@ foofaw:
                     grey14()
                     step13()
                 Else
-                    cmdButton14.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done14.bmp")
+                    cmdButton14.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done14.bmp", "\", IO.Path.DirectorySeparatorChar))
                     PenPal()
                     CheckUp()
                     If Button(WhereItsAt + 1) = 1 Then
@@ -597,7 +597,7 @@ foofaw:
             End If
             If stty = 1 Then
                 PenPal()
-                cmdButton15.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done15.bmp")
+                cmdButton15.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done15.bmp", "\", IO.Path.DirectorySeparatorChar))
                 CheckUp()
                 If Button(WhereItsAt + 1) = 1 Then
                     step21()
@@ -606,7 +606,7 @@ foofaw:
                 CheckCOM2()
                 If FileData = 99 Then
                     PenPal()
-                    cmdButton15.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done15.bmp")
+                    cmdButton15.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done15.bmp", "\", IO.Path.DirectorySeparatorChar))
                     CheckUp()
                     If Button(WhereItsAt + 1) = 1 Then
                         step21()
@@ -702,7 +702,7 @@ foofaw:
                 If FileData = 99 Then
                     PenPal()
                     CheckUp()
-                    cmdButton21.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done21.bmp")
+                    cmdButton21.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done21.bmp", "\", IO.Path.DirectorySeparatorChar))
                     If Button(WhereItsAt + 1) = 1 Then
                         step22()
                     End If
@@ -736,7 +736,7 @@ foofaw:
                     MakeAESCOM()
                     LaunchEXE(rensaviaPath & ratscxPath & "rwspg13.exe")
 
-                    cmdButton21.Image = Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done21.bmp")
+                    cmdButton21.Image = Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done21.bmp", "\", IO.Path.DirectorySeparatorChar))
                     CheckCOM2()
                     If FileData = 99 Then
                         PenPal()

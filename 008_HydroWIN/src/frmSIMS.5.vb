@@ -56,7 +56,7 @@ Partial Friend Class frmSIMS
 
         ' The done bitmap is loaded only after PenPal. This handler has no On Error, so a missing
         ' bitmap is not turned into the data-file message.
-        Me.cmdButton22.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done22.bmp")
+        Me.cmdButton22.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done22.bmp", "\", IO.Path.DirectorySeparatorChar))
 
         CheckUp()
         ' WhereItsAt is 12 here, so this reads entry 13, the value the step 31 handler stores in
@@ -179,7 +179,7 @@ Partial Friend Class frmSIMS
 
         PenPal()
 
-        Me.cmdButton31.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done31.bmp")
+        Me.cmdButton31.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done31.bmp", "\", IO.Path.DirectorySeparatorChar))
 
 
         CheckUp()
@@ -253,7 +253,7 @@ ErrHandler:
 
         PenPal()
 
-        Me.cmdButton32.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done32.bmp")
+        Me.cmdButton32.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done32.bmp", "\", IO.Path.DirectorySeparatorChar))
 
 
         CheckUp()
@@ -326,7 +326,7 @@ ErrHandler:
 
         PenPal()
 
-        Me.cmdButton33.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done33.bmp")
+        Me.cmdButton33.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done33.bmp", "\", IO.Path.DirectorySeparatorChar))
 
 
         CheckUp()
@@ -396,7 +396,7 @@ ErrHandler:
         PenPal()
 
 
-        Me.cmdButton34.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done34.bmp")
+        Me.cmdButton34.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done34.bmp", "\", IO.Path.DirectorySeparatorChar))
 
 
         CheckUp()
@@ -463,7 +463,7 @@ ErrHandler:
         PenPal()
 
 
-        Me.cmdButton35.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done35.bmp")
+        Me.cmdButton35.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done35.bmp", "\", IO.Path.DirectorySeparatorChar))
 
         CheckUp()
         ' WhereItsAt is 17, so this reads entry 18, the index of step 41.
@@ -572,7 +572,7 @@ ErrHandler:
             ' are skipped.
             step41()
         Else
-            Me.cmdButton41.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done41.bmp")
+            Me.cmdButton41.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done41.bmp", "\", IO.Path.DirectorySeparatorChar))
 
             PenPal()
 
@@ -671,7 +671,7 @@ ErrHandler:
         If FileData = 99 Then
             PenPal()
 
-            Me.cmdButton42.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done42.bmp")
+            Me.cmdButton42.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done42.bmp", "\", IO.Path.DirectorySeparatorChar))
 
             CheckUp()
             ' WhereItsAt is 19, so this reads entry 20, the index of step 43.
@@ -772,7 +772,7 @@ ErrHandler:
         If FileData = 99 Then
             PenPal()
 
-            Me.cmdButton43.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done43.bmp")
+            Me.cmdButton43.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done43.bmp", "\", IO.Path.DirectorySeparatorChar))
 
             CheckUp()
             If Button(WhereItsAt + 1) = 1 Then

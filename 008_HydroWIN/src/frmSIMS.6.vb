@@ -69,7 +69,7 @@ Partial Friend Class frmSIMS
             CheckCOM2()
             If FileData = 99 Then
                 PenPal()
-                cmdButton44.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\done44.bmp")
+                cmdButton44.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\done44.bmp", "\", IO.Path.DirectorySeparatorChar))
                 CheckUp()
                 ' The next step opens only when its Button flag is 1. Otherwise this step stays
                 ' current so it can be run again.
@@ -166,7 +166,7 @@ L0:
             ' There is no CheckCOM2 or FileData test here. The done image is set as soon as
             ' LaunchEXE returns without an error.
             PenPal()
-            cmdButton51.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\done51.bmp")
+            cmdButton51.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\done51.bmp", "\", IO.Path.DirectorySeparatorChar))
             CheckUp()
             If (Button(WhereItsAt + 1) = 1) Then
                 step52()
@@ -227,7 +227,7 @@ L0:
             MakeAESCOM()
             LaunchEXE(rensaviaPath & ratscxPath & "rppro13.exe")
             PenPal()
-            cmdButton52.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\done52.bmp")
+            cmdButton52.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\done52.bmp", "\", IO.Path.DirectorySeparatorChar))
             ' The closing message depends on the mode. Any mode other than 0 or 1 ends silently.
             If (IdeasMode = 0) Then
                 MsgBox("YOU now have a fully built CREATION SCENARIO DATA BASE and associated SUBSET DATA BASE.", MsgBoxStyle.Information)
@@ -451,7 +451,7 @@ L0:
         Else
             MMode = 1
             cmdButton01.Enabled = True
-            cmdButton01.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\Step01.bmp")
+            cmdButton01.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step01.bmp", "\", IO.Path.DirectorySeparatorChar))
         End If
     End Sub
 
@@ -626,7 +626,7 @@ L0:
         Else
             CMode = 1
             cmdButton01.Enabled = True
-            cmdButton01.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\Step01.bmp")
+            cmdButton01.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step01.bmp", "\", IO.Path.DirectorySeparatorChar))
         End If
     End Sub
 
@@ -762,9 +762,9 @@ L0:
         cmdButton01.Enabled = True
         ' Maintenance mode uses the done01a image. Every other mode uses done01.
         If IdeasMode = 1 Then
-            cmdButton01.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\done01a.bmp")
+            cmdButton01.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\done01a.bmp", "\", IO.Path.DirectorySeparatorChar))
         Else
-            cmdButton01.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\done01.bmp")
+            cmdButton01.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\done01.bmp", "\", IO.Path.DirectorySeparatorChar))
         End If
     End Sub
 
@@ -774,41 +774,41 @@ L0:
     ''' </summary>
     Private Sub done02()
         cmdButton02.Enabled = True
-        cmdButton02.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\done02.bmp")
+        cmdButton02.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\done02.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done03()
         cmdButton03.Enabled = True
-        cmdButton03.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\done03.bmp")
+        cmdButton03.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\done03.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done04()
         cmdButton04.Enabled = True
-        cmdButton04.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\done05.bmp")
+        cmdButton04.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\done05.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done05()
         cmdButton05.Enabled = True
-        cmdButton05.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\done11.bmp")
+        cmdButton05.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\done11.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done11()
         cmdButton11.Enabled = True
-        cmdButton11.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\done12a.bmp")
+        cmdButton11.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\done12a.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done12()
         cmdButton12.Enabled = True
-        cmdButton12.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\done12.bmp")
+        cmdButton12.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\done12.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done13()
         cmdButton13.Enabled = True
-        cmdButton13.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\done13.bmp")
+        cmdButton13.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\done13.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done14()
         cmdButton14.Enabled = True
-        cmdButton14.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\done14.bmp")
+        cmdButton14.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\done14.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 End Class

@@ -10,72 +10,72 @@ Partial Friend Class frmSIMS
     ''' </summary>
     Private Sub done15()
         cmdButton15.Enabled = True
-        cmdButton15.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done15.bmp")
+        cmdButton15.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done15.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done21()
         cmdButton21.Enabled = True
-        cmdButton21.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done21.bmp")
+        cmdButton21.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done21.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done22()
         cmdButton22.Enabled = True
-        cmdButton22.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done22.bmp")
+        cmdButton22.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done22.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done31()
         cmdButton31.Enabled = True
-        cmdButton31.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done31.bmp")
+        cmdButton31.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done31.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done32()
         cmdButton32.Enabled = True
-        cmdButton32.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done32.bmp")
+        cmdButton32.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done32.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done33()
         cmdButton33.Enabled = True
-        cmdButton33.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done33.bmp")
+        cmdButton33.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done33.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done34()
         cmdButton34.Enabled = True
-        cmdButton34.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done34.bmp")
+        cmdButton34.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done34.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done35()
         cmdButton35.Enabled = True
-        cmdButton35.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done35.bmp")
+        cmdButton35.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done35.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done41()
         cmdButton41.Enabled = True
-        cmdButton41.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done41.bmp")
+        cmdButton41.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done41.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done42()
         cmdButton42.Enabled = True
-        cmdButton42.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done42.bmp")
+        cmdButton42.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done42.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done43()
         cmdButton43.Enabled = True
-        cmdButton43.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done43.bmp")
+        cmdButton43.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done43.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done44()
         cmdButton44.Enabled = True
-        cmdButton44.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done44.bmp")
+        cmdButton44.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done44.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done51()
         cmdButton51.Enabled = True
-        cmdButton51.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done51.bmp")
+        cmdButton51.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done51.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     Private Sub done52()
         cmdButton52.Enabled = True
-        cmdButton52.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\done52.bmp")
+        cmdButton52.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\done52.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
 
     ''' <summary>
@@ -111,21 +111,21 @@ Partial Friend Class frmSIMS
         ' step 02 onward further down.
         If IdeasMode <> 0 Or IdeasMode = 1 Then Call Grey01()
         'Main Icons
-        cmdDemo.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\demo.bmp")
-        cmdHelp.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\help.bmp")
-        cmdEnable.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\donemain.bmp")
-        cmdInitialize.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\donecrea.bmp")
-        cmdExtra2.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\displyon.bmp")
+        cmdDemo.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\demo.bmp", "\", IO.Path.DirectorySeparatorChar))
+        cmdHelp.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\help.bmp", "\", IO.Path.DirectorySeparatorChar))
+        cmdEnable.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\donemain.bmp", "\", IO.Path.DirectorySeparatorChar))
+        cmdInitialize.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\donecrea.bmp", "\", IO.Path.DirectorySeparatorChar))
+        cmdExtra2.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\displyon.bmp", "\", IO.Path.DirectorySeparatorChar))
         ' Modes 2 and 3 get the plain exit bitmap, and every other mode gets exithome.
         If IdeasMode = 2 Or IdeasMode = 3 Then
-            cmdExit.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\exit.bmp")
+            cmdExit.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\exit.bmp", "\", IO.Path.DirectorySeparatorChar))
         Else
-            cmdExit.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\exithome.bmp")
+            cmdExit.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\exithome.bmp", "\", IO.Path.DirectorySeparatorChar))
         End If
         ''''changed jan09/06
-        cmdVIEWIDS.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\viewids.bmp")
-        cmdDBM.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\dbm.bmp")
-        cmdDBH.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\dbh.bmp")
+        cmdVIEWIDS.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\viewids.bmp", "\", IO.Path.DirectorySeparatorChar))
+        cmdDBM.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\dbm.bmp", "\", IO.Path.DirectorySeparatorChar))
+        cmdDBH.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\dbh.bmp", "\", IO.Path.DirectorySeparatorChar))
         ' Modes 2 and 3 disable both cmdInitialize and cmdEnable, leaving the steps greyed by
         ' Grey01 above.
         If IdeasMode = 2 Then
@@ -137,7 +137,7 @@ Partial Friend Class frmSIMS
         ElseIf IdeasMode = 0 Then
             ' This replaces the donecrea image set above. GreyCrea is not called in this mode, so
             ' cmdInitialize stays enabled while the other top buttons are greyed below.
-            cmdInitialize.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\creation.bmp")
+            cmdInitialize.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\creation.bmp", "\", IO.Path.DirectorySeparatorChar))
             'Area boundaries, objects and facets and assignment of lake, pond(diffuser),
             'channel(culvert) and pervious facet and impervious
             Call Grey02()
@@ -146,7 +146,7 @@ Partial Friend Class frmSIMS
             If AgeC = 0 Then
                 ' With no saved progress only step 01 is offered, and steps 02-52 stay greyed.
                 cmdButton01.Enabled = True
-                cmdButton01.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\step01.bmp")
+                cmdButton01.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\step01.bmp", "\", IO.Path.DirectorySeparatorChar))
             ElseIf AgeC = 1 Then
                 ' FreeFile returns the lowest unused file number, so it is taken immediately
                 ' before FileOpen. The number is released again by FileClose below.
@@ -284,15 +284,15 @@ Partial Friend Class frmSIMS
             Call Grey02()
             ' This overrides the donemain image set above so the maintenance button shows its
             ' active bitmap. It is not disabled in this mode.
-            cmdEnable.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\maint.bmp")
+            cmdEnable.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\maint.bmp", "\", IO.Path.DirectorySeparatorChar))
             If AgeM = 0 Then
                 cmdButton01.Enabled = True
-                cmdButton01.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\step01a.bmp")
+                cmdButton01.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\step01a.bmp", "\", IO.Path.DirectorySeparatorChar))
             ElseIf AgeM = 1 Then
                 ' This uses the same 23-line layout and step mapping as the creation file, read
                 ' from NIAMZZ.txt instead.
                 Stat% = FreeFile()
-                BB$ = rensaviaPath & XX$ & "NIAMZZ.txt"
+                BB$ = rensaviaPath & XX$ & "NIAMZZ.TXT"
                 FileOpen(Stat%, BB$, OpenMode.Input, OpenAccess.Read)
                 BB = ""
                 For I% = 1 To 23
@@ -439,9 +439,9 @@ Partial Friend Class frmSIMS
             Call step52()
             cmdDemo.Enabled = False
             cmdInitialize.Enabled = False
-            cmdInitialize.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\creation.bmp")
+            cmdInitialize.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\creation.bmp", "\", IO.Path.DirectorySeparatorChar))
             cmdEnable.Enabled = False
-            cmdEnable.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\maint.bmp")
+            cmdEnable.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\maint.bmp", "\", IO.Path.DirectorySeparatorChar))
             cmdHelp.Enabled = False
             cmdDBM.Enabled = False
             cmdDBH.Enabled = False
@@ -456,161 +456,161 @@ Partial Friend Class frmSIMS
     Private Sub grey01()
 
         cmdButton01.Enabled = False
-        cmdButton01.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey01.bmp")
+        cmdButton01.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey01.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey02()
 
     End Sub
     Private Sub grey02()
 
         cmdButton02.Enabled = False
-        cmdButton02.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey02.bmp")
+        cmdButton02.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey02.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey03()
 
     End Sub
     Private Sub grey03()
 
         cmdButton03.Enabled = False
-        cmdButton03.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey03.bmp")
+        cmdButton03.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey03.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey04()
 
     End Sub
     Private Sub grey04()
 
         cmdButton04.Enabled = False
-        cmdButton04.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey05.bmp")
+        cmdButton04.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey05.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey05()
 
     End Sub
     Private Sub grey05()
 
         cmdButton05.Enabled = False
-        cmdButton05.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey11.bmp")
+        cmdButton05.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey11.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey11()
 
     End Sub
     Private Sub grey11()
 
         cmdButton11.Enabled = False
-        cmdButton11.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey12a.bmp")
+        cmdButton11.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey12a.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey12()
 
     End Sub
     Private Sub grey12()
 
         cmdButton12.Enabled = False
-        cmdButton12.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey12.bmp")
+        cmdButton12.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey12.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey13()
 
     End Sub
     Private Sub grey13()
 
         cmdButton13.Enabled = False
-        cmdButton13.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey13.bmp")
+        cmdButton13.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey13.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey14()
 
     End Sub
     Private Sub grey14()
 
         cmdButton14.Enabled = False
-        cmdButton14.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey14.bmp")
+        cmdButton14.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey14.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey15()
 
     End Sub
     Private Sub grey15()
 
         cmdButton15.Enabled = False
-        cmdButton15.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey15.bmp")
+        cmdButton15.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey15.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey21()
 
     End Sub
     Private Sub grey21()
 
         cmdButton21.Enabled = False
-        cmdButton21.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey21.bmp")
+        cmdButton21.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey21.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey22()
 
     End Sub
     Private Sub grey22()
 
         cmdButton22.Enabled = False
-        cmdButton22.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey22.bmp")
+        cmdButton22.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey22.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey31()
 
     End Sub
     Private Sub grey31()
 
         cmdButton31.Enabled = False
-        cmdButton31.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey31.bmp")
+        cmdButton31.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey31.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey32()
 
     End Sub
     Private Sub grey32()
 
         cmdButton32.Enabled = False
-        cmdButton32.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey32.bmp")
+        cmdButton32.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey32.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey33()
 
     End Sub
     Private Sub grey33()
 
         cmdButton33.Enabled = False
-        cmdButton33.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey33.bmp")
+        cmdButton33.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey33.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey34()
 
     End Sub
     Private Sub grey34()
 
         cmdButton34.Enabled = False
-        cmdButton34.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey34.bmp")
+        cmdButton34.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey34.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey35()
 
     End Sub
     Private Sub grey35()
 
         cmdButton35.Enabled = False
-        cmdButton35.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey35.bmp")
+        cmdButton35.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey35.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey41()
 
     End Sub
     Private Sub grey41()
 
         cmdButton41.Enabled = False
-        cmdButton41.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey41.bmp")
+        cmdButton41.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey41.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey42()
 
     End Sub
     Private Sub grey42()
 
         cmdButton42.Enabled = False
-        cmdButton42.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey42.bmp")
+        cmdButton42.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey42.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey43()
 
     End Sub
     Private Sub grey43()
 
         cmdButton43.Enabled = False
-        cmdButton43.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey43.bmp")
+        cmdButton43.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey43.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey44()
 
     End Sub
     Private Sub grey44()
 
         cmdButton44.Enabled = False
-        cmdButton44.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey44.bmp")
+        cmdButton44.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey44.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey51()
 
     End Sub
     Private Sub grey51()
 
         cmdButton51.Enabled = False
-        cmdButton51.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey51.bmp")
+        cmdButton51.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey51.bmp", "\", IO.Path.DirectorySeparatorChar))
         Call Grey52()
 
     End Sub
     Private Sub grey52()
 
         cmdButton52.Enabled = False
-        cmdButton52.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\grey52.bmp")
+        cmdButton52.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\grey52.bmp", "\", IO.Path.DirectorySeparatorChar))
     End Sub
     Private Sub greybase()
 
@@ -621,25 +621,25 @@ Partial Friend Class frmSIMS
     Private Sub greycrea()
 
         cmdInitialize.Enabled = False
-        cmdInitialize.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\donecrea.bmp")
+        cmdInitialize.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\donecrea.bmp", "\", IO.Path.DirectorySeparatorChar))
 
     End Sub
     Private Sub greydbh()
 
         cmdDBH.Enabled = False
-        cmdDBH.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\donedbh.bmp")
+        cmdDBH.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\donedbh.bmp", "\", IO.Path.DirectorySeparatorChar))
 
     End Sub
     Private Sub greydbm()
 
         cmdDBM.Enabled = False
-        cmdDBM.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\donedbm.bmp")
+        cmdDBM.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\donedbm.bmp", "\", IO.Path.DirectorySeparatorChar))
 
     End Sub
     Private Sub greydemo()
 
         cmdDemo.Enabled = False
-        cmdDemo.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\donedemo.bmp")
+        cmdDemo.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\donedemo.bmp", "\", IO.Path.DirectorySeparatorChar))
 
     End Sub
     Private Sub greydiff()
@@ -667,7 +667,7 @@ Partial Friend Class frmSIMS
     Private Sub greymain()
 
         cmdEnable.Enabled = False
-        cmdEnable.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\donemain.bmp")
+        cmdEnable.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\donemain.bmp", "\", IO.Path.DirectorySeparatorChar))
 
     End Sub
     Private Sub greyscen()
@@ -676,7 +676,7 @@ Partial Friend Class frmSIMS
     Private Sub greyview()
 
         cmdVIEWIDS.Enabled = False
-        cmdVIEWIDS.Image = System.Drawing.Image.FromFile(rensaviaPath & "hydrosft\bitmaps\greyview.bmp")
+        cmdVIEWIDS.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\greyview.bmp", "\", IO.Path.DirectorySeparatorChar))
 
     End Sub
     Private Sub Image1_Click()

@@ -183,7 +183,7 @@ Partial Friend Class frmSIMS
 			GF = FreeFile
 			' Windows file names ignore case, so this opens the same per-study file NewStatus
 			' writes as STATUS.TXT.
-			StatusName = rensaviaPath & HOLD2.Value & "status.txt"
+			StatusName = rensaviaPath & HOLD2.Value & "STATUS.TXT"
 			FileOpen(GF, StatusName, OpenMode.Input, OpenAccess.Read)
 			XX = Mid(LineInput(GF), 1, 2)
 			ByLine = LineInput(GF)
@@ -290,9 +290,9 @@ Partial Friend Class frmSIMS
 		If IdeasMode = 1 Then
 			' Image.FromFile raises an error if the bitmap is missing under rensaviaPath, and it holds
 			' the file open while the image is in use.
-			cmdButton01.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step01a.bmp")
+			cmdButton01.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step01a.bmp", "\", IO.Path.DirectorySeparatorChar))
 		Else
-			cmdButton01.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step01.bmp")
+			cmdButton01.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step01.bmp", "\", IO.Path.DirectorySeparatorChar))
 		End If
 	End Sub
 	
@@ -300,140 +300,140 @@ Partial Friend Class frmSIMS
 		If IdeasMode <> 7 Then
 			cmdButton02.Enabled = True
 		End If
-		cmdButton02.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step02.bmp")
+		cmdButton02.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step02.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step03()
 		If IdeasMode <> 7 Then
 			cmdButton03.Enabled = True
 		End If
-		cmdButton03.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step03.bmp")
+		cmdButton03.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step03.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step04()
 		If IdeasMode <> 7 Then
 			cmdButton04.Enabled = True
 		End If
-		cmdButton04.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step05.bmp")
+		cmdButton04.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step05.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step05()
 		If IdeasMode <> 7 Then
 			cmdButton05.Enabled = True
 		End If
-		cmdButton05.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step11.bmp")
+		cmdButton05.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step11.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step11()
 		If IdeasMode <> 7 Then cmdButton11.Enabled = True
-		cmdButton11.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step12a.bmp")
+		cmdButton11.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step12a.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step12()
 		If IdeasMode <> 7 Then
 			cmdButton12.Enabled = True
 		End If
-		cmdButton12.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step12.bmp")
+		cmdButton12.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step12.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step13()
 		If IdeasMode <> 7 Then
 			cmdButton13.Enabled = True
 		End If
-		cmdButton13.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step13.bmp")
+		cmdButton13.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step13.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step14()
 		If IdeasMode <> 7 Then
 			cmdButton14.Enabled = True
 		End If
-		cmdButton14.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step14.bmp")
+		cmdButton14.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step14.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step15()
 		If IdeasMode <> 7 Then
 			cmdButton15.Enabled = True
 		End If
-		cmdButton15.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step15.bmp")
+		cmdButton15.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step15.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step21()
 		If IdeasMode <> 7 Then
 			cmdButton21.Enabled = True
 		End If
-		cmdButton21.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step21.bmp")
+		cmdButton21.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step21.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step22()
 		If IdeasMode <> 7 Then cmdButton22.Enabled = True
-		cmdButton22.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step22.bmp")
+		cmdButton22.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step22.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step31()
 		If IdeasMode <> 7 Then cmdButton31.Enabled = True
-		cmdButton31.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step31.bmp")
+		cmdButton31.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step31.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step32()
 		If IdeasMode <> 7 Then
 			cmdButton32.Enabled = True
 		End If
-		cmdButton32.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step32.bmp")
+		cmdButton32.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step32.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step33()
 		If IdeasMode <> 7 Then
 			cmdButton33.Enabled = True
 		End If
-		cmdButton33.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step33.bmp")
+		cmdButton33.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step33.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step34()
 		If IdeasMode <> 7 Then
 			cmdButton34.Enabled = True
 		End If
-		cmdButton34.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step34.bmp")
+		cmdButton34.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step34.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step35()
 		If IdeasMode <> 7 Then cmdButton35.Enabled = True
-		cmdButton35.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step35.bmp")
+		cmdButton35.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step35.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step41()
 		If IdeasMode <> 7 Then cmdButton41.Enabled = True
-		cmdButton41.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step41.bmp")
+		cmdButton41.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step41.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step42()
 		If IdeasMode <> 7 Then cmdButton42.Enabled = True
-		cmdButton42.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step42.bmp")
+		cmdButton42.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step42.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step43()
 		If IdeasMode <> 7 Then cmdButton43.Enabled = True
-		cmdButton43.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step43.bmp")
+		cmdButton43.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step43.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step44()
 		If IdeasMode <> 7 Then
 			cmdButton44.Enabled = True
 		End If
-		cmdButton44.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step44.bmp")
+		cmdButton44.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step44.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step51()
 		If IdeasMode <> 7 Then
 			cmdButton51.Enabled = True
 		End If
-		cmdButton51.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step51.bmp")
+		cmdButton51.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step51.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub step52()
 		If IdeasMode <> 7 Then
 			cmdButton52.Enabled = True
 		End If
-		cmdButton52.Image = System.Drawing.Image.FromFile(rensaviaPath & "lanrizo\bitmaps\step52.bmp")
+		cmdButton52.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "lanrizo\bitmaps\step52.bmp", "\", IO.Path.DirectorySeparatorChar))
 	End Sub
 	
 	Private Sub Text1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text1.Click

@@ -50,7 +50,7 @@ Friend Class frmWELCOME
 			
 			XX = x1 & x2
 			fDNum = FreeFile
-			XXLIST = rensaviaPath & "xxlist.txt"
+			XXLIST = rensaviaPath & "XXLIST.TXT"
 			' A new list starts with a count of 0, so the read below finds no entries.
 			If fileexists(XXLIST) <> 1 Then
 				FileOpen(fDNum, XXLIST, OpenMode.Output, OpenAccess.Write)

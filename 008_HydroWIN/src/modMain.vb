@@ -103,7 +103,7 @@ Module modMain
             Call Message2()
         End If
 
-        Application.Run(New frmHydro)
+        Application.Run(frmHYDRO)
 
         Exit Sub
 RENSAVIATrap:
@@ -362,7 +362,7 @@ RENSAVIATrap:
         fsize = -1
         ' If FileLen raises, fsize stays -1. A length beyond Integer range also fails CInt, so
         ' such a file reports as missing.
-        fsize = CInt(FileLen(strFile))
+        fsize = CInt(FileLen(Replace(strFile, "\", IO.Path.DirectorySeparatorChar)))
         ' If the file length can be found, the file exists
         If fsize = 0 Then
             fileexists = 0
@@ -375,6 +375,10 @@ RENSAVIATrap:
             fileexists = -1
             Exit Function
         End If
+    End Function
+    ' Every Shell of the program starts its path with the folder separators of this system (no-op on Windows).
+    Function Shell(ByVal PathName As String, Optional ByVal Style As AppWinStyle = AppWinStyle.MinimizedFocus, Optional ByVal Wait As Boolean = False, Optional ByVal Timeout As Integer = -1) As Integer
+        Return Interaction.Shell(Replace(PathName, "\", IO.Path.DirectorySeparatorChar), Style, Wait, Timeout)
     End Function
     Function DirExists(ByRef DirName As String) As Boolean
         ''Avoid an Error Message if the file doesn't exist
