@@ -32,7 +32,7 @@ Friend Class FrmUH2a
         Me.Hide()
         Me.Close()
 
-        FrmUH2.Show()
+        If isub = 2 Then Frmsauh.Show() Else FrmUH2.Show()
 
 
     End Sub
@@ -50,6 +50,10 @@ Friend Class FrmUH2a
         FrmUH1a.Close()
 
         FrmUH1b.Close()
+
+        FrmUH1c.Close()
+
+        Frmsauh.Close()
 
         FrmUH2.Close()
 
@@ -86,7 +90,7 @@ Friend Class FrmUH2a
     ''' Checks that every day up to iday has values, fills in design depths when xoc is 2, converts
     ''' units, writes the run file and calls FLD03.
     ''' </summary>
-    Private Sub cmmContinue_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmmContinue.Click
+    Friend Sub cmmContinue_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmmContinue.Click
         Dim jhr, jdy, j6, j24, yr, ykode1, ca, rva, faa, fma, eia As Object
         Dim x, time1p, time2p, x1, x2 As Double
         Dim retval As Object
@@ -169,6 +173,10 @@ Friend Class FrmUH2a
         FrmUH1a.Close()
 
         FrmUH1b.Close()
+
+        FrmUH1c.Close()
+
+        Frmsauh.Close()
 
         FrmUH2.Close()
 
@@ -259,6 +267,7 @@ Friend Class FrmUH2a
             ' These formulas read fx1 to fx30. They must run before the daopt step below, which
             ' can set those values to zero.
             If (kkuh = 1 Or kkuh = 11) Then
+                j24 = fx24
                 ' Only fx6 values 1 to 4 set f24 and the two ratios. Any other value leaves all
                 ' three at 0.
                 If (fx6 = 1.0#) Then

@@ -158,7 +158,7 @@ Friend Class FrmUH1
         FileClose(fnum)
         Kill(fname)
 
-        fname = g_path & "FLD03.xyz"
+        fname = g_path & "fld03.xyz"
         fnum = FreeFile()
         FileOpen(fnum, fname, OpenMode.Output)
         FileClose(fnum)
