@@ -39,7 +39,8 @@ Module modDorbeNia
             Case "http://"
                 Shell("iweb.exe " & QuoteArgument(Trim(strWork)), AppWinStyle.MinimizedFocus)
             Case "file://"
-                fExists = fileexists(g_strFileName)
+                ' The target is the path after "file:///" (the form the .htm branch below writes).
+                fExists = fileexists(Mid(g_strFileName, 9))
                 ' Needs 1, so an empty target is reported as not found.
                 If fExists = 1 Then
                     Shell("iweb.exe " & QuoteArgument(Trim(strWork)), AppWinStyle.MinimizedFocus)
@@ -59,7 +60,7 @@ Module modDorbeNia
 
                 If fExists = 1 Then
                     If LCase(Right(g_strFileName, 3)) = "pdf" Then
-                        Shell("iweb.exe " & QuoteArgument(Trim(strWork)), AppWinStyle.MinimizedFocus)
+                        Shell("iweb.exe " & QuoteArgument(g_strFileName), AppWinStyle.MinimizedFocus)
                     ElseIf LCase(Right(g_strFileName, 3)) = "htm" Or LCase(Right(g_strFileName, 4)) = "html" Then
                         Shell("iweb.exe " & QuoteArgument("file:///" & g_strFileName), AppWinStyle.MinimizedFocus)
                     Else
@@ -108,7 +109,7 @@ Module modDorbeNia
         On Error Resume Next
         Dim fSize As Integer
         fSize = -1
-        fSize = FileLen(strFile)
+        fSize = FileLen(Replace(strFile, "\", IO.Path.DirectorySeparatorChar))
         If fSize = 0 Then
             fileexists = 0
         ElseIf fSize > 0 Then
