@@ -66,6 +66,8 @@ Friend Class FrmOutput
 		Kill(fname)
 
 		fname = g_path & "pipe.dna"
+		FileOpen(fnum, fname, OpenMode.Output)
+		FileClose(fnum)
 		Kill(fname)
 
 		Close()

@@ -46,10 +46,10 @@ Partial Friend Class FrmPipe
 		
 		
 		FindWordPad() 
-		fileout = CurDir() 
+		fileout = IIf(Mid(CurDir(), 2, 1) = ":", CurDir(), "c:") 
 		' Only the drive of the current directory is kept, e.g. "C:\Work" gives
-		' "C:\solbetor\hydrosft\pipeflow\".
-		g_path = Mid(fileout, 1, 2) & "\solbetor\hydrosft\pipeflow\" 
+		' "C:\rensavia2013\hydrosft\pipeflow\" (a folder without a drive takes c:).
+		g_path = Mid(fileout, 1, 2) & "\rensavia2013\hydrosft\pipeflow\" 
 		g_elevation = - 9999.99 
 		kod = 0 
 		kko = 0 

@@ -80,7 +80,7 @@ Partial Friend Class Frmtrans
 		End If
 		If diam1 < dmmin Or diam1 > dmmax Then
 			txtd1.Text = ""
-			M0Field = 0
+			diam1 = 0
 			Ierr = 1
 		End If
 		If xl < 1 Or xl > 1000 Then
@@ -90,7 +90,7 @@ Partial Friend Class Frmtrans
 		End If
 		If delta < 0 Or delta > 22.66 Then
 			txtdelta.Text = ""
-			M1Field = 0
+			delta = 0
 			Ierr = 1
 		End If
 		If xn1 < 0.008 Or xn1 > 0.5 Then
@@ -118,7 +118,7 @@ Partial Friend Class Frmtrans
 			txtxn1.Text = ".0314"
 			xn1 = 0.0314
 			txtdelta.Text = "3.14"
-			M1Field = 3.14
+			delta = 3.14
 		End If
 		' In this mode the inputs go to pipe.zzz and the editor opens. Otherwise they go to
 		' pipe.xyz and the output form opens.

@@ -12,7 +12,7 @@ Module modWordpath
         Dim nSize As Integer
         nSize = -1
 
-        nSize = FileLen(strFile)
+        nSize = FileLen(Replace(strFile, "\", IO.Path.DirectorySeparatorChar))
 
         If nSize = 0 Then
             FileExists2 = 0
@@ -34,12 +34,12 @@ Module modWordpath
         FileName = "C:\Program Files\Accessories\wordpad.exe"
         RCode = FileExists2(FileName)
         If RCode = 1 Then
-            wordpath = "C:\Program Files\Accessories\"
+            wordpath = Replace("C:\Program Files\Accessories\", "\", IO.Path.DirectorySeparatorChar)
         Else
             FileName = "C:\Program Files\Windows NT\Accessories\wordpad.exe"
             RCode = FileExists2(FileName)
             If RCode = 1 Then
-                wordpath = "C:\Program Files\Windows NT\Accessories\"
+                wordpath = Replace("C:\Program Files\Windows NT\Accessories\", "\", IO.Path.DirectorySeparatorChar)
             Else
                 MsgBox("Software cannot locate wordpath for this machine... please contact Fabrikam Support")
                 wordpath = "c:\"

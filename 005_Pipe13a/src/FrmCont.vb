@@ -1,0 +1,3 @@
+Friend Class FrmCont
+	Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Friend Class Frmangle
+	Inherits System.Windows.Forms.Form
+End Class

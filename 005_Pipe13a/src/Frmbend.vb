@@ -1,0 +1,3 @@
+Friend Class Frmbend
+	Inherits System.Windows.Forms.Form
+End Class

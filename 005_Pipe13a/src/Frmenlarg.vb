@@ -1,0 +1,3 @@
+Friend Class Frmenlarg
+	Inherits System.Windows.Forms.Form
+End Class

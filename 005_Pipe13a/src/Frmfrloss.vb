@@ -1,0 +1,3 @@
+Friend Class Frmfrloss
+	Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Friend Class Frmglb
+	Inherits System.Windows.Forms.Form
+End Class

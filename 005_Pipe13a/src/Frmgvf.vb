@@ -1,0 +1,3 @@
+Friend Class Frmgvf
+	Inherits System.Windows.Forms.Form
+End Class

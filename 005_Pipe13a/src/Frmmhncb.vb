@@ -1,0 +1,3 @@
+Friend Class Frmmhncb
+	Inherits System.Windows.Forms.Form
+End Class

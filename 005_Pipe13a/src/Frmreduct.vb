@@ -1,0 +1,3 @@
+Friend Class Frmreduct
+	Inherits System.Windows.Forms.Form
+End Class
