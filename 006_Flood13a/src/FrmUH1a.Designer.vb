@@ -30,7 +30,7 @@ Partial Class FrmUH1a
 		Me.Txtfx3 = FrmUH2.Box(Frame3, 3, "Txtfx3", "3-Hour Factor")
 		Me.Txtfx6 = FrmUH2.Box(Frame3, 4, "Txtfx6", "6-Hour Factor")
 		Me.Txtfx24 = FrmUH2.Box(Frame3, 5, "Txtfx24", "24-Hour Factor")
-		Me.Frame4 = Group("User-entered Precipitation Data (point rainfall, not decreasing)", 6)
+		Me.Frame4 = Group("User-entered Precipitation Data (Inches) [0.01 TO 50], not decreasing", 6)
 		Me.Txtr5 = FrmUH2.Box(Frame4, 0, "Txtr5", "5-Minute Point Rainfall")
 		Me.Txtr30 = FrmUH2.Box(Frame4, 1, "Txtr30", "30-Minute Point Rainfall")
 		Me.Txtr1 = FrmUH2.Box(Frame4, 2, "Txtr1", "1-Hour Point Rainfall")

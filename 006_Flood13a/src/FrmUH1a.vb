@@ -7,8 +7,6 @@ Option Explicit On
 ''' </summary>
 Friend Class FrmUH1a
 	Inherits System.Windows.Forms.Form
-	Dim temp2 As Double
-
 	''' <summary>True when FrmUH1 sends the subarea step through this page.</summary>
 	Friend Shared Function Used() As Boolean
 		Return olag = 1 Or xkode1 = 6 Or xoc = 1
@@ -24,17 +22,14 @@ Friend Class FrmUH1a
 		' FrmUH1 keeps kkuh 3/13 off this page for the factors; FrmUH1c asks for them there.
 		Frame3.Visible = (daopt = 2 And kkuh <> 3 And kkuh <> 13)
 		Frame4.Visible = (xoc = 1)
-		RainMax()
 		If UnitsValue = 2 Then
 			Txtxl.Tag.Text = "Length of Longest Watercourse (Miles) [0.01 TO 999]"
 			Txtxlca.Tag.Text = "Length along Watercourse to Centroid (Miles)"
 			Txthh.Tag.Text = "Difference in Elevation (Feet) [1 TO 30000]"
-			Frame4.Text = "User-entered Precipitation Data (Inches) [0.01 TO " & temp2 & "]"
 		Else
 			Txtxl.Tag.Text = "Length of Longest Watercourse (Kilometers) [0.01 TO 999]"
 			Txtxlca.Tag.Text = "Length along Watercourse to Centroid (Kilometers)"
 			Txthh.Tag.Text = "Difference in Elevation (Meters) [1 TO 30000]"
-			Frame4.Text = "User-entered Precipitation Data (mm) [0.01 TO " & temp2 & "]"
 		End If
 		y = 4
 		For Each g As System.Windows.Forms.GroupBox In New System.Windows.Forms.GroupBox() {Frame1, Frame2, Frame3, Frame4}
@@ -52,15 +47,8 @@ Friend Class FrmUH1a
 		End If
 	End Sub
 
-	''' <summary>Upper rainfall bound, as FrmUH2a's day depths: 50, or 50 * 25 for metric units.</summary>
-	Private Sub RainMax()
-		temp2 = 50.0#
-		If UnitsValue = 1 Or UnitsValue = 3 Then temp2 = temp2 * 25.0#
-	End Sub
-
 	''' <summary>Range check of one box; each factor and depth must be at least the one before.</summary>
 	Private Function Check(ByVal t As System.Windows.Forms.TextBox) As Boolean
-		RainMax()
 		Select Case t.Name
 			Case "Txtxl" : Return FrmUH2.Range(t, 0.01, 999.0#, "watercourse length", xl)
 			Case "Txtxlca" : Return FrmUH2.Range(t, 0.01, xl, "length to centroid", xlca)
@@ -76,12 +64,12 @@ Friend Class FrmUH1a
 			Case "Txtfx3" : Return FrmUH2.Range(t, fx1, 1.0#, "depth-area factor", fx3)
 			Case "Txtfx6" : Return FrmUH2.Range(t, fx3, 1.0#, "depth-area factor", fx6)
 			Case "Txtfx24" : Return FrmUH2.Range(t, fx6, 1.0#, "depth-area factor", fx24)
-			Case "Txtr5" : Return FrmUH2.Range(t, 0.01, temp2, "point rainfall", r5)
-			Case "Txtr30" : Return FrmUH2.Range(t, r5, temp2, "point rainfall", r30)
-			Case "Txtr1" : Return FrmUH2.Range(t, r30, temp2, "point rainfall", r1)
-			Case "Txtr3" : Return FrmUH2.Range(t, r1, temp2, "point rainfall", r3)
-			Case "Txtr6" : Return FrmUH2.Range(t, r3, temp2, "point rainfall", r6)
-			Case "Txtr24" : Return FrmUH2.Range(t, r6, temp2, "point rainfall", r24)
+			Case "Txtr5" : Return FrmUH2.Range(t, 0.01, 50.0#, "point rainfall", r5)
+			Case "Txtr30" : Return FrmUH2.Range(t, r5, 50.0#, "point rainfall", r30)
+			Case "Txtr1" : Return FrmUH2.Range(t, r30, 50.0#, "point rainfall", r1)
+			Case "Txtr3" : Return FrmUH2.Range(t, r1, 50.0#, "point rainfall", r3)
+			Case "Txtr6" : Return FrmUH2.Range(t, r3, 50.0#, "point rainfall", r6)
+			Case "Txtr24" : Return FrmUH2.Range(t, r6, 50.0#, "point rainfall", r24)
 		End Select
 	End Function
 
