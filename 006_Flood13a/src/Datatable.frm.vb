@@ -536,7 +536,7 @@ Partial Friend Class frmdatable
 		
 		If Not IsNumeric(Text39.Text) Then
 			Cancel = True
-		ElseIf CDbl(Text39.Text) < bvol(12) Or CDbl(Text39.Text) > 99999 Then 
+		ElseIf CDbl(Text39.Text) < 0 Or CDbl(Text39.Text) > 99999 Then 
 			Cancel = True
 		End If
 		

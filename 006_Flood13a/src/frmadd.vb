@@ -186,6 +186,7 @@ Show_win:
             Cancel = True
             KH1 = -99
         ElseIf CDbl(txtxnb.Text) < 1 Or CDbl(txtxnb.Text) > 5 Then
+            KH1 = -99
             Cancel = True
         Else
             temp = CDbl(txtxnb.Text)
@@ -214,6 +215,7 @@ Show_win:
                 Cancel = True
                 KH1 = -99
             ElseIf CDbl(txtxnb.Text) < 1 Or CDbl(txtxnb.Text) > 5 Then
+                KH1 = -99
                 Cancel = True
             Else
                 temp = CDbl(txtxnb.Text)

@@ -23,7 +23,8 @@ Partial Friend Class frmflowth
 		If jcom = 2 Then kvar = 32
 		
 		
-		'find last outflow data point
+		'find last outflow data point (row 1 is the fixed zero row)
+		nbasin = 1
 		For id = 2 To 40
 			' A row counts only when its depth is above zero. A row with zero depth is skipped,
 			' even if outflow or volume were typed in it.

@@ -174,6 +174,7 @@ Friend Class frmpipe
             i = -99
             cancl = True
         ElseIf CDbl(txtxna.Text) < 1 Or CDbl(txtxna.Text) > 5 Then
+            i = -99
             cancl = True
         Else
             ' Fix truncates, so 2.7 checks istream(2).
@@ -183,7 +184,7 @@ Friend Class frmpipe
         End If
         If cancl Then
             Beep()
-            ' -99 marks text that is not numeric, which selects the range message instead of the
+            ' -99 marks text that is not a stream number, which selects the range message instead of the
             ' empty-stream message.
             If i = -99 Then
                 MsgBox("Please enter stream number in range [1 to 5]", MsgBoxStyle.Exclamation)
@@ -325,6 +326,7 @@ Friend Class frmpipe
                 i = -99
                 Cancel = True
             ElseIf CDbl(txtxna.Text) < 1 Or CDbl(txtxna.Text) > 5 Then
+                i = -99
                 Cancel = True
             Else
                 ' As in Validating, the stream index is the truncated value.

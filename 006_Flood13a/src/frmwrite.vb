@@ -24,14 +24,14 @@ Partial Friend Class frmwrite
         g_dialogue.ShowDialog()
         dnafile = g_dialogue.FileName
 
-        If Not fileexists(fldfile) Then
+        ' A cancelled save dialog returns an empty FileName, so no parameter file is written.
+        If dnafile = "" Then Exit Sub
+
+        If Not fileexists(dnafile) Then
             fn = FreeFile()
             FileOpen(fn, dnafile, OpenMode.Output)
             FileClose(fn)
         End If
-
-        ' A cancelled save dialog returns an empty FileName, so no parameter file is written.
-        If dnafile = "" Then Exit Sub
 
 
         If ProcessValue = 3 Then
@@ -103,11 +103,12 @@ Partial Friend Class frmwrite
 		Dim kna As Short
 		Dim temp As Double
 		If Not IsNumeric(Txtxna.Text) Then
-			' -99 marks non-numeric input so the range message is shown instead of the
+			' -99 marks input that is not a stream number so the range message is shown instead of the
 			' empty-stream one.
 			kna = - 99
 			Cancel = True
 		ElseIf CDbl(Txtxna.Text) < 1 Or CDbl(Txtxna.Text) > 5 Then 
+			kna = -99
 			Cancel = True
 		Else
 			temp = CDbl(Txtxna.Text)
@@ -141,6 +142,7 @@ Partial Friend Class frmwrite
 				kna = - 99
 				Cancel = True
 			ElseIf CDbl(Txtxna.Text) < 1 Or CDbl(Txtxna.Text) > 5 Then 
+				kna = -99
 				Cancel = True
 			Else
 				temp = CDbl(Txtxna.Text)
