@@ -79,7 +79,7 @@ hell:
         Kill(Filename1)
 
         ' Same create-then-delete for the second temp file before End stops the program.
-        Filename1 = g_strHele1Path & "hele1.zzz"
+        Filename1 = g_strHele1Path & "HELE1.ZZZ"
         FileNumber = FreeFile()
         FileOpen(FileNumber, Filename1, OpenMode.Output)
 

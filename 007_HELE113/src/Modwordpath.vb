@@ -12,7 +12,7 @@ Module modWordpath
 
         lngSize = -1
 
-        lngSize = FileLen(strFile)
+        lngSize = FileLen(Replace(strFile, "\", IO.Path.DirectorySeparatorChar))
         If lngSize = 0 Then
             FileExists2 = 0
         ElseIf lngSize > 0 Then
@@ -41,6 +41,7 @@ Module modWordpath
                 wordpath = "c:\"
             End If
         End If
+        wordpath = Replace(wordpath, "\", IO.Path.DirectorySeparatorChar)
 
     End Sub
 

@@ -69,13 +69,13 @@ Friend Class frmSplashHELE1
     Private Sub CheckAesbuttonGraphic()
 
         Dim path As String
-        path = "c:\contoso2008\hydrosft\bitmaps\contosobutton.bmp"
+        path = "c:\rensavia2013\hydrosft\bitmaps\contosobutton.bmp"
         If (FileExists2(path) = 1) Then
-            g_strRensaviaPath = "c:\contoso2008\"
+            g_strRensaviaPath = "c:\rensavia2013\"
         Else
-            path = "d:\contoso2008\hydrosft\bitmaps\contosobutton.bmp"
+            path = "d:\rensavia2013\hydrosft\bitmaps\contosobutton.bmp"
             If (FileExists2(path) = 1) Then
-                g_strRensaviaPath = "d:\contoso2008\"
+                g_strRensaviaPath = "d:\rensavia2013\"
             Else
                 MsgBox("Software cannot locate graphics on c: or d: drives... please contact Contoso.")
             End If
