@@ -15,6 +15,8 @@ Namespace My
 
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.SDUH.FrmUH2
+            ' Its Load shows FrmRENSAVIA behind it; Mono maps the form before Load, so raise it once it is shown.
+            AddHandler Me.MainForm.Shown, Sub() Global.SDUH.FrmUH2.BringToFront()
         End Sub
     End Class
 End Namespace
