@@ -36,12 +36,12 @@ Friend Class frmADOPT
             Next KG
         End If
 
+        FileClose(62)
         response = Shell(rensaviaPath & ratscxPath & "rppro13.exe", AppWinStyle.NormalFocus)
         If IdeasMode = 1 Then
             response = Shell(rensaviaPath & ratscxPath & "mpdcopy.bat", AppWinStyle.NormalFocus)
         End If
 
-        FileClose(62)
 
         ' Adopt gives place 4 in Ideas mode (1) and place 2 in Espa mode (0).
         adopted = 0

@@ -362,8 +362,7 @@ FileName: Fname = InputBox("Please enter a default path for this MPD", "SIMS Pat
                 PrintLine(Fnum, place)
                 FileClose(Fnum)
                 OptMode = 2
-                Me.Close()
-                Me.Show()
+                InitOPTMENU()
             ElseIf opt3.Checked = True Then 
                 Fnum = FreeFile()
                 Fname = (rensaviaPath & ratscxPath & "AESCOM.DAT")
@@ -400,8 +399,7 @@ FileName: Fname = InputBox("Please enter a default path for this MPD", "SIMS Pat
                 PrintLine(Fnum, place)
                 FileClose(Fnum)
                 OptMode = 2
-                Me.Close()
-                Me.Show()
+                InitOPTMENU()
             ElseIf opt4.Checked = True Then 
                 ' Returning resumes whichever sequence the current place implies. With any other
                 ' place value, only the menu state is reset before frmSIMS opens.
@@ -480,8 +478,7 @@ FileName: Fname = InputBox("Please enter a default path for this MPD", "SIMS Pat
             ElseIf opt9.Checked = True Then 
                 ' "More" switches to menu 42, and L4 skips the viewer for this click.
                 OptMode = 42
-                Me.Close()
-                Me.Show()
+                InitOPTMENU()
                 GoTo L4
             End If
             frmVIEWFIL.ShowDialog()

@@ -181,8 +181,6 @@ Friend Class frmSELECTXX
 
 		If response = System.Windows.Forms.DialogResult.Cancel Then
 			OptMode = 2
-			Me.Close()
-			Me.Show()
 			Exit Sub
 		End If
 

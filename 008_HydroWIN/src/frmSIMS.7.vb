@@ -290,7 +290,7 @@ Partial Friend Class frmSIMS
                 cmdButton01.Image = System.Drawing.Image.FromFile(Replace(rensaviaPath & "hydrosft\bitmaps\step01a.bmp", "\", IO.Path.DirectorySeparatorChar))
             ElseIf AgeM = 1 Then
                 ' This uses the same 23-line layout and step mapping as the creation file, read
-                ' from NIAMZZ.txt instead.
+                ' from NIAMZZ.TXT instead.
                 Stat% = FreeFile()
                 BB$ = rensaviaPath & XX$ & "NIAMZZ.TXT"
                 FileOpen(Stat%, BB$, OpenMode.Input, OpenAccess.Read)

@@ -39,8 +39,8 @@ Friend Class frmWELCOME
 		response = MsgBox(message, CInt(style), title)
 		' MsgBox returns 2 for Cancel and 1 for OK.
 		If response = 2 Then
-			Me.Close()
-			Me.Show()
+			Text1.Text = "" : Text2.Text = ""
+			Text1.Focus()
 		Else
 			
 			
