@@ -72,9 +72,11 @@ Friend Class FrmUH2
 
 	''' <summary>
 	''' The check of all the subarea pages: Beep and a message with the range when the text is not a
-	''' number in [lo, hi]; otherwise the value is stored in v.
+	''' number in [lo, hi]; otherwise the value is stored in v. A box on a hidden frame or page (one
+	''' left by closing it) is not asked for.
 	''' </summary>
 	Friend Shared Function Range(ByVal t As System.Windows.Forms.TextBox, ByVal lo As Double, ByVal hi As Double, ByVal what As String, ByRef v As Double) As Boolean
+		If Not t.Visible Then Return True
 		If IsNumeric(t.Text) Then
 			If CDbl(t.Text) >= lo And CDbl(t.Text) <= hi Then
 				v = CDbl(t.Text)

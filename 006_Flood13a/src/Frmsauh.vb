@@ -14,8 +14,9 @@ Friend Class Frmsauh
 		kauth = kautho(kkuh)
 		If kauth = 0 Then LabelDemo.Visible = True
 		If ProcessValue <> 3 Then BacktoMainSt.Text = "Cancel"
-		' The option codes FrmUH1 fixes for this method; FrmPro comes here directly for kkuh 14.
-		olag = 0 : daopt = 0 : xksoil = 0 : xkode1 = 0 : xitm = 2
+		' The option codes FrmUH1 fixes for this method (FrmPro comes here directly for kkuh 14); the
+		' S-graph slot carries the precipitation choice, which FrmUH1 reads back from xkode1 on edit.
+		olag = 0 : daopt = 0 : xksoil = 0 : xkode1 = xoc : xitm = 2
 		If UnitsValue = 2 Then Txtarea.Tag.Text = "Subarea Area (Acres) [0.1 TO 9999.9]"
 		If UnitsValue = 1 Then Txtarea.Tag.Text = "Subarea Area (Square Kilometers) [0.1 TO 9999.9]"
 		If UnitsValue = 3 Then Txtarea.Tag.Text = "Subarea Area (Hectares) [0.1 TO 9999.9]"
