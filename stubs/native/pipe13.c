@@ -247,6 +247,7 @@ void pipe03(short *kopt, short *kopt2) {
     f = out(G "pipe.zzz");
     fprintf(f, "%.10g\n%.10g\n%d\n%.10g\n", r->zn1, r->zn2, r->k, r->elev);
     for (i = 0; i < nf[r->k]; i++) fprintf(f, "%.10g\n", r->f[i]);
+    if (*kopt2 == 0) fprintf(f, "%d\n", units); /* FrmCont (kko 32) takes the units of the file */
     fclose(f);
     return;
   }
