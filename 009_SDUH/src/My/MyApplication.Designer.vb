@@ -15,7 +15,7 @@ Namespace My
 
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.SDUH.FrmUH2
-            ' Its Load shows FrmRENSAVIA behind it; Mono maps the form before Load, so raise it once it is shown.
+            ' Its Load shows FrmRENSAVIA behind it; Mono stacks that over FrmUH2, so FrmUH2 is raised once shown.
             AddHandler Me.MainForm.Shown, Sub() Global.SDUH.FrmUH2.BringToFront()
         End Sub
     End Class
