@@ -170,7 +170,6 @@ EventExitSub:
 		Dim missing As Short = 0
 		Dim Maxdiameter As Double
         Dim fperror As Short
-        Dim txtAng4 As Object
 		
 		' Every failed check blanks its box and sets its value to 0, so the file below gets 0 in
 		' place of a rejected value.
@@ -210,7 +209,7 @@ EventExitSub:
 		End If
 		
 		If Ang4 < 0 Or Ang4 > 90 Then
-			txtAng4.Text = ""
+			fraJ2TextJcAng4.Text = ""
 			Ang4 = 0
 			missing = 1
 		End If

@@ -115,6 +115,7 @@ Partial Friend Class FrmHele1
             'We have a NP junction MH design option
             
             fraJ1.Visible = True
+            Kvar = 0 ' no unknown for the junction
             If Kauth <> 0 Then
                 fraJ1LableDemo.Visible = CBool("True")
             End If

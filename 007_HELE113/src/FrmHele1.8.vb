@@ -487,8 +487,8 @@ Label999:
             fraJ2LabelD4.Text = "Pipe Diameter (inches)"
             fraJ2Label3.Text = ":ALLOWABLE VALUES ARE [3] TO [240]"
             fraJ2LabelJcFl4.Text = "Pipe Flowline Elevation at Junction (feet)"
-            fraJ2LabelJcD2.Text = "Pipe Diameter (feet)"
-            fraJ2Label12.Text = ":ALLOWABLE VALUES ARE [3] TO [240]"
+            fraJ2LabelJcD2.Text = "Pipe Diameter (inches)"
+            fraJ2Label13.Text = ":ALLOWABLE VALUES ARE [3] TO [240]"
             fraJ2LabelJcFl2.Text = "Pipe Flowline Elevation at Junction (feet)"
         End If
 

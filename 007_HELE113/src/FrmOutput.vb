@@ -45,8 +45,8 @@ Friend Partial Class FrmOutput
 		' Once results are accepted, Exit goes to the save and print form. Otherwise End stops the
 		' process at once, without closing the other forms.
 		If Kbanout = 1 Then 
-			Me.Hide()
 			FrmSavenPrint.Show()
+			Me.Close()
 		Else
 			End
 		End If

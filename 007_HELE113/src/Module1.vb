@@ -69,5 +69,18 @@ Module Module1
 
     End Sub
 
+    ''' <summary>
+    ''' Writes HELE1.ZZZ for the GV and CB forms in the 30-line layout of the other calculations:
+    ''' one value per line, Kauth first and last.
+    ''' </summary>
+    Public Sub WriteHele1Zzz()
+        Dim fnum As Short = FreeFile()
+        FileOpen(fnum, g_strHele1Path & "HELE1.ZZZ", OpenMode.Output)
+        For Each v As Object In New Object() {Kauth, Koption, ProcessValue, UnitsValue, Kvar, ChannelDepth, ChannelZ1, ChannelZ2, ChannelBase, ChannelSlope, ChannelQ, ChannelMannings, StXwidth, StCurb, StGutter, StXlip, StGhike, StIwidth, Ang3, QQ4, D4, Xn4, S4, Fl4, Ang4, D2, Xn2, S2, Fl2, Kauth}
+            PrintLine(fnum, v)
+        Next
+        FileClose(fnum)
+    End Sub
+
 
 End Module
