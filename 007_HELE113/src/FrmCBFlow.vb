@@ -55,7 +55,7 @@ Friend Class FrmCBFlow
 	End Function
 
 	Private Sub Text_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles TextCBQ.Validating, TextCBOpen.Validating, TextCBDepth.Validating, TextCBApp.Validating, TextCBDep.Validating
-		' Only while the form is up: Mono also validates the boxes of this hidden form when FrmHele1 closes.
+		' Only while the form is up: Mono validates every box of a form being closed, hidden ones too.
 		If Me.Visible Then eventArgs.Cancel = Not Accept(eventSender)
 	End Sub
 

@@ -9,7 +9,7 @@ Friend Class FrmSavenPrint
         Dim path As String
         Kbanout = 0
 
-        FrmHele1.Close()
+        FrmHele1.Dispose() ' not Close: Mono validates every box of a closing form, and a bad one stops the close
 
         FrmHele1.Show()
 

@@ -13,7 +13,7 @@ Partial Friend Class FrmHele1
 		If Kbanout = 1 Then
 			FrmSavenPrint.Show()
 		Else
-			Me.Close()
+			Me.Dispose() ' not Close: under Mono it validates every box first, with a message for a bad one
 			End
 		End If
 	End Sub
