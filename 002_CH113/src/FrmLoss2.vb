@@ -65,4 +65,7 @@
 	''' Dim at class level declares a Private field, like the ones above.
 	''' </summary>
 	Dim Kexit As Short
+	Private Sub InitializeComponent()
+		LayLossPage(Me, 1, "CalculateLoss2", True)
+	End Sub
 End Class

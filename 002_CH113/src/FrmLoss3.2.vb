@@ -77,7 +77,7 @@ Partial Friend Class FrmLoss3
 			End If
 		Next I
 		
-		If Num = 900 Then
+		If Num >= 900 Then
 			MsgBox("Incomplete Data", MsgBoxStyle.Exclamation)
 			Exit Sub
 		End If
@@ -110,7 +110,7 @@ Partial Friend Class FrmLoss3
 		I = 1
 		CH102(I, NopLine)
 		Me.Hide()
-		FrmOutput.Show()
+		FrmOutput.Show(Me)
 	End Sub
 	
 	Private Sub cmdLossNext_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdLossNext.Click
@@ -190,8 +190,8 @@ Partial Friend Class FrmLoss3
         Dim FileName As String
         Dim Data As String
 
-        ' A relative name, resolved against the current working directory.
-        FileName = "ch1cn.txt"
+        ' The curve number table in the program's folder, as FrmLoss2 reads it.
+        FileName = path & "\ch1cn.txt"
         fnum = FreeFile()
         FileOpen(fnum, FileName, OpenMode.Input)
         ' LOF gives the file length, so the whole curve number table is read in one call.

@@ -406,6 +406,7 @@ Partial Friend Class FrmLoss3
 				MsgBox("Please enter a number in range [.01 to 10.]", MsgBoxStyle.Exclamation)
 			Else
 				LossFp(16) = CDbl(Me.Controls.Item("TextLossFp16").Text)
+				TextLossA17.Focus()
 			End If
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)
@@ -415,10 +416,10 @@ Partial Friend Class FrmLoss3
 	End Sub
 	
 	''' <summary>
-	''' Area check for sub-area 17. It takes the key code by reference instead of event arguments,
-	''' and 13 is Enter.
+	''' Area check for sub-area 17; 13 is Enter.
 	''' </summary>
-	Private Sub TextLossA17_eypress(ByRef keyascii As Short)
+	Private Sub TextLossA17_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TextLossA17.KeyPress
+		Dim keyascii As Short = Asc(eventArgs.KeyChar)
 		Dim ErrVal as Object
 		If keyascii = 13 Then
 			If IsNumeric(TextLossA17.Text) = False Then

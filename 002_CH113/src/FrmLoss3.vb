@@ -69,4 +69,7 @@ Partial Friend Class FrmLoss3
 	Private fnum As Short
 	Private Kexit As Short
 
+	Private Sub InitializeComponent()
+		LayLossPage(Me, 11, "CalculateLoss3", True)
+	End Sub
 End Class

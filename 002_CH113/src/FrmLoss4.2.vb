@@ -68,7 +68,7 @@ Partial Friend Class FrmLoss4
 			End If
 			n1 = n1 + 1
 		Loop While n1 <= 50
-		If n0 = 900 Then
+		If n0 >= 900 Then
 			Call MsgBox("Incomplete Data", MsgBoxStyle.Exclamation)
 			Exit Sub
 		End If
@@ -100,7 +100,7 @@ Partial Friend Class FrmLoss4
 		n1 = 1
 		CH102(n1, I)
 		Me.Hide()
-		FrmOutput.Show()
+		FrmOutput.Show(Me)
 	End Sub
 	
 	Private Sub cmdLossNext_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdLossNext.Click
@@ -170,10 +170,10 @@ Partial Friend Class FrmLoss4
 			.Top = VB6.TwipsToPixelsY((VB6.PixelsToTwipsY(Screen.PrimaryScreen.Bounds.Height) - VB6.PixelsToTwipsY(Me.Height)) / 2)
 			.Left = VB6.TwipsToPixelsX((VB6.PixelsToTwipsX(Screen.PrimaryScreen.Bounds.Width) - VB6.PixelsToTwipsX(Me.Width)) / 2)
 		End With
-		s1 = "ch1cn.txt"
+		s1 = path & "\ch1cn.txt"
 		fnum = FreeFile
-		' The relative name resolves against the current directory. The whole file is read into
-		' the text box.
+		' The curve number table in the program's folder, as FrmLoss2 reads it. The whole file is
+		' read into the text box.
 		FileOpen(fnum, s1, OpenMode.Input)
 		ss = InputString(fnum, LOF(fnum))
 		FileClose(fnum)

@@ -74,4 +74,7 @@ Partial Friend Class FrmLoss4
 		' The base call always runs, even when components was never assigned.
 		MyBase.Dispose(Disposing)
 	End Sub
+	Private Sub InitializeComponent()
+		LayLossPage(Me, 21, "CalculateLoss4", True)
+	End Sub
 End Class

@@ -66,7 +66,7 @@ Partial Friend Class FrmLoss5
 
         Total = 0
         ' Total becomes 900 when a subarea with area has no AMC. Missing Fp values only add 1
-        ' each, and the run stops only when Total is exactly 900.
+        ' each, and the run stops when Total is 900 or more.
         For I = 1 To 50
             If LossArea(I) > 0 Then
                 If LossAmc(I) = 0 Then
@@ -76,7 +76,7 @@ Partial Friend Class FrmLoss5
                 End If
             End If
         Next I
-        If Total = 900 Then
+        If Total >= 900 Then
             MsgBox("Incomplete Data", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
@@ -105,7 +105,7 @@ Partial Friend Class FrmLoss5
         FileClose((fnum))
         Call CH102(1, 0)
         Me.Hide()
-        FrmOutput.Show()
+        FrmOutput.Show(Me)
     End Sub
 
     Private Sub cmdLossNext_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdLossNext.Click
@@ -184,9 +184,9 @@ Partial Friend Class FrmLoss5
             .Top = VB6.TwipsToPixelsY((VB6.PixelsToTwipsY(Screen.PrimaryScreen.Bounds.Height) - VB6.PixelsToTwipsY(.Height)) / 2)
             .Left = VB6.TwipsToPixelsX((VB6.PixelsToTwipsX(Screen.PrimaryScreen.Bounds.Width) - VB6.PixelsToTwipsX(.Width)) / 2)
         End With
-        ' This is a relative path, so it resolves against the current working directory. The whole
-        ' file is read in one call using its length from LOF.
-        filnam = "ch1cn.txt"
+        ' The curve number table in the program's folder, as FrmLoss2 reads it. The whole file is
+        ' read in one call using its length from LOF.
+        filnam = path & "\ch1cn.txt"
         fnum = FreeFile()
         FileOpen(fnum, filnam, OpenMode.Input)
         buffer = InputString(fnum, LOF(fnum))

@@ -72,4 +72,7 @@ Partial Friend Class FrmLoss5
 	Dim fnum As Short
 	Dim Kexit As Short
 
+	Private Sub InitializeComponent()
+		LayLossPage(Me, 31, "CalculateLoss5", True)
+	End Sub
 End Class

@@ -50,4 +50,7 @@ Partial Class FrmLoss6
     Private fname As Object
     Private fnum As Short
     Private Kexit As Short
+    Private Sub InitializeComponent()
+        LayLossPage(Me, 41, "CalculateLoss6", False)
+    End Sub
 End Class

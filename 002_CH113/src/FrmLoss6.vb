@@ -72,7 +72,7 @@ Partial Friend Class FrmLoss6
 				End If
 			End If
 		Next I 
-		If LC = 900 Then
+		If LC >= 900 Then
 			MsgBox("Incomplete Data", MsgBoxStyle.Exclamation)
 		Else
 			' The file holds 8 setting lines, then four lines for each of the 50 subareas, then
@@ -100,7 +100,7 @@ Partial Friend Class FrmLoss6
 			I = 1
 			CH102(I, Dum)
 			Me.Hide()
-			FrmOutput.Show()
+			FrmOutput.Show(Me)
 		End If
 		
 	End Sub
@@ -154,9 +154,9 @@ Partial Friend Class FrmLoss6
 			Controls.Item("TextLossFp50").Visible = False
 		End If
 		' Load sCN
-		fn = "ch1cn.txt"
-		' The name has no folder, so the file is looked up in the current directory. The whole
-		' file, with length LOF, is shown as is.
+		fn = path & "\ch1cn.txt"
+		' The curve number table in the program's folder, as FrmLoss2 reads it. The whole file,
+		' with length LOF, is shown as is.
 		fnum = FreeFile
 		FileOpen(fnum, fn, OpenMode.Input)
 		total = InputString(fnum, LOF(fnum))

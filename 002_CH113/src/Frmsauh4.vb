@@ -24,11 +24,11 @@ Friend Class Frmsauh4
 		Dim ierr As Short
 		Dim J As Short
 		Dim I As Short
-		Dim txtAmc As Object
-		Dim txtOptFp As Object
-		Dim txtLossAmc As Object
-		Dim txtLossAp As Object
-		Dim txtD24 As Object
+		Dim txtAmc As Object = Frmsauh1.txtAmc
+		Dim txtOptFp As Object = Frmsauh1.txtOptFp
+		Dim txtLossAmc As Object = Frmsauh1.txtLossAmc
+		Dim txtLossAp As Object = Frmsauh1.txtLossAp
+		Dim txtD24 As Object = Frmsauh1.txtD24
 		
 		' Peak flow is kept in LossFp(3) and uses the same bounds as the text box checks. An
 		' out-of-range value clears the box and stops the run before the work file is written.
@@ -92,8 +92,10 @@ Friend Class Frmsauh4
 			I = 1
 			J = 98
 			CH102(I, J)
+			' A small-area hydrograph may be routed: FrmBanner goes on to frmKrout.
+			Fl2 = 99
 			Me.Hide()
-			FrmOutput.Show()
+			FrmOutput.Show(Me)
 		End If
 	End Sub
 	

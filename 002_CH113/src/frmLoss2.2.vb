@@ -40,7 +40,7 @@ Partial Friend Class FrmLoss2
         Dim j, k As Short
 
         ' j is set to 900 when a sub-area has an area but no curve number (LossAmc = 0). The check
-        ' below stops only on exactly 900.
+        ' below stops on 900 and above, whatever later sub-areas add.
         j = 0
         For I = 1 To 50
             If LossArea(I) > 0 Then
@@ -51,7 +51,7 @@ Partial Friend Class FrmLoss2
                 End If
             End If
         Next I
-        If j = 900 Then
+        If j >= 900 Then
             MsgBox("Incomplete Data", MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly)
             Exit Sub
         End If
@@ -83,7 +83,7 @@ Partial Friend Class FrmLoss2
         I = 1
         CH102(I, k)
         Me.Hide()
-        FrmOutput.Show()
+        FrmOutput.Show(Me)
 
     End Sub
 
