@@ -6,6 +6,19 @@ Imports Xunit
 ' in demo mode and the program replaces the entries with its fixed values before it writes HELE1.ZZZ.
 Public Class JobTests
 
+    ' Start: the install root is found by its bitmap, WordPad where FindWordPad looks; HELE102(0) writes HELE1.ZZZ with
+    ' the licence answer (demo), which Load reads and deletes.
+    <Fact>
+    Public Sub StartFindsTheInstallAndRunsInDemoMode()
+        Using a As New Answerer(), w As WorkFolder = Start()
+            Assert.Empty(a.Messages)
+            Assert.Equal(HelePath, g_strHele1Path)
+            Assert.Equal("C:/Program Files/Windows NT/Accessories/", wordpath)
+            Assert.Equal(1, Kauth)
+            Assert.False(File.Exists(w.Win(HelePath & "HELE1.ZZZ")))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ContinueSaysWhatIsNotSelected()
         Using a As New Answerer(), w As WorkFolder = Start()
