@@ -60,7 +60,7 @@ Friend Class FrmOutput
 		Me.StartPosition = FormStartPosition.CenterScreen
 		Me.Font = New Font("Arial", 8.0!)
 		Lay(Me, "Label1", New Label With {.Text = "CH1 Results:", .Location = New Point(16, 32), .Size = New Size(233, 17)})
-		Lay(Me, "Text1", New TextBox With {.Multiline = True, .ReadOnly = True, .ScrollBars = ScrollBars.Both, .WordWrap = False, .Font = New Font("Courier New", 9.75!), .Location = New Point(16, 56), .Size = New Size(729, 460)})
+		Lay(Me, "Text1", New TextBox With {.Multiline = True, .ReadOnly = True, .TabStop = False, .ScrollBars = ScrollBars.Both, .WordWrap = False, .Font = New Font("Courier New", 9.75!), .Location = New Point(16, 56), .Size = New Size(729, 460)})
 		Lay(Me, "Command1", New Button With {.Text = "Accept Results", .Location = New Point(32, 536)})
 		Lay(Me, "Command2", New Button With {.Text = "Continue", .Location = New Point(264, 536)})
 		Lay(Me, "Command3", New Button With {.Text = "Exit Program", .Location = New Point(496, 536)})
