@@ -21,7 +21,7 @@ Friend Module Flood
         Next
         g_path = GPath : wordpath = "C:/Program Files/Windows NT/Accessories/"
         ProcessValue = 0 : kedit = 0 : kko = 0 : zn1 = 0 : zn2 = 0 : zn11 = 0 : kvar = 0 : xna = 0 : xnb = 0
-        time1 = 0 : time2 = 0 : nbasin = 0
+        time1 = 0 : time2 = 0 : nbasin = 0 : iday = 0 : ishape = 0 : jcom = 0 : isub = 0 : kadj = 0 : iroute = 0
         Array.Clear(istream, 0, 6) : Array.Clear(useri, 0, 101) : Array.Clear(userf, 0, 101)
         Array.Clear(bdepth, 0, 41) : Array.Clear(bout, 0, 41) : Array.Clear(bvol, 0, 41)
         Return w
@@ -41,14 +41,20 @@ Friend Module Flood
         Return e.Cancel
     End Function
 
-    ' A file dialog answered with the given path (Mono's dialog form: its file-name box, then its OK button).
+    ' A file dialog answered OK with the given path (the FileDialog behind Mono's dialog form gets the name).
     Public Sub AnswerFile(d As Form, path As String)
-        For Each c As Control In All(d)
-            If TypeOf c Is ComboBox Then c.Text = path
+        For Each fi As FieldInfo In d.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.FlattenHierarchy)
+            Dim fd As FileDialog = TryCast(fi.GetValue(d), FileDialog)
+            If fd IsNot Nothing Then fd.FileName = path
         Next
-        For Each c As Control In All(d)
-            If TypeOf c Is Button AndAlso (c.Text.Contains("Save") OrElse c.Text.Contains("Open")) Then CType(c, Button).PerformClick() : Return
+        For Each t As Type In {d.GetType().BaseType}
+            For Each fi As FieldInfo In t.GetFields(BindingFlags.Instance Or BindingFlags.NonPublic)
+                Dim fd As FileDialog = TryCast(fi.GetValue(d), FileDialog)
+                If fd IsNot Nothing Then fd.FileName = path
+            Next
         Next
+        d.DialogResult = DialogResult.OK
+        d.Close()
     End Sub
     Private Function All(c As Control) As IEnumerable(Of Control)
         Dim l As New List(Of Control)
