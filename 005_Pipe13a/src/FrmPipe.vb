@@ -136,7 +136,7 @@ Partial Friend Class FrmPipe
 		
 		If ProcessValue = 1 Then 
 			Dim saveFileDialog1 As System.Windows.Forms.SaveFileDialog = New System.Windows.Forms.SaveFileDialog()
-			saveFileDialog1.InitialDirectory = g_path
+			saveFileDialog1.InitialDirectory = Replace(g_path, "\", IO.Path.DirectorySeparatorChar)
 			saveFileDialog1.AddExtension = True
 			saveFileDialog1.DefaultExt = ".hgl"
 			saveFileDialog1.Filter = "Pipeflow Input Files (*.hgl)|*.hgl"
@@ -150,7 +150,7 @@ Partial Friend Class FrmPipe
 				FileClose(ifile) 
 			End If 
 		Else 
-			CommonDialog1Open.InitialDirectory = g_path
+			CommonDialog1Open.InitialDirectory = Replace(g_path, "\", IO.Path.DirectorySeparatorChar)
 			CommonDialog1Open.Filter = "Pipeflow Input Files (*.hgl)|*.hgl|Dat(a) Files (*.dat)|*.dat|All Files (*.*)|*.*"
 			CommonDialog1Open.FilterIndex = 1
 			' From here on any run-time error in this sub jumps silently to L0, including failures
