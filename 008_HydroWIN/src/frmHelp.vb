@@ -46,7 +46,7 @@ Friend Class frmHelp
 				
 			Case 1
 				
-				System.Diagnostics.Process.Start(Replace(keyDrivers, "\", IO.Path.DirectorySeparatorChar))
+				System.Diagnostics.Process.Start(IO.Path.GetFullPath(Replace(keyDrivers, "\", IO.Path.DirectorySeparatorChar)))
 				
 		End Select
 		
@@ -76,7 +76,7 @@ Friend Class frmHelp
 				
 			Case 1
 				
-				System.Diagnostics.Process.Start(Replace(keyDrivers, "\", IO.Path.DirectorySeparatorChar))
+				System.Diagnostics.Process.Start(IO.Path.GetFullPath(Replace(keyDrivers, "\", IO.Path.DirectorySeparatorChar)))
 				
 		End Select
 		
@@ -104,7 +104,7 @@ Friend Class frmHelp
 				
 			Case 1
 				
-				System.Diagnostics.Process.Start(Replace(keyDrivers, "\", IO.Path.DirectorySeparatorChar))
+				System.Diagnostics.Process.Start(IO.Path.GetFullPath(Replace(keyDrivers, "\", IO.Path.DirectorySeparatorChar)))
 				
 		End Select
 		
@@ -148,7 +148,7 @@ Friend Class frmHelp
 				
 			Case 1
 				
-				System.Diagnostics.Process.Start(Replace(keyDrivers, "\", IO.Path.DirectorySeparatorChar))
+				System.Diagnostics.Process.Start(IO.Path.GetFullPath(Replace(keyDrivers, "\", IO.Path.DirectorySeparatorChar)))
 				
 		End Select
 		
@@ -187,7 +187,7 @@ Friend Class frmHelp
 				
 			Case 1
 				
-				System.Diagnostics.Process.Start(Replace(vfDrivers, "\", IO.Path.DirectorySeparatorChar))
+				System.Diagnostics.Process.Start(IO.Path.GetFullPath(Replace(vfDrivers, "\", IO.Path.DirectorySeparatorChar)))
 				
 		End Select
 		

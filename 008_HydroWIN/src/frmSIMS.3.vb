@@ -236,7 +236,7 @@ Partial Friend Class frmSIMS
 				FileName = rensaviaPath & ratscxPath & XX & "HISTZZ.IDX"
 				FileOpen(STPATH, FileName, OpenMode.Output)
 				Handle = 0
-				' histzz.idx is rewritten to hold the single value 0.
+				' HISTZZ.IDX is rewritten to hold the single value 0.
 				PrintLine(STPATH, Handle)
 				FileClose(STPATH)
 				PenPal()

@@ -715,7 +715,7 @@ Module modMessages
 					' Process.Start does not wait for the installer. End then stops the launcher
 					' at once without raising form closing events, so no code after this line and
 					' no closing handler runs.
-					Process.Start(Replace(Path, "\", IO.Path.DirectorySeparatorChar))
+					Process.Start(IO.Path.GetFullPath(Replace(Path, "\", IO.Path.DirectorySeparatorChar)))
 					End
 			End Select
 		Else
@@ -757,7 +757,7 @@ Module modMessages
 				Case 1
 					' Same as the USB key path: the runtime installer is started, and End closes
 					' the launcher immediately without closing events.
-					Process.Start(Replace(Path, "\", IO.Path.DirectorySeparatorChar))
+					Process.Start(IO.Path.GetFullPath(Replace(Path, "\", IO.Path.DirectorySeparatorChar)))
 					End
 			End Select
 		Else
