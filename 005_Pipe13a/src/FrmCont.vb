@@ -67,8 +67,8 @@ Partial Friend Class FrmCont
 			txthgl.Text = CStr(hgl)
 			optws.Checked = jopt = 1
 			optdc.Checked = jopt = 2
-			If Kauth <> 0 Then LableDemo.Visible = True
 		End If
+		If Kauth <> 0 Then LableDemo.Visible = True
 		UnitLabels(Me)
 	End Sub
 

@@ -88,6 +88,8 @@ Partial Friend Class FrmPipe
         Dim st As String = ""
 		
 		ProcessValue = 0 
+		' Every job starts here, so an edit mode (kko) left by an earlier job ends here.
+		kko = 0
 		' -99 marks that no unit was picked. Units are checked only for new files; extend reads
 		' them from pipe.dna.
 		UnitsValue = - 99 

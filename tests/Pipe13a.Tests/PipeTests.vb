@@ -33,12 +33,19 @@ Public Class PipeTests
     Public Sub CreateANewFileWithEveryLinkType()
         Using w As WorkFolder = Start(), a As New Answerer()
             Dim fn As String = Path.Combine(w.Path, "new.hgl")
+            kko = 32 ' an edit mode left by an earlier job ends at Continue
             Forms.FrmPipe.optImperial.Checked = True
             Open(a, Forms.FrmPipe.OptNew, fn)
             Dim c As FrmCont = Forms.FrmCont
             Assert.True(c.Visible And c.LableDemo.Visible)
             Assert.Equal(":ALLOWABLE VALUES ARE [3] TO [240]", c.Label18.Text)
             Leave(c.txtzn2, "10") : Leave(c.txtelev, "100") : Leave(c.txtq, "50") : Leave(c.txtdiam, "36") : Leave(c.txthgl, "105")
+            c.optws.Checked = True
+            c.continue_Renamed.PerformClick()
+            Forms.FrmOutput.Command2.PerformClick()
+            c = Forms.FrmCont
+            Assert.True(c.Visible)
+            Leave(c.txtzn2, "10")
             c.optws.Checked = True
             c.continue_Renamed.PerformClick()
             Assert.Contains("Control Section", Accept())
