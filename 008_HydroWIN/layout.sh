@@ -22,5 +22,10 @@ for p in "Sentinel Protection Installer 7.6.5.exe" rainbowssd539.exe SentinelMed
   stub_program rensavia-program "$R/sentinel drivers" "$p"
 done
 stub_program rensavia-program "C:/Program Files/Rainbow Technologies/Sentinel Medic" SentMed.exe
+# The suite's programs that the launcher starts by a relative path must carry the execute bit for Mono to start them
+# (their layouts run before this one when the launcher is started).
+for p in ratscx/DALSATRA ratscx/dorbenia ch1/CH113 pipeflow/pipeflow floodx/floodscx hele1/hele113; do
+  if [ -f "$RUN/$R/hydrosft/$p.exe" ]; then chmod +x "$RUN/$R/hydrosft/$p.exe"; fi
+done
 START_DIR=.
 START_EXE=$R/hydrowin.exe
