@@ -2,6 +2,8 @@
     Inherits System.Windows.Forms.Form
     Public WithEvents LabelUserInput As System.Windows.Forms.Label
     Public WithEvents LableDemo As System.Windows.Forms.Label
+    Public WithEvents optws As System.Windows.Forms.RadioButton
+    Public WithEvents optdc As System.Windows.Forms.RadioButton
     Public WithEvents Label2 As System.Windows.Forms.Label
     Public WithEvents txtzn2 As System.Windows.Forms.TextBox
     Public WithEvents Label3 As System.Windows.Forms.Label
@@ -14,8 +16,6 @@
     Public WithEvents lbldiam As System.Windows.Forms.Label
     Public WithEvents txtdiam As System.Windows.Forms.TextBox
     Public WithEvents Label18 As System.Windows.Forms.Label
-    Public WithEvents optws As System.Windows.Forms.RadioButton
-    Public WithEvents optdc As System.Windows.Forms.RadioButton
     Public WithEvents Label7 As System.Windows.Forms.Label
     Public WithEvents txthgl As System.Windows.Forms.TextBox
     Public WithEvents Label8 As System.Windows.Forms.Label
@@ -25,6 +25,8 @@
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.LabelUserInput = New System.Windows.Forms.Label
         Me.LableDemo = New System.Windows.Forms.Label
+        Me.optws = New System.Windows.Forms.RadioButton
+        Me.optdc = New System.Windows.Forms.RadioButton
         Me.Label2 = New System.Windows.Forms.Label
         Me.txtzn2 = New System.Windows.Forms.TextBox
         Me.Label3 = New System.Windows.Forms.Label
@@ -37,8 +39,6 @@
         Me.lbldiam = New System.Windows.Forms.Label
         Me.txtdiam = New System.Windows.Forms.TextBox
         Me.Label18 = New System.Windows.Forms.Label
-        Me.optws = New System.Windows.Forms.RadioButton
-        Me.optdc = New System.Windows.Forms.RadioButton
         Me.Label7 = New System.Windows.Forms.Label
         Me.txthgl = New System.Windows.Forms.TextBox
         Me.Label8 = New System.Windows.Forms.Label
@@ -58,101 +58,103 @@
         Me.LableDemo.ForeColor = System.Drawing.Color.Red
         Me.LableDemo.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold)
         Me.LableDemo.Visible = False
-        Me.Label2.Location = New System.Drawing.Point(16, 55)
+        Me.optws.Location = New System.Drawing.Point(16, 48)
+        Me.optws.Name = "optws"
+        Me.optws.Size = New System.Drawing.Size(260, 20)
+        Me.optws.TabIndex = 0
+        Me.optws.Text = "Control Water-Surface Elevation Given"
+        Me.optdc.Location = New System.Drawing.Point(290, 48)
+        Me.optdc.Name = "optdc"
+        Me.optdc.Size = New System.Drawing.Size(270, 20)
+        Me.optdc.TabIndex = 1
+        Me.optdc.Text = "Critical Depth at the Control (computed)"
+        Me.Label2.Location = New System.Drawing.Point(16, 87)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(190, 17)
         Me.Label2.Text = "Control Node Number"
-        Me.txtzn2.Location = New System.Drawing.Point(210, 52)
+        Me.txtzn2.Location = New System.Drawing.Point(210, 84)
         Me.txtzn2.Name = "txtzn2"
         Me.txtzn2.Size = New System.Drawing.Size(73, 20)
-        Me.txtzn2.TabIndex = 0
+        Me.txtzn2.TabIndex = 2
         Me.txtzn2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.Label3.Location = New System.Drawing.Point(290, 55)
+        Me.Label3.Location = New System.Drawing.Point(290, 87)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(260, 17)
+        Me.Label3.Size = New System.Drawing.Size(300, 17)
         Me.Label3.Text = ":ALLOWABLE VALUES ARE [0] TO [9999.99]"
-        Me.Label4.Location = New System.Drawing.Point(16, 91)
+        Me.Label4.Location = New System.Drawing.Point(16, 123)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(190, 17)
         Me.Label4.Text = "Control Flowline Elevation"
-        Me.txtelev.Location = New System.Drawing.Point(210, 88)
+        Me.txtelev.Location = New System.Drawing.Point(210, 120)
         Me.txtelev.Name = "txtelev"
         Me.txtelev.Size = New System.Drawing.Size(73, 20)
-        Me.txtelev.TabIndex = 1
+        Me.txtelev.TabIndex = 3
         Me.txtelev.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.Label6.Location = New System.Drawing.Point(290, 91)
+        Me.Label6.Location = New System.Drawing.Point(290, 123)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(260, 17)
+        Me.Label6.Size = New System.Drawing.Size(300, 17)
         Me.Label6.Text = ":ALLOWABLE VALUES ARE [-9999.99] TO [9999.99]"
-        Me.lblq.Location = New System.Drawing.Point(16, 127)
+        Me.lblq.Location = New System.Drawing.Point(16, 159)
         Me.lblq.Name = "lblq"
         Me.lblq.Size = New System.Drawing.Size(190, 17)
         Me.lblq.Text = "Flow Rate (cfs)"
-        Me.txtq.Location = New System.Drawing.Point(210, 124)
+        Me.txtq.Location = New System.Drawing.Point(210, 156)
         Me.txtq.Name = "txtq"
         Me.txtq.Size = New System.Drawing.Size(73, 20)
-        Me.txtq.TabIndex = 2
+        Me.txtq.TabIndex = 4
         Me.txtq.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.Label1.Location = New System.Drawing.Point(290, 127)
+        Me.Label1.Location = New System.Drawing.Point(290, 159)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(260, 17)
+        Me.Label1.Size = New System.Drawing.Size(300, 17)
         Me.Label1.Text = ":ALLOWABLE VALUES ARE [0] TO [100000]"
-        Me.lbldiam.Location = New System.Drawing.Point(16, 163)
+        Me.lbldiam.Location = New System.Drawing.Point(16, 195)
         Me.lbldiam.Name = "lbldiam"
         Me.lbldiam.Size = New System.Drawing.Size(190, 17)
         Me.lbldiam.Text = "Pipe Diameter (inches)"
-        Me.txtdiam.Location = New System.Drawing.Point(210, 160)
+        Me.txtdiam.Location = New System.Drawing.Point(210, 192)
         Me.txtdiam.Name = "txtdiam"
         Me.txtdiam.Size = New System.Drawing.Size(73, 20)
-        Me.txtdiam.TabIndex = 3
+        Me.txtdiam.TabIndex = 5
         Me.txtdiam.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.Label18.Location = New System.Drawing.Point(290, 163)
+        Me.Label18.Location = New System.Drawing.Point(290, 195)
         Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(260, 17)
+        Me.Label18.Size = New System.Drawing.Size(300, 17)
         Me.Label18.Text = ":ALLOWABLE VALUES ARE [3] TO [240]"
-        Me.optws.Location = New System.Drawing.Point(16, 196)
-        Me.optws.Name = "optws"
-        Me.optws.Size = New System.Drawing.Size(260, 20)
-        Me.optws.TabIndex = 4
-        Me.optws.Text = "Control Water-Surface Elevation Given"
-        Me.optdc.Location = New System.Drawing.Point(16, 220)
-        Me.optdc.Name = "optdc"
-        Me.optdc.Size = New System.Drawing.Size(260, 20)
-        Me.optdc.TabIndex = 5
-        Me.optdc.Text = "Critical Depth at the Control (computed)"
-        Me.Label7.Location = New System.Drawing.Point(16, 255)
+        Me.Label7.Location = New System.Drawing.Point(16, 231)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(190, 17)
         Me.Label7.Text = "Control Water-Surface Elevation"
-        Me.txthgl.Location = New System.Drawing.Point(210, 252)
+        Me.txthgl.Location = New System.Drawing.Point(210, 228)
         Me.txthgl.Name = "txthgl"
         Me.txthgl.Size = New System.Drawing.Size(73, 20)
         Me.txthgl.TabIndex = 6
         Me.txthgl.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.Label8.Location = New System.Drawing.Point(290, 255)
+        Me.Label8.Location = New System.Drawing.Point(290, 231)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(260, 17)
+        Me.Label8.Size = New System.Drawing.Size(300, 17)
         Me.Label8.Text = ":ALLOWABLE VALUES ARE [-9999.99] TO [9999.99]"
-        Me.continue_Renamed.Location = New System.Drawing.Point(440, 250)
+        Me.continue_Renamed.Location = New System.Drawing.Point(480, 300)
         Me.continue_Renamed.Name = "continue_Renamed"
         Me.continue_Renamed.Size = New System.Drawing.Size(105, 33)
         Me.continue_Renamed.TabIndex = 7
         Me.continue_Renamed.Text = "Process Data"
-        Me.BacktoMain.Location = New System.Drawing.Point(440, 289)
+        Me.BacktoMain.Location = New System.Drawing.Point(480, 339)
         Me.BacktoMain.Name = "BacktoMain"
         Me.BacktoMain.Size = New System.Drawing.Size(105, 33)
         Me.BacktoMain.TabIndex = 8
         Me.BacktoMain.Text = "Cancel"
         Me.BacktoMain.CausesValidation = False
-        Me.End_Renamed.Location = New System.Drawing.Point(440, 328)
+        Me.End_Renamed.Location = New System.Drawing.Point(480, 378)
         Me.End_Renamed.Name = "End_Renamed"
         Me.End_Renamed.Size = New System.Drawing.Size(105, 33)
         Me.End_Renamed.TabIndex = 9
         Me.End_Renamed.Text = "Exit Program"
         Me.End_Renamed.CausesValidation = False
-        Me.ClientSize = New System.Drawing.Size(570, 380)
+        Me.ClientSize = New System.Drawing.Size(610, 425)
         Me.Controls.Add(Me.LabelUserInput)
         Me.Controls.Add(Me.LableDemo)
+        Me.Controls.Add(Me.optws)
+        Me.Controls.Add(Me.optdc)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.txtzn2)
         Me.Controls.Add(Me.Label3)
@@ -165,8 +167,6 @@
         Me.Controls.Add(Me.lbldiam)
         Me.Controls.Add(Me.txtdiam)
         Me.Controls.Add(Me.Label18)
-        Me.Controls.Add(Me.optws)
-        Me.Controls.Add(Me.optdc)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.txthgl)
         Me.Controls.Add(Me.Label8)
