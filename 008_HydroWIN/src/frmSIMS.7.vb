@@ -82,8 +82,7 @@ Partial Friend Class frmSIMS
     ''' ShowDialog blocks until the MORA form is closed.
     ''' </summary>
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
-        Dim MoraForm As New frmMORA
-        MoraForm.ShowDialog()
+        frmMORA.ShowDialog()
     End Sub
 
     Private Sub frmSIMS_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load

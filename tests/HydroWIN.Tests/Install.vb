@@ -21,6 +21,7 @@ Friend Module Install
                 File.WriteAllBytes(p, BlankBmp)
             Next
         Next
+        w.MakeDir(Root & "hydrosft\ratscx")
         For Each p As String In programs
             Program(w, p)
         Next
@@ -54,7 +55,7 @@ Friend Module Install
     End Function
 
     Public Function Lines(w As WorkFolder, windowsPath As String) As String()
-        Return File.ReadAllLines(w.Win(Root & windowsPath)).Select(Function(l) l.TrimEnd()).ToArray()
+        Return File.ReadAllLines(w.Win(Root & windowsPath)).Select(Function(l) l.Trim()).ToArray()
     End Function
 
     ' The file that CallHelp hands to dorbenia.exe (the stand-in stands for it here).
@@ -69,6 +70,23 @@ Friend Module Install
 
     Public Sub Raise(c As Control, method As String, e As EventArgs)
         GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+    ' Answers each modal dialog once, after the message box timer's tick (so the handler may open message boxes).
+    Public Sub OnEachDialog(a As Answerer, handler As Action(Of Form))
+        Dim seen As New HashSet(Of Form)
+        a.OnDialog = Sub(d)
+                         If seen.Add(d) Then d.BeginInvoke(Sub() handler(d))
+                     End Sub
+    End Sub
+
+    Public Sub Press(t As TextBox, c As Char)
+        Raise(t, "OnKeyPress", New KeyPressEventArgs(c))
+    End Sub
+
+    ' Writes a file of the install (lines).
+    Public Sub Write(w As WorkFolder, windowsPath As String, ParamArray lines As String())
+        File.WriteAllLines(w.Win(Root & windowsPath), lines)
     End Sub
 
     ' Forgets the forms' default instances between tests (each test has its own working folder).

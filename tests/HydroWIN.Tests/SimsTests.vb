@@ -1,0 +1,65 @@
+Imports System.IO
+Imports Xunit
+Imports HydroWIN
+
+' SIMS: the workflow shell frmSIMS with its menus; each step runs its outside program (the stand-in) through
+' ratscx\AESCOM.DAT and goes on when ratscx\AESCOM2.DAT holds 99.
+Public Class SimsTests
+    Implements IDisposable
+
+    Private Shared ReadOnly Frm As Global.HydroWIN.My.MyProject.MyForms = Global.HydroWIN.My.MyProject.Forms
+
+    ' Select Program MODE > Start CREATION opens the welcome screen; the two letters typed make the study ID, whose
+    ' progress and status files are written before SIMS opens on step 01.
+    <Fact>
+    Public Sub CreationStartsFromTheWelcomeScreen()
+        Using w As New WorkFolder(), a As New Answerer()
+            Install.Lay(w)
+            Dim s As frmSIMS = CreateStudy(a)
+            Assert.Equal("You have selected AB.  Is this okay?", a.Last)
+            Assert.Equal(Enumerable.Repeat("1", 23), Install.Lines(w, "ABCREAZZ.TXT"))
+            Assert.Equal(Enumerable.Repeat("0", 23), Install.Lines(w, "ABAERCZZ.TXT"))
+            Assert.Equal(23, Install.Lines(w, "ABMAINZZ.TXT").Length)
+            Assert.Equal(23, Install.Lines(w, "ABNIAMZZ.TXT").Length)
+            Assert.Equal({"AB", "0"}, Install.Lines(w, "STATUS.TXT"))
+            Assert.Equal({"0"}, Install.Lines(w, "XXLIST.TXT"))
+            Assert.True(s.Visible AndAlso s.cmdButton01.Enabled)
+            Assert.False(s.cmdButton02.Enabled)
+        End Using
+    End Sub
+
+    ' Step 01 in creation writes AESCOM.DAT, runs ratsc13 and waits for it, then records the progress, the study's
+    ' status (under construction) and the history index, and offers step 02.
+    <Fact>
+    Public Sub StepOneRunsItsProgramAndAdvances()
+        Using w As New WorkFolder(), a As New Answerer()
+            Install.Lay(w, "hydrosft\ratscx\ratsc13.exe")
+            Dim s As frmSIMS = CreateStudy(a)
+            s.cmdButton01.PerformClick()
+            Assert.Equal({"ratsc13.exe"}, Install.Started(w))
+            Assert.Equal({"AB", "0"}.Concat(Enumerable.Repeat("00000.00000", 10)), Install.Lines(w, "hydrosft\ratscx\AESCOM.DAT"))
+            Assert.Equal({"1", "0"}, Install.Lines(w, "ABAERCZZ.TXT").Take(2))
+            Assert.Equal({"AB", "1"}, Install.Lines(w, "ABSTATUS.TXT"))
+            Assert.Equal({"1", "AB ........CREATION MODE Under Construction"}, Install.Lines(w, "XXLIST.TXT"))
+            Assert.Equal({"0"}, Install.Lines(w, "hydrosft\ratscx\ABHISTZZ.IDX"))
+            Assert.True(s.cmdButton02.Enabled)
+        End Using
+    End Sub
+
+    Private Shared Function CreateStudy(a As Answerer) As frmSIMS
+        Install.OnEachDialog(a, Sub(d)
+                                    Install.Press(CType(d, frmWELCOME).Text1, "a"c)
+                                    Install.Press(CType(d, frmWELCOME).Text2, "b"c)
+                                End Sub)
+        OptMode = 21
+        Frm.frmOPTMENU.Show()
+        Frm.frmOPTMENU.opt5.Checked = True
+        Frm.frmOPTMENU.cmdOkay.PerformClick()
+        a.OnDialog = Nothing
+        Return Frm.frmSIMS
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Install.Forget()
+    End Sub
+End Class
