@@ -17,7 +17,7 @@ install_program() {
   local out="$REPO/$1/src/bin/Debug/net48" dest="$RUN/$2" exe
   exe=$(cd "$out" && ls *.exe | head -1)
   mkdir -p "$dest"
-  cp -r "$out"/. "$dest"/
+  cp -r --remove-destination "$out"/. "$dest"/
   if [ "$exe" != "$3" ]; then
     mv -f "$dest/$exe" "$dest/$3"
     [ -f "$dest/$exe.config" ] && mv -f "$dest/$exe.config" "$dest/$3.config"
