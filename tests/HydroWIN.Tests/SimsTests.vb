@@ -46,6 +46,64 @@ Public Class SimsTests
         End Using
     End Sub
 
+    ' Step 03 goes on when ratsc13 answers 99 (and AESCOM2.DAT is deleted). On 98 it opens the MORA check:
+    ' Recalculate keeps step 03 current; the next click goes straight to the check, where Accept (after a look at
+    ' the history files in frmLIST) hands back 0.
+    <Fact>
+    Public Sub StepThreeGoesOnOnSuccessOrAfterMora()
+        Using w As New WorkFolder(), a As New Answerer()
+            Install.Lay(w, "hydrosft\ratscx\ratsc13.exe")
+            Install.Write(w, "ABHIST01.TXT", "history")
+            Dim s As frmSIMS = CreateStudy(a)
+            s.cmdButton01.PerformClick()
+            s.cmdButton02.PerformClick()
+            s.cmdButton03.PerformClick()
+            Assert.Equal(3, Install.Started(w, 3).Length)
+            Assert.False(File.Exists(w.Win(Install.Root & "hydrosft\ratscx\AESCOM2.DAT")))
+            Assert.Equal({"1", "1", "1", "0"}, Install.Lines(w, "ABAERCZZ.TXT").Take(4))
+            Assert.True(s.cmdButton04.Enabled)
+
+            Install.Program(w, "hydrosft\ratscx\ratsc13.exe", "echo ratsc13.exe >> standin.log; printf '98\r\n' > ""$(dirname ""$0"")/AESCOM2.DAT""")
+            Install.OnEachDialog(a, Sub(d) CType(d, frmMORA).cmdRecalc.PerformClick())
+            s.cmdButton03.PerformClick()
+            Assert.StartsWith("Attention!  YOU Will Need to Operate the F0601 Program!", a.Last)
+            Assert.Equal("1", Install.Lines(w, "hydrosft\ratscx\AESMORA.DAT")(0))
+            Assert.Equal({"1", "1", "0"}, Install.Lines(w, "ABAERCZZ.TXT").Take(3))
+
+            Dim files As String = Nothing
+            Install.OnEachDialog(a, Sub(d)
+                                        If TypeOf d Is frmLIST Then
+                                            files = String.Join(" ", CType(d, frmLIST).File1.Items.Cast(Of String)())
+                                            CType(d, frmLIST).cmdExit.PerformClick()
+                                        Else
+                                            CType(d, frmMORA).cmdFiles.PerformClick()
+                                            CType(d, frmMORA).cmdAccept.PerformClick()
+                                        End If
+                                    End Sub)
+            s.cmdButton03.PerformClick()
+            Assert.Equal("ABHIST01.TXT", files)
+            Assert.Equal("0", Install.Lines(w, "hydrosft\ratscx\AESMORA.DAT")(0))
+            Assert.Equal(0, premature)
+            Assert.Equal(4, Install.Started(w, 4).Length)
+        End Using
+    End Sub
+
+    ' Demo mode runs nothing: a step button explains itself and moves the steps on.
+    <Fact>
+    Public Sub DemoModeExplainsTheSteps()
+        Using w As New WorkFolder(), a As New Answerer()
+            Install.Lay(w, "hydrosft\ratscx\ratsc13.exe")
+            Dim s As frmSIMS = Frm.frmSIMS
+            s.Show()
+            Assert.False(s.cmdButton01.Enabled)
+            s.cmdDemo.PerformClick()
+            s.cmdButton01.PerformClick()
+            Assert.Equal("In CREATION MODE, this CREATES Links and Subareas.  In MAINTENANCE MODE, It EDITS Links and Subareas.", a.Last)
+            Assert.True(s.cmdButton02.Enabled)
+            Assert.False(File.Exists("standin.log"))
+        End Using
+    End Sub
+
     Private Shared Function CreateStudy(a As Answerer) As frmSIMS
         Install.OnEachDialog(a, Sub(d)
                                     Install.Press(CType(d, frmWELCOME).Text1, "a"c)
