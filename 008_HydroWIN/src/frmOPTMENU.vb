@@ -198,7 +198,7 @@ FileName: Fname = InputBox("Please enter a default path for this MPD", "SIMS Pat
                 ' the If body, so a missing path also shows the message and prompts again. Only a
                 ' path whose attributes are exactly Directory passes.
                 On Error Resume Next
-                If GetAttr(Fname) <> FileAttribute.Directory Then
+                If GetAttr(Replace(Fname, "\", IO.Path.DirectorySeparatorChar)) <> FileAttribute.Directory Then
                     MsgBox("Sorry, SIMS cannot find the path = " & Fname)
                     GoTo FileName
                 End If

@@ -104,6 +104,117 @@ Public Class SimsTests
         End Using
     End Sub
 
+    ' Select Program MODE > Start MAINTENANCE: the study picked in frmSELECTXX gets AESCOM.DAT (codes 6, 6), then
+    ' rppro13 and mpdcopy.bat run in turn (each waited for), and SIMS opens on step 01.
+    <Fact>
+    Public Sub MaintenanceStartsThroughSelectStudy()
+        Using w As New WorkFolder(), a As New Answerer()
+            Install.Lay(w, "hydrosft\ratscx\rppro13.exe", "hydrosft\ratscx\mpdcopy.bat")
+            Study(w, 2)
+            OptMode = 21
+            Frm.frmOPTMENU.Show()
+            Frm.frmOPTMENU.Opt1.Checked = True
+            Frm.frmOPTMENU.cmdOkay.PerformClick()
+            Frm.frmSELECTXX.List1.SelectedIndex = 0
+            Frm.frmSELECTXX.cmdOkay.PerformClick()
+            Assert.Equal({"rppro13.exe", "mpdcopy.bat"}, Install.Started(w, 2))
+            Assert.Equal({"AB", "1", "00006.00000", "00006.00000"}.Concat(Enumerable.Repeat("00000.00000", 8)), Install.Lines(w, "hydrosft\ratscx\AESCOM.DAT"))
+            Assert.Contains("MAINTENANCE has been initialized.", a.Messages)
+            Assert.True(Frm.frmSIMS.Visible AndAlso Frm.frmSIMS.cmdButton01.Enabled)
+        End Using
+    End Sub
+
+    ' MPD Data Base Options: ADOPT runs rppro13 (codes 6, 3) and mpdcopy.bat and resets the status; DIFFERENCES
+    ' (code 5) and REJECT (codes 6, 5) hand their codes to rppro13; the menu then shows the Data Base Manager again.
+    <Fact>
+    Public Sub DatabaseOptionsAdoptDifferencesAndReject()
+        Using w As New WorkFolder(), a As New Answerer()
+            Install.Lay(w, "hydrosft\ratscx\rppro13.exe", "hydrosft\ratscx\mpdcopy.bat")
+            Study(w, 2)
+            OptMode = 2
+            Dim m As frmOPTMENU = Frm.frmOPTMENU
+            m.Show()
+            Choose(m, m.opt2)
+            Choose(m, m.opt3)
+            Assert.Equal({"AB", "0", "00006.00000", "00003.00000"}, Install.Lines(w, "hydrosft\ratscx\AESCOM.DAT").Take(4))
+            Assert.Equal({"rppro13.exe", "mpdcopy.bat"}, Install.Started(w, 2))
+            Assert.Contains("The CREATION SCENARIO has been ADOPTED.", a.Messages)
+            Assert.Equal({"AB", "0"}, Install.Lines(w, "STATUS.TXT"))
+            Assert.Equal({"1", "AB ........BASELINE ADOPTED"}, Install.Lines(w, "XXLIST2.TXT"))
+            Assert.False(m.IsDisposed)
+            Assert.Equal("Select Program MODE", m.Opt1.Text)
+
+            Study(w, 4)
+            Choose(m, m.opt9)
+            m.cmdExit.PerformClick()
+            Choose(m, m.opt2)
+            Choose(m, m.Opt1)
+            Assert.Equal({"AB", "1", "00005.00000", "00000.00000"}, Install.Lines(w, "hydrosft\ratscx\AESCOM.DAT").Take(4))
+            Install.Started(w, 3)
+            Choose(m, m.opt2)
+            Assert.Equal({"AB", "1", "00006.00000", "00005.00000"}, Install.Lines(w, "hydrosft\ratscx\AESCOM.DAT").Take(4))
+            Assert.Equal({"AB", "2"}, Install.Lines(w, "ABSTATUS.TXT"))
+            Assert.Equal("Select Program MODE", m.Opt1.Text)
+            Install.Started(w, 4)
+        End Using
+    End Sub
+
+    ' Data Base Manager: SETTINGS > SUBSETs runs rppro13 for the picked study (code 3); the default path is kept in
+    ' ratscx\XXmpdzz.zzz; Reports list the study's files of the chosen kind in frmVIEWFIL, a double-click opens one.
+    <Fact>
+    Public Sub DatabaseSubsetsDefaultPathAndReports()
+        Using w As New WorkFolder(), a As New Answerer()
+            Install.Lay(w, "hydrosft\ratscx\rppro13.exe", "hydrosft\ratscx\dorbenia.exe")
+            Study(w, 2)
+            Install.Write(w, "hydrosft\ratscx\ABrun1.cbi", "report")
+            Install.Write(w, "hydrosft\ratscx\ABrun1.out", "report")
+            Dim files As String = Nothing
+            Install.OnEachDialog(a, Sub(d)
+                                        If TypeOf d Is frmSELECTXX Then
+                                            CType(d, frmSELECTXX).List1.SelectedIndex = 0
+                                            CType(d, frmSELECTXX).cmdOkay.PerformClick()
+                                        ElseIf TypeOf d Is frmVIEWFIL Then
+                                            Dim v As frmVIEWFIL = CType(d, frmVIEWFIL)
+                                            files = String.Join(" ", v.File1.Items.Cast(Of String)())
+                                            v.File1.SelectedIndex = 0
+                                            Install.Raise(v.File1, "OnDoubleClick", EventArgs.Empty)
+                                            v.cmdExit.PerformClick()
+                                        Else
+                                            d.AcceptButton.PerformClick()
+                                        End If
+                                    End Sub)
+            OptMode = 2
+            Dim m As frmOPTMENU = Frm.frmOPTMENU
+            m.Show()
+            Choose(m, m.opt9)
+            Choose(m, m.Opt1)
+            Assert.Equal({"AB", "0", "00003.00000"}, Install.Lines(w, "hydrosft\ratscx\AESCOM.DAT").Take(3))
+            Assert.Equal("The SUBSET PROCEDURE is finished.", a.Last)
+            Assert.Equal({"rppro13.exe"}, Install.Started(w))
+            m.cmdExit.PerformClick()
+            Choose(m, m.opt5)
+            Assert.Equal({"c:\rensavia2013\hydrosft\ratscx\"}, Install.Lines(w, "hydrosft\ratscx\ABmpdzz.zzz"))
+            Choose(m, m.opt4)
+            Choose(m, m.Opt1)
+            Assert.Equal("ABrun1.cbi", files)
+            Install.Started(w, 2)
+            Assert.Equal("c:\rensavia2013\hydrosft\ratscx\ABrun1.cbi", Install.HelpRequest(w))
+        End Using
+    End Sub
+
+    ' A study AB in XXLIST.TXT whose status (global and its own) is the given place.
+    Private Shared Sub Study(w As WorkFolder, place As Integer)
+        Install.Write(w, "XXLIST.TXT", "1", "AB ........BASELINE ADOPTED")
+        Install.Write(w, "STATUS.TXT", "AB", CStr(place))
+        Install.Write(w, "ABSTATUS.TXT", "AB", CStr(place))
+        XX = "AB"
+    End Sub
+
+    Private Shared Sub Choose(m As frmOPTMENU, o As RadioButton)
+        o.Checked = True
+        m.cmdOkay.PerformClick()
+    End Sub
+
     Private Shared Function CreateStudy(a As Answerer) As frmSIMS
         Install.OnEachDialog(a, Sub(d)
                                     Install.Press(CType(d, frmWELCOME).Text1, "a"c)
