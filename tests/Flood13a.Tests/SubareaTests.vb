@@ -1,4 +1,5 @@
 Imports System.ComponentModel
+Imports System.IO
 Imports System.Reflection
 Imports System.Text.RegularExpressions
 Imports Flood13a
@@ -15,7 +16,7 @@ Public Class SubareaTests
     Private ReadOnly f As Global.Flood13a.My.MyProject.MyForms = Global.Flood13a.My.MyProject.Forms
 
     ' The state FrmFlood, FrmCont and FrmPro leave for the subarea step of a new model.
-    Private Sub NewStep(county As Short, Optional days As Short = 1, Optional units As Short = 2, Optional method As Short = 1)
+    Private Sub NewStep(county As Short, Optional days As Short = 1, Optional units As Short = 2, Optional method As Short = 1, Optional show As Boolean = True)
         For Each fi As FieldInfo In GetType(Module1).GetFields()
             If fi.FieldType Is GetType(Double) Then fi.SetValue(Nothing, 0.0#)
         Next
@@ -25,7 +26,7 @@ Public Class SubareaTests
         fldfile = w.Win("c:\rensavia2013\hydrosft\floodx\t.fld")
         ProcessValue = 1 : UnitsValue = units : kkuh = county : iday = days : jcom = 1 : isub = method
         zn1 = 10 : zn2 = 20 : kvar = 1
-        f.FrmUH1.Show()
+        If show Then f.FrmUH1.Show()
     End Sub
 
     ' Types each value into its box and leaves it (its Validating runs), skipping boxes the page does not show;
@@ -186,6 +187,35 @@ Public Class SubareaTests
         Assert.Empty(a.Messages)
     End Sub
 
+    ' A subarea link made from FrmPro and accepted into a model, then changed in the link editor: Frmchange reads the
+    ' link back (FLD03 37), FrmUH1 and the pages come prefilled, and OK rewrites the link (fld03.zzz, FLD03 36).
+    <Fact>
+    Public Sub ChangedSubareaLinkComesBackPrefilledAndIsRewritten()
+        NewStep(11, show:=False)
+        NewModel(w)
+        Choose(f.FrmPro.opt1, "0", "1")
+        f.FrmUH1.Optlag2.Checked = True : f.FrmUH1.Optsg1.Checked = True : f.FrmUH1.Optda1.Checked = True
+        f.FrmUH1.Optxoc1.Checked = True : f.FrmUH1.Optksoil1.Checked = True : f.FrmUH1.Optitm2.Checked = True
+        f.FrmUH1.CmmJcNext.PerformClick()
+        Assert.True(Put({f.FrmUH1a.Txtr5, f.FrmUH1a.Txtr30, f.FrmUH1a.Txtr1, f.FrmUH1a.Txtr3, f.FrmUH1a.Txtr6, f.FrmUH1a.Txtr24}, "0.3", "0.6", "0.9", "1.5", "2", "3.5"))
+        f.FrmUH1a.cmmContinue.PerformClick()
+        Main("2", "50", "0.5", 0, 2)
+        Accept()
+        ProcessValue = 3 : kedit = 3 : ksum = 1
+        f.Frmchange.Show()
+        f.Frmchange.cmmContinue.PerformClick()
+        Assert.True(f.FrmUH1.Optlag2.Checked And f.FrmUH1.Optxoc1.Checked)
+        f.FrmUH1.CmmJcNext.PerformClick()
+        Assert.Equal("3.5", f.FrmUH1a.Txtr24.Text)
+        f.FrmUH1a.cmmContinue.PerformClick()
+        Assert.Equal({"2", "0.05", "2"}, {f.FrmUH2.Txtxna.Text, f.FrmUH2.Txtbascon.Text, CStr(f.FrmUH2.Cboyear.SelectedIndex)})
+        Assert.True(Put({f.FrmUH2.Txtbascon}, "0.07"))
+        f.FrmUH2.cmmContinue.PerformClick()
+        Assert.Equal(1, f.frmeditorw.List1.Items.Count)
+        Assert.Contains(vbLf & "0.07" & vbLf, File.ReadAllText(fldfile).Replace(vbCr, ""))
+        Assert.Empty(a.Messages)
+    End Sub
+
     ' The checks the pages rest on: a value out of range stays refused with its range; OK refuses what is missing.
     <Fact>
     Public Sub PagesRefuseMissingAndOutOfRangeValues()
@@ -213,6 +243,7 @@ Public Class SubareaTests
         ' Setting a default instance to Nothing disposes it, so the next test loads fresh pages.
         f.FrmUH1 = Nothing : f.FrmUH1a = Nothing : f.FrmUH1b = Nothing : f.FrmUH1c = Nothing : f.FrmUH2 = Nothing
         f.FrmUH2a = Nothing : f.Frmsauh = Nothing : f.FrmOutput = Nothing : f.FrmFlood = Nothing
+        f.FrmCont = Nothing : f.FrmPro = Nothing : f.Frmchange = Nothing : f.frmeditorw = Nothing
         a.Dispose()
         w.Dispose()
     End Sub
