@@ -267,7 +267,7 @@ Friend Class FrmUH2a
             ' These formulas read fx1 to fx30. They must run before the daopt step below, which
             ' can set those values to zero.
             If (kkuh = 1 Or kkuh = 11) Then
-                j24 = fx24
+                j24 = fx24   ' J24, the Kern regional parameter entered on FrmUH1b
                 ' Only fx6 values 1 to 4 set f24 and the two ratios. Any other value leaves all
                 ' three at 0.
                 If (fx6 = 1.0#) Then
