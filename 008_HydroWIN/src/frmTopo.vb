@@ -203,7 +203,7 @@ Friend Class frmTopo
 
     Private Sub SearchForFiles()
         Dim strFileName As Object
-        Dim intFileNumber As Object
+        Dim intFileNumber As Integer
         Dim strNumber As Object
 
         ' Errors are skipped, so the count line and Kill still run even if the file could not be

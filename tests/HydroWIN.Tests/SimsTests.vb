@@ -202,6 +202,84 @@ Public Class SimsTests
         End Using
     End Sub
 
+    ' Step 21 (revealed with the hidden CHEAT) picks the hydraulics program in frmList2, which writes its AESCOM.DAT
+    ' and starts rwspg13; on 99 step 22 opens. Step 22 runs the WSPG levels in frmTopo (count from
+    ' ratscx\wspgle.vel): each level's ratwsp0N.pif, then rwspg113 between levels, until all are done.
+    <Fact>
+    Public Sub HydraulicsStepsRunTheWspgLevels()
+        Using w As New WorkFolder(), a As New Answerer()
+            Install.Lay(w, "hydrosft\ratscx\rwspg13.exe", "hydrosft\ratscx\rwspg113.exe", "hydrosft\ratscx\ratwsp00.pif", "hydrosft\ratscx\ratwsp01.pif")
+            Dim s As frmSIMS = CreateStudy(a)
+            s.Text1.Text = "cheat"
+            Install.Raise(s.Text1, "OnClick", EventArgs.Empty)
+            s.cmdCheat.PerformClick()
+            Install.OnEachDialog(a, Sub(d)
+                                        CType(d, frmList2).List1.SetSelected(0, True)
+                                        Install.Raise(CType(d, frmList2).List1, "OnDoubleClick", EventArgs.Empty)
+                                        Install.Started(w)
+                                        Threading.Thread.Sleep(200)
+                                    End Sub)
+            s.cmdButton21.PerformClick()
+            Assert.Equal({"AB", "0", "0.0", "1.0", "00000.00000"}, Install.Lines(w, "hydrosft\ratscx\AESCOM.DAT").Take(5))
+            Assert.Equal("1", Install.Lines(w, "ABAERCZZ.TXT")(10))
+            Assert.True(s.cmdButton22.Enabled)
+
+            Install.Write(w, "hydrosft\ratscx\wspgle.vel", "2")
+            s.cmdButton22.PerformClick()
+            Dim t As frmTopo = Frm.frmTopo
+            t.cmdLevel(1).PerformClick()
+            t.cmdLevel(2).PerformClick()
+            t.cmdLevel(3).PerformClick()
+            Assert.Equal({"rwspg13.exe", "ratwsp00.pif", "rwspg113.exe", "ratwsp01.pif"}, Install.Started(w, 4))
+            Assert.Equal("You have completed all levels.", a.Last)
+            Assert.False(File.Exists(w.Win(Install.Root & "hydrosft\ratscx\wspgle.vel")))
+            Assert.Equal("1", Install.Lines(w, "ABAERCZZ.TXT")(11))
+        End Using
+    End Sub
+
+    ' The data base views of SIMS: study names and status (frmVIEWIDS), the edit-session history of a picked study
+    ' (frmList3 from ratscx\XXHISTZZ.IDX, a double-click opens one), and the learn texts of the SIMS help menu.
+    <Fact>
+    Public Sub DatabaseViewsAndLearnTexts()
+        Using w As New WorkFolder(), a As New Answerer()
+            Install.Lay(w, "hydrosft\ratscx\dorbenia.exe")
+            Study(w, 2)
+            Install.Write(w, "hydrosft\ratscx\ABHISTZZ.IDX", "2", "ABRUN01.HST", "ABRUN02.HST")
+            Dim ids As String = Nothing
+            Install.OnEachDialog(a, Sub(d)
+                                        If TypeOf d Is frmVIEWIDS Then
+                                            ids = String.Join("|", CType(d, frmVIEWIDS).List1.Items.Cast(Of String)())
+                                            CType(d, frmVIEWIDS).cmdExit.PerformClick()
+                                        ElseIf TypeOf d Is frmSELECTXX Then
+                                            CType(d, frmSELECTXX).List1.SelectedIndex = 0
+                                            CType(d, frmSELECTXX).cmdOkay.PerformClick()
+                                        Else
+                                            Dim m As frmOPTMENU = CType(d, frmOPTMENU)
+                                            Choose(m, m.opt2)
+                                            Install.Started(w, 2)
+                                            Choose(m, m.opt3)
+                                            m.cmdExit.PerformClick()
+                                        End If
+                                    End Sub)
+            Dim s As frmSIMS = Frm.frmSIMS
+            s.Show()
+            s.cmdVIEWIDS.PerformClick()
+            Assert.Equal("AB ........BASELINE ADOPTED", ids)
+            s.cmdDBH.PerformClick()
+            Dim h As frmList3 = Frm.frmList3
+            Assert.Equal({"ABRUN01.HST", "ABRUN02.HST"}, h.List1.Items.Cast(Of String)())
+            h.List1.SelectedIndex = 1
+            Install.Raise(h.List1, "OnDoubleClick", EventArgs.Empty)
+            Install.Started(w)
+            Assert.Equal("c:\rensavia2013\hydrosft\ratscx\ABRUN02.HST", Install.HelpRequest(w))
+            h.cmdExit.PerformClick()
+            Frm.frmSIMS.cmdHelp.PerformClick()
+            Install.Started(w, 3)
+            Assert.Equal("c:\rensavia2013\hydrosft\scene1\scen2.txt", Install.HelpRequest(w))
+            Assert.True(Frm.frmSIMS.Visible)
+        End Using
+    End Sub
+
     ' A study AB in XXLIST.TXT whose status (global and its own) is the given place.
     Private Shared Sub Study(w As WorkFolder, place As Integer)
         Install.Write(w, "XXLIST.TXT", "1", "AB ........BASELINE ADOPTED")
