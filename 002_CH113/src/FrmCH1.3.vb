@@ -141,7 +141,6 @@ Errhand:
             UnitsValue = IIf(optMetric.Checked, 1, 0)
         Else
             CommonDialog1.Filter = "CH1 Input Files (*.ch1)|*.ch1|Dat(a) Files (*.dat)|*.dat|All Files (*.*)|*.*"
-            CommonDialog1.FileName = ""
             If CommonDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             ch1file = CommonDialog1.FileName
             fnum = FreeFile()

@@ -21,8 +21,6 @@ Friend Class FrmLoss1
 
 	Private Sub cmdLossNext_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdLossNext.Click
 		Dim M As Short
-		' The allowable rainfall follows the units: [.1] TO [50.] inches, [.1] TO [2000.] MM.
-		txtD24.Tag(1) = IIf(UnitsValue = 1, 2000, 50)
 		If Not StoreBoxes(Me) Then Exit Sub
 		D24 = CDbl(txtD24.Text)
 		Amc = CDbl(txtAmc.Text)
@@ -41,6 +39,11 @@ Friend Class FrmLoss1
 			FrmLoss2.Controls.Item("lblLossArea").Text = "Area (Acre)"
 			FrmLoss2.Controls.Item("lblLossFp").Text = "Pervious Loss Rate (in/hr)"
 		End If
+	End Sub
+
+	' The allowable rainfall follows the units: [.1] TO [50.] inches, [.1] TO [2000.] MM.
+	Private Sub FrmLoss1_VisibleChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.VisibleChanged
+		txtD24.Tag(1) = IIf(UnitsValue = 1, 2000, 50)
 	End Sub
 
 	Private Sub BacktoMainSt_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BacktoMainSt.Click
