@@ -88,6 +88,31 @@ Public Class SimsTests
         End Using
     End Sub
 
+    ' The later steps in creation, each run once (the hidden CHEAT turns on the ones whose earlier steps are skipped):
+    ' each runs its program and waits for it,
+    ' and the study's progress file records every step up to the last.
+    <Fact>
+    Public Sub LaterStepsRunTheirProgramsAndRecordProgress()
+        Using w As New WorkFolder(), a As New Answerer()
+            Dim programs As String() = {"rppro13.exe", "ratcst13.exe", "ratcbi13.exe", "plm13.exe", "ratsch13.exe", "rdbrpt13.exe"}
+            Install.Lay(w, programs.Select(Function(p) "hydrosft\ratscx\" & p).ToArray())
+            Dim s As frmSIMS = CreateStudy(a)
+            For Each b As Button In {s.cmdButton05, s.cmdButton11, s.cmdButton12, s.cmdButton13, s.cmdButton14, s.cmdButton15,
+                                     s.cmdButton31, s.cmdButton41, s.cmdButton42, s.cmdButton43, s.cmdButton44, s.cmdButton51, s.cmdButton52}
+                If Not b.Enabled Then
+                    s.Text1.Text = "CHEAT"
+                    Install.Raise(s.Text1, "OnClick", EventArgs.Empty)
+                    s.cmdCheat.PerformClick()
+                End If
+                b.PerformClick()
+            Next
+            Assert.Equal({"rppro13.exe", "rppro13.exe", "rppro13.exe", "rppro13.exe", "rppro13.exe", "rppro13.exe", "ratcst13.exe",
+                          "ratcbi13.exe", "plm13.exe", "ratsch13.exe", "rdbrpt13.exe", "rppro13.exe"}, Install.Started(w, 12))
+            Assert.Equal(Enumerable.Repeat("1", 23), Install.Lines(w, "ABAERCZZ.TXT"))
+            Assert.StartsWith("YOU now have a fully built CREATION SCENARIO DATA BASE", a.Last)
+        End Using
+    End Sub
+
     ' Demo mode runs nothing: a step button explains itself and moves the steps on.
     <Fact>
     Public Sub DemoModeExplainsTheSteps()
