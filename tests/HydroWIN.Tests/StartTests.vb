@@ -5,7 +5,8 @@ Imports Xunit
 Public Class StartTests
 
     ' I Agree goes on: the settings are rewritten (one more start), the USB-key and Fortran install offers are
-    ' declined, the launcher notes show, and the launcher opens.
+    ' declined, the launcher notes show, and the launcher opens; SIMS hides it, and SIMS Exit shows it again (the one
+    ' launcher).
     <Fact>
     Public Sub AgreeLeadsToTheLauncher()
         Using w As New WorkFolder()
@@ -16,7 +17,8 @@ Public Class StartTests
             Assert.StartsWith("SafeNet SuperPro USB Key Installation", seen(0))
             Assert.StartsWith("Compaq Visual FORTRAN Installation", seen(1))
             Assert.StartsWith("For detailed information on any program", seen(2))
-            Assert.Equal("RENSAVIA 2013", seen.Last())
+            Assert.Equal("RENSAVIA 2013", seen(3))
+            Assert.Equal("launchers 1 True", seen.Last())
             Assert.False(File.Exists("standin.log"))
         End Using
     End Sub
@@ -60,10 +62,13 @@ Public Class StartTests
         Dim a As New Answerer(DialogResult.Cancel) With {.OnDialog = Sub(d) answerHello(CType(d, HydroWIN.frmHello))}
         Dim t As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
-                               Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) TypeOf x Is HydroWIN.frmHYDRO AndAlso x.Visible)
+                               Dim f As HydroWIN.frmHYDRO = Application.OpenForms.OfType(Of HydroWIN.frmHYDRO)().FirstOrDefault(Function(x) x.Visible)
                                If f Is Nothing Then Return
                                t.Stop()
                                File.WriteAllLines("seen.txt", a.Messages.Concat({f.Text}).Select(Function(m) m.Replace(vbLf, " ")))
+                               f.cmdSIMS.PerformClick()
+                               HydroWIN.My.MyProject.Forms.frmSIMS.cmdExit.PerformClick()
+                               File.AppendAllLines("seen.txt", {"launchers " & Application.OpenForms.OfType(Of HydroWIN.frmHYDRO)().Count() & " " & f.Visible})
                                f.Close()
                            End Sub
         t.Start()
