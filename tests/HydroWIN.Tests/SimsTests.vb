@@ -113,6 +113,55 @@ Public Class SimsTests
         End Using
     End Sub
 
+    ' Cancel on the study ID leaves the welcome screen up with empty boxes, and writes nothing; Cancel on a picked
+    ' study leaves the list up; a study still in creation cannot start maintenance.
+    <Fact>
+    Public Sub StudyChoicesCanBeCancelledOrRefused()
+        Using w As New WorkFolder(), a As New Answerer(DialogResult.Cancel)
+            Install.Lay(w, "hydrosft\ratscx\rppro13.exe")
+            Dim wel As frmWELCOME = Frm.frmWELCOME
+            wel.Show()
+            Install.Press(wel.Text1, "a"c)
+            Install.Press(wel.Text2, "b"c)
+            Assert.Equal("You have selected AB.  Is this okay?", a.Last)
+            Assert.True(wel.Visible AndAlso wel.Text1.Text = "" AndAlso wel.Text2.Text = "")
+            Assert.False(File.Exists(w.Win(Install.Root & "STATUS.TXT")))
+
+            Study(w, 1)
+            IdeasMode = 1
+            Dim sel As frmSELECTXX = Frm.frmSELECTXX
+            sel.Show()
+            sel.List1.SelectedIndex = 0
+            sel.cmdOkay.PerformClick()
+            Assert.True(sel.Visible AndAlso Not sel.IsDisposed)
+            a.Answer = DialogResult.OK
+            sel.cmdOkay.PerformClick()
+            Assert.Equal("Sorry, YOU Cannot Begin MAINTENANCE MODE Until YOU Have Completed CREATION MODE.", a.Last)
+            Assert.True(Frm.frmOPTMENU.Visible)
+            Assert.False(File.Exists("standin.log"))
+        End Using
+    End Sub
+
+    ' A step whose program is missing says the data file cannot be found; a step whose program does not answer 99
+    ' stays pending.
+    <Fact>
+    Public Sub StepWithoutItsProgramOrItsSuccessStaysPending()
+        Using w As New WorkFolder(), a As New Answerer()
+            Install.Lay(w)
+            Dim s As frmSIMS = CreateStudy(a)
+            s.cmdButton01.PerformClick()
+            Assert.StartsWith("HydroWIN Cannot Find Your Data File.", a.Last)
+            Assert.Equal("0", Install.Lines(w, "ABAERCZZ.TXT")(0))
+            Install.Program(w, "hydrosft\ratscx\ratsc13.exe", "echo ratsc13.exe >> standin.log")
+            s.cmdButton01.PerformClick()
+            s.cmdButton02.PerformClick()
+            s.cmdButton03.PerformClick()
+            Assert.Equal(3, Install.Started(w, 3).Length)
+            Assert.Equal({"1", "1", "0"}, Install.Lines(w, "ABAERCZZ.TXT").Take(3))
+            Assert.False(s.cmdButton04.Enabled)
+        End Using
+    End Sub
+
     ' Demo mode runs nothing: a step button explains itself and moves the steps on.
     <Fact>
     Public Sub DemoModeExplainsTheSteps()
