@@ -22,6 +22,7 @@ install_program() {
     mv -f "$dest/$exe" "$dest/$3"
     [ -f "$dest/$exe.config" ] && mv -f "$dest/$exe.config" "$dest/$3.config"
   fi
+  chmod +x "$dest/$3"   # the launcher Shells it by path: Mono starts only an executable file
   return 0
 }
 # stub_program <name in stubs/programs> <dest dir in run/> [<name there>]: an outside program's stand-in.
