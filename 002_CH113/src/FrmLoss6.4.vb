@@ -36,7 +36,7 @@ Partial Friend Class FrmLoss6
 				If c = 2 And Kvar = 1 Then
 					Controls.Item("TextLossFp" & n).Focus()
 				ElseIf c < 2 Then
-					Controls.Item("TextLoss" & Choose(c + 2, "Ap", "Cn") & n).Focus()
+					Controls.Item("TextLoss" & Choose(c + 1, "Ap", "Cn") & n).Focus()
 				ElseIf n < 50 Then
 					Controls.Item("TextLossA" & n + 1).Focus()
 				Else

@@ -47,6 +47,7 @@ Friend Module Ch1
 
     ' Types into a box and presses Enter (its KeyPress check runs).
     Public Sub Press(box As Control, text As String)
+        box.Focus()
         box.Text = text
         GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {New KeyPressEventArgs(ChrW(13))})
     End Sub
