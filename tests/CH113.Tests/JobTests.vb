@@ -44,7 +44,7 @@ Public Class JobTests
         End Using
     End Sub
 
-    ' Save Last Input Data after a result (CH102(4) copies ch1.zzz to the chosen .ch1), then Edit fills the pages from it and Execute
+    ' Save Last Input Data after a result (CH102(4) copies ch1.zzz to the chosen .ch1), Main Menu, then Edit fills the pages from it and Execute
     ' calculates it at once.
     <Fact>
     Public Sub SaveThenEditAndExecute()
@@ -65,7 +65,9 @@ Public Class JobTests
             Assert.Equal(File.ReadAllLines(w.Win(Ch1Path & "\ch1.zzz")), File.ReadAllLines(saved))
             Assert.Equal(saved, File.ReadAllLines(w.Win(Ch1Path & "\ch1.xyz"))(0))
 
-            Forms.FrmSavenPrint.Hide()
+            Forms.FrmSavenPrint.Command3.PerformClick()
+            Assert.False(File.Exists(w.Win(Ch1Path & "\ch1.tmp")))
+            Assert.True(m.Visible)
             m.optLossOC.Checked = True
             m.optImperial.Checked = True
             m.CommonDialog1.FileName = saved
