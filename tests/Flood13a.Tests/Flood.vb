@@ -24,7 +24,7 @@ Friend Module Flood
         End Using
         g_path = GPath : wordpath = "C:/Program Files/Windows NT/Accessories/"
         ProcessValue = 0 : kedit = 0 : kko = 0 : zn1 = 0 : zn2 = 0 : zn11 = 0 : kvar = 0 : xna = 0 : xnb = 0
-        time1 = 0 : time2 = 0 : nbasin = 0 : iday = 0 : ishape = 0 : jcom = 0 : isub = 0 : kadj = 0 : iroute = 0
+        time1 = 0 : time2 = 0 : nbasin = 0 : iday = 0 : ishape = 0 : jcom = 0 : isub = 0 : kadj = 0 : iroute = 0 : dafarea = 0
         Array.Clear(istream, 0, 6) : Array.Clear(useri, 0, 101) : Array.Clear(userf, 0, 101)
         Array.Clear(bdepth, 0, 41) : Array.Clear(bout, 0, 41) : Array.Clear(bvol, 0, 41)
         Return w
