@@ -57,6 +57,11 @@ Partial Friend Class Frmenlarg
 			Beep()
 			txtd1.Text = "31.4" : diam1 = 31.4
 		End If
+		WriteLink()
+	End Sub
+
+	' Kvar 4 writes q, diam, diam1; Frmreduct (Kvar 7) writes the diameters the other way round.
+	Protected Overridable Sub WriteLink()
 		ProcessLink(Me, q, diam, diam1)
 	End Sub
 
