@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 Imports Xunit
 Imports dalsatra.My
 
@@ -73,13 +74,18 @@ Public Class AuthorizationTests
         End Using
     End Sub
 
+    ' The start shows the banner over the authorization form, owned by it (in front, taking the keyboard).
     <Fact>
     Public Sub BannerIsSavedAndReadBackWhenKbanIsSet()
         Using w As New WorkFolder()
-            WriteZzz(w, New Dictionary(Of Integer, String), 1)
-            Dim u As New FrmUser()
-            Kban = 0
-            u.Show()
+            WriteZzz(w, New Dictionary(Of Integer, String), 0)
+            GetType(MyApplication).GetMethod("OnCreateMainForm", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(New MyApplication(), Nothing)
+            Dim main As RensaviaForm = MyProject.Forms.RensaviaForm
+            main.Show()
+            Application.DoEvents()
+            Dim u As FrmUser = MyProject.Forms.FrmUser
+            Assert.True(u.Visible)
+            Assert.Same(main, u.Owner)
             u.Text1.Text = "Company"
             u.Text2.Text = "Street 1"
             u.Text3.Text = "Town"
@@ -87,8 +93,8 @@ Public Class AuthorizationTests
             u.PrcoessnExit.PerformClick()
             Assert.Equal({"Company", "Street 1", "Town", "Country"}, File.ReadAllLines("DALSATRA.YYY"))
             Assert.False(u.Visible)
-            Assert.True(MyProject.Forms.RensaviaForm.Visible)
-            MyProject.Forms.RensaviaForm.Close()
+            Assert.True(main.Visible)
+            main.Close()
             Kban = 1
             Dim again As New FrmUser()
             again.Show()
