@@ -54,7 +54,7 @@ Module modDorbeNia
                     g_strFileName = g_rensaviaPath & "hydrosft\ratscx\" & g_strFileName
                 End If
                 If LCase(Left(g_strFileName, 5)) = "flood" Then
-                    g_strFileName = g_rensaviaPath & "hydrosft\floodX\" & g_strFileName
+                    g_strFileName = g_rensaviaPath & "hydrosft\floodx\" & g_strFileName
                 End If
                 fExists = fileexists(g_strFileName)
 

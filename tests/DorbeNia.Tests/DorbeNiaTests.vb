@@ -36,6 +36,7 @@ Public Class DorbeNiaTests
         t.Start()
         Using a As New Answerer()   ' a message box instead of the viewer must fail the test, not hang it
             modDorbeNia.Main()
+            Assert.Empty(a.Messages)
         End Using
         t.Dispose()
         If failure IsNot Nothing Then Throw New Exception("in the viewer", failure)
@@ -100,6 +101,16 @@ Public Class DorbeNiaTests
             Environment.SetEnvironmentVariable("STANDIN_NO_WINDOW", "1")
             modDorbeNia.Main()
             Assert.Equal({handed}, w.WaitFor("iweb.log"))
+        End Using
+    End Sub
+
+    ' A bare "flood..." name is looked up in the flood program's install folder, floodx.
+    <Fact>
+    Public Sub FloodNameIsFoundInTheFloodFolder()
+        Using w As New WorkFolder()
+            Request(w, "floodnotes.txt")
+            File.WriteAllLines(Path.Combine(w.MakeDir("c:\rensavia2013\hydrosft\floodx"), "floodnotes.txt"), {"flood line"})
+            RunViewer(Sub(f) Assert.Equal(vbCrLf & "flood line", f.txtFILE.Text))
         End Using
     End Sub
 
