@@ -97,8 +97,7 @@ Partial Friend Class FrmCont
 		zn1 = zn2
 		egl = hgl
 		test = 0
-		Me.Hide()
-		Me.Close()
+		Me.Dispose() ' not Close: under Mono it validates every box first, with a message for a bad one
 		If kko = 32 Then
 			WriteWork("pipe.zzz", 3, 0, zn1, zn2, Kvar, elev, q, diam, hgl, jopt)
 			kk = 36
@@ -113,8 +112,7 @@ Partial Friend Class FrmCont
 	End Sub
 
 	Private Sub BacktoMain_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BacktoMain.Click
-		Me.Hide()
-		Me.Close()
+		Me.Dispose() ' not Close: under Mono it validates every box first, with a message for a bad one
 		kko = 0
 		FrmPipe.Show()
 	End Sub

@@ -48,8 +48,7 @@ Partial Friend Class Frmglb
 	End Sub
 
 	Private Sub BacktoMain_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BacktoMain.Click
-		Me.Hide()
-		Me.Close()
+		Me.Dispose() ' not Close: under Mono it validates every box first, with a message for a bad one
 		kko = 0
 		FrmPipe.Show()
 	End Sub

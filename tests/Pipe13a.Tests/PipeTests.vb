@@ -150,6 +150,33 @@ Public Class PipeTests
         End Using
     End Sub
 
+    ' A critical-depth control starts the engine at the flowline (hgl = egl = flowline, whatever the water-surface box
+    ' holds); Back to Main returns without a message, from FrmCont with empty boxes and from Frmglb.
+    <Fact>
+    Public Sub CriticalDepthControlAndBackToMain()
+        Using w As WorkFolder = Start(), a As New Answerer()
+            Dim fn As String = Path.Combine(w.Path, "cd.hgl")
+            Forms.FrmPipe.optImperial.Checked = True
+            Open(a, Forms.FrmPipe.OptNew, Path.Combine(w.Path, "back.hgl"))
+            Forms.FrmCont.BacktoMain.PerformClick()
+            Assert.True(Forms.FrmPipe.Visible)
+            Open(a, Forms.FrmPipe.OptEdit, ModelFile(w))
+            Forms.Frmedit.Optglb.Checked = True
+            Forms.Frmedit.optContinue.PerformClick()
+            Forms.Frmglb.BacktoMain.PerformClick()
+            Assert.True(Forms.FrmPipe.Visible)
+            Open(a, Forms.FrmPipe.OptNew, fn)
+            Dim c As FrmCont = Forms.FrmCont
+            Leave(c.txtzn2, "300") : Leave(c.txtelev, "80") : Leave(c.txtq, "12") : Leave(c.txtdiam, "24") : Leave(c.txthgl, "81")
+            c.optdc.Checked = True
+            c.continue_Renamed.PerformClick()
+            Assert.Equal(80.0, egl)
+            Accept()
+            Assert.Equal("0 300 300 80 12 24 80 2", File.ReadAllLines(fn)(2))
+            Assert.Empty(a.Messages)
+        End Using
+    End Sub
+
     ' Model control section: loaded, changed, saved as a new file, then the link editor opens; Abort returns to the start.
     <Fact>
     Public Sub EditTheControlSectionAndSaveAs()
