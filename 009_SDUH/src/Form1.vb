@@ -46,6 +46,7 @@ Friend Class Form1
         r24 = 0
 
         xlag = 0
+        xktype = 0
         FrmUH2.Controls.Item("txtlag").Text = ""
     
         

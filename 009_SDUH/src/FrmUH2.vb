@@ -34,7 +34,7 @@ Friend Class FrmUH2
         Kill(fname)
 
         ' End stops the whole application, not just this form.
-        Me.Close()
+        Me.Dispose() ' not Close: under Mono it validates every box first, with a message for a bad one
         End
 
     End Sub
