@@ -22,6 +22,12 @@ Friend Class frmImages
 		Me.Top = VB6.TwipsToPixelsY((VB6.PixelsToTwipsY(System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height) - VB6.PixelsToTwipsY(Me.Height)) / 2)
 	End Sub
 	
+	' A picture hides the form, which ends the dialog; Mono ends it but leaves the form beneath disabled unless the
+	' dialog ends through its result, so hiding the modal form sets one.
+	Private Sub frmImages_VisibleChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.VisibleChanged
+		If Not Me.Visible And Me.Modal Then Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+	End Sub
+	
 	Private Sub imgA1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles imgA1.Click
 		' Everything is hidden again, so the caller must re-show the picture and its labels each
 		' time.

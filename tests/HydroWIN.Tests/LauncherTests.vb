@@ -129,31 +129,35 @@ Public Class LauncherTests
         End Using
     End Sub
 
-    ' GIS: a picture button shows its picture and text in frmImages (a click on the picture hides it), the link
-    ' list opens in the viewer, DONE closes the GIS menu.
+    ' GIS (modal from the launcher): a picture button shows its picture and text in frmImages, modal over the GIS
+    ' menu; a click on the picture closes it and the menu takes clicks again; the link list opens in the viewer, DONE
+    ' closes the GIS menu.
     <Fact>
     Public Sub GisShowsPicturesAndLists()
         Using w As New WorkFolder(), a As New Answerer()
             Install.Lay(w, "hydrosft\ratscx\dorbenia.exe")
-            Dim shown As String = Nothing
+            Dim shown As String = Nothing, menuEnabled As Boolean
             a.OnDialog = Sub(d)
                              If TypeOf d Is HydroWIN.frmImages Then
                                  Dim img As HydroWIN.frmImages = CType(d, HydroWIN.frmImages)
                                  shown = img.imgA1.Visible & " " & img.lblTEXT.Text
                                  Install.Raise(img.imgA1, "OnClick", EventArgs.Empty)
-                             ElseIf TypeOf d Is HydroWIN.frmGIS Then
-                                 CType(d, HydroWIN.frmGIS).cmdPrintLinks.PerformClick()
-                                 CType(d, HydroWIN.frmGIS).cmdDONE.PerformClick()
+                             ElseIf TypeOf d Is HydroWIN.frmGIS AndAlso shown Is Nothing Then
+                                 Dim g As HydroWIN.frmGIS = CType(d, HydroWIN.frmGIS)
+                                 shown = ""
+                                 g.BeginInvoke(Sub()
+                                                   g.cmd3DA.PerformClick()
+                                                   menuEnabled = g.Enabled
+                                                   g.cmdPrintLinks.PerformClick()
+                                                   Install.Raise(g.cmdDONE, "OnClick", EventArgs.Empty)
+                                               End Sub)
                              End If
                          End Sub
             Dim f As New HydroWIN.frmHYDRO()
             f.Show()
             f.cmdGIS.PerformClick()
-            Dim g As New HydroWIN.frmGIS()
-            g.Show()
-            g.cmd3DA.PerformClick()
-            g.Close()
             Assert.StartsWith("True GIS graphical layers of various forms of information", shown)
+            Assert.True(menuEnabled)
             Assert.Equal({"dorbenia.exe"}, Install.Started(w))
             Assert.Equal("c:\rensavia2013\hydrosft\gis\link.txt", Install.HelpRequest(w))
             f.Hide()
