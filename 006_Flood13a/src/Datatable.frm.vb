@@ -57,7 +57,7 @@ Partial Friend Class frmdatable
 		End If
 		
 		Me.Hide
-		Me.Close
+		Me.Dispose ' not Close: under Mono it validates every box first, with a message for a bad one
 		Frmedit.Show
 	End Sub
 	

@@ -112,7 +112,7 @@ Friend Class FrmPro
 
         ' Cancel returns to the main form instead of ending the program.
         Me.Hide()
-        Me.Close()
+        Me.Dispose() ' not Close: under Mono it validates every box first, with a message for a bad one
         FrmFlood.Show()
     End Sub
 	

@@ -180,7 +180,7 @@ Friend Class FrmUH2a
 
         FrmUH2.Close()
 
-        Me.Close()
+        Me.Dispose() ' not Close: under Mono it validates every box first, with a message for a bad one
 
         Dim z As Object
 

@@ -84,8 +84,8 @@ Partial Friend Class frmuser1
 		FileClose(ffl)
 		' The file is already closed here, so its lines are complete on disk before FLD03 runs.
 		' The first-half form is closed together with this one.
-		frmuser.Close()
-		Close()
+		frmuser.Dispose() ' not Close: under Mono it validates every box first, with a message for a bad one
+		Dispose()
 		'** calculate run **
 		If Module1.ProcessValue = 3 Then
 			' The first argument to FLD03 depends on ProcessValue, and the form shown afterwards

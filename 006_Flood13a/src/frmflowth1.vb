@@ -46,7 +46,7 @@ Partial Friend Class frmflowth1
 			v.AddRange(New Object() {bdepth(i), bout(i), bvol(i)})
 		Next i
 		v.AddRange(New Object() {v0, time1, time2, xinf})
-		frmflowth.Close()
+		frmflowth.Dispose() ' not Close: under Mono it validates every box first, with a message for a bad one
 		RunStep(Me, v.ToArray())
 	End Sub
 	Private Sub cmmbackapage_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmmbackapage.Click

@@ -106,7 +106,7 @@ Partial Class frmuser
 
         ' Closing the form does not clear the module-level values that FLD03 and the next screens
         ' use.
-        Me.Close()
+        Me.Dispose() ' not Close: under Mono it validates every box first, with a message for a bad one
 
         ' The first argument passed to FLD03 depends on the mode.
         If ProcessValue = 3 Then

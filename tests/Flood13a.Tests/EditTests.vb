@@ -14,7 +14,7 @@ Public Class EditTests
         Choose(Forms.FrmPro.opt11, "2", "3")
         Key(Forms.frmview.txtxna, "1") : Key(Forms.frmview.Txttime1, "0") : Key(Forms.frmview.Txttime2, "9")
         Forms.frmview.Command1.PerformClick() : Accept()
-        Forms.FrmPro.Close()
+        Forms.FrmPro.Dispose()
     End Sub
 
     ' FrmFlood with an existing-file option: the open dialog picks the model, Continue runs FLD03(option).
@@ -135,6 +135,7 @@ Public Class EditTests
             Forms.FrmSaveAs.Command2.PerformClick()
             Assert.Equal(File.ReadAllText(fldfile), File.ReadAllText(copy))
             Assert.True(Forms.FrmFlood.Visible)
+            Assert.Empty(a.Messages)
         End Using
     End Sub
 

@@ -16,12 +16,9 @@ Friend Module Flood
         Dim w As New WorkFolder()
         w.MakeDir(GPath)
         w.LayWordPad()
-        Using a As New Answerer()
-            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                f.AutoValidate = AutoValidate.Disable
-                f.Close()
-            Next
-        End Using
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
         g_path = GPath : wordpath = "C:/Program Files/Windows NT/Accessories/"
         ProcessValue = 0 : kedit = 0 : kko = 0 : zn1 = 0 : zn2 = 0 : zn11 = 0 : kvar = 0 : xna = 0 : xnb = 0
         time1 = 0 : time2 = 0 : nbasin = 0 : iday = 0 : ishape = 0 : jcom = 0 : isub = 0 : kadj = 0 : iroute = 0 : dafarea = 0

@@ -33,6 +33,7 @@ Public Class StepTests
             Forms.frmuser1.Command1.PerformClick()
             Assert.Contains("   4: 60", Accept())      ' xmm
             Assert.Equal(2, Links())
+            Assert.Empty(a.Messages)
         End Using
     End Sub
 
@@ -117,6 +118,7 @@ Public Class StepTests
             Assert.Contains("   7: 4", t)               ' nbasin
             Assert.Contains(" 130: 24", t)             ' time2 after the 40 rows
             Assert.Equal(1, Links())
+            Assert.Equal(Enumerable.Repeat("Please enter at least [4] pairs of data sets", 2), a.Messages)
         End Using
     End Sub
 
@@ -166,7 +168,8 @@ Public Class StepTests
         End Using
     End Sub
 
-    ' Reject: the step's stream files are deleted and the model keeps no link.
+    ' Reject: the step's stream files are deleted and the model keeps no link; Cancel on FrmPro then returns to the start
+    ' without asking for the downstream node never entered.
     <Fact>
     Public Sub RejectKeepsNoLink()
         Using a As New Answerer(), w = Lay()
@@ -179,6 +182,10 @@ Public Class StepTests
             Assert.False(WorkExists("fld0301.zzz"))
             Assert.Equal(0, Links())
             Assert.True(Forms.FrmPro.Visible)
+            Key(Forms.FrmPro.txtzn1, "2") : Forms.FrmPro.txtzn2.Text = ""
+            Forms.FrmPro.cmmbacktomain.PerformClick()
+            Assert.True(Forms.FrmFlood.Visible)
+            Assert.Empty(a.Messages)
         End Using
     End Sub
 End Class

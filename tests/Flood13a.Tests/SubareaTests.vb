@@ -168,6 +168,7 @@ Public Class SubareaTests
         f.FrmUH2a.cmmContinue.PerformClick()
         Dim r As Dictionary(Of String, Double) = Record()
         Assert.Equal({0.3, 0.4, 2.76, 0.314}, {r("vsl2"), r("slp2"), r("r2d"), r("vsl")})
+        Assert.Empty(a.Messages)
     End Sub
 
     ' Small Area Unit Hydrograph Method (isub 2): FrmUH1 asks only for the precipitation model; Frmsauh writes the
