@@ -33,13 +33,6 @@ Friend Module Flood
         GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {New KeyPressEventArgs(ChrW(13))})
     End Sub
 
-    ' Leaves a box: its Validating check runs; True when the box keeps the focus (entry refused).
-    Public Function Leave(box As TextBox, text As String) As Boolean
-        box.Text = text
-        Dim e As New System.ComponentModel.CancelEventArgs()
-        GetType(Control).GetMethod("OnValidating", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {e})
-        Return e.Cancel
-    End Function
 
     ' A file dialog answered OK with the given path (the FileDialog behind Mono's dialog form gets the name).
     Public Sub AnswerFile(d As Form, path As String)

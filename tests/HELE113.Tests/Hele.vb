@@ -34,13 +34,6 @@ Friend Module Hele
         Forms.FrmHele1.cmdContinue.PerformClick()
     End Sub
 
-    ' Leaves a box: its Validating check runs; True when the box keeps the focus (entry refused).
-    Public Function Leave(box As TextBox, text As String) As Boolean
-        box.Text = text
-        Dim e As New System.ComponentModel.CancelEventArgs()
-        GetType(Control).GetMethod("OnValidating", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {e})
-        Return e.Cancel
-    End Function
 
     ' Types into a box and presses Enter (its KeyPress check runs).
     Public Sub Press(box As TextBox, text As String)

@@ -42,13 +42,6 @@ Friend Module Pipe
         Forms.FrmPipe.optContinue.PerformClick()
     End Sub
 
-    ' Leaves a box: its Validating check runs; True when the box keeps the focus (entry refused).
-    Public Function Leave(box As TextBox, text As String) As Boolean
-        box.Text = text
-        Dim e As New System.ComponentModel.CancelEventArgs()
-        GetType(Control).GetMethod("OnValidating", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {e})
-        Return e.Cancel
-    End Function
 
     ' A file dialog answered with the given path (Mono's dialog form: its file-name box, then its Save/Open button).
     Public Sub AnswerFile(d As Form, path As String)

@@ -1,5 +1,5 @@
 ' Test helpers shared by the suite's test projects (linked into each): a temporary working folder, an answerer for
-' the modal message boxes and dialogs the forms open, and a child run for the paths that end with `End`.
+' the modal message boxes and dialogs the forms open, leaving a box, and a child run for the paths that end with `End`.
 Imports System.IO
 Imports System.Reflection
 
@@ -130,4 +130,14 @@ Public Module ChildRun
         Dim t As Type = Assembly.GetExecutingAssembly().GetType(args(0), True)
         t.GetMethod(args(1), BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, Nothing)
     End Sub
+End Module
+
+Public Module Boxes
+    ' Leaves a box: its Validating check runs; True when the box keeps the focus (entry refused).
+    Public Function Leave(box As Control, text As String) As Boolean
+        box.Text = text
+        Dim e As New System.ComponentModel.CancelEventArgs()
+        GetType(Control).GetMethod("OnValidating", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {e})
+        Return e.Cancel
+    End Function
 End Module
