@@ -4,9 +4,11 @@ Imports VB = Microsoft.VisualBasic
 Imports Microsoft.VisualBasic.Compatibility
 Friend Class FrmSavenPrint
 	Inherits System.Windows.Forms.Form
+	Private saveFailed As Boolean
 	
     Private Sub cmmPrint_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmmPrint.Click
         SaveInputFile()
+        If saveFailed Then Exit Sub
         Kbanout = 0
         'UPGRADE_WARNING: Unload was upgraded to Close and has a new behavior.
         FrmCH1.Close()
@@ -69,9 +71,10 @@ Friend Class FrmSavenPrint
 
         ' Copy results file into file name used by other programs, usually ch2.dat
         ' Open receiving file for output
+        saveFailed = False
         On Error GoTo CMDOK_err
 
-        CommonDialog1.ShowDialog()
+        If CommonDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then Exit Sub
 
 
         ch1file = CommonDialog1.FileName
@@ -87,6 +90,8 @@ Friend Class FrmSavenPrint
         CH102(4, 0)
         Exit Sub
 CMDOK_err:
+        saveFailed = True
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation)
 
     End Sub
 

@@ -64,6 +64,13 @@ Public Class JobTests
             Forms.FrmSavenPrint.Command2.PerformClick()
             Assert.Equal(File.ReadAllLines(w.Win(Ch1Path & "\ch1.zzz")), File.ReadAllLines(saved))
             Assert.Equal(saved, File.ReadAllLines(w.Win(Ch1Path & "\ch1.xyz"))(0))
+            Dim kept As String() = File.ReadAllLines(saved)
+            File.Delete(saved)
+            a.OnDialog = Nothing
+            Forms.FrmSavenPrint.Command2.PerformClick()      ' Cancel in the dialog saves nothing
+            Assert.False(File.Exists(saved))
+            File.WriteAllLines(saved, kept)
+            AnswerDialogs(a)
 
             Forms.FrmSavenPrint.Command3.PerformClick()
             Assert.False(File.Exists(w.Win(Ch1Path & "\ch1.tmp")))
