@@ -64,6 +64,11 @@ Friend Class frmDorbeNia
 
         Next gelx
 
+        If EOF(1) = True Then
+            cmdDOWN.Enabled = False 'disable down button at end of file
+            cmdEOF.Enabled = False 'disable down button at end of file
+        End If
+
 ' EOF jumps here, so FileClose(1) is still reached.
 DoneReading:
 
@@ -99,7 +104,12 @@ DoneReading:
 	
 	Private Sub cmdEOF_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdEOF.Click
 		
-		it = it + 5
+		Dim n As Integer
+		For n = 1 To 5
+			If Not cmdDOWN.Enabled Then Exit For
+			it = it + 1
+			ReadABit()
+		Next n
 		
 	
 		ReadABit()
@@ -125,6 +135,7 @@ DoneReading:
 
         FNUM = FreeFile()
         FileOpen(FNUM, REDFILE, OpenMode.Input)
+        Try
 
         Do While Not EOF(FNUM)
 
@@ -137,7 +148,9 @@ DoneReading:
         Loop
 
 		Printer.EndDoc()
+        Finally
 		FileClose(FNUM)
+        End Try
 
 
 	End Sub

@@ -76,6 +76,22 @@ Public Class DorbeNiaTests
         End Using
     End Sub
 
+    ' A file that ends with a full page stops Down on that page, and "- 5" with fewer pages left stops on the last one.
+    <Fact>
+    Public Sub PagingStopsAtTheLastPage()
+        Using w As New WorkFolder()
+            RequestText(w, 34)
+            RunViewer(Sub(f)
+                          f.cmdDOWN.PerformClick()
+                          Assert.Equal(Page(18, 34), f.txtFILE.Text)
+                          Assert.False(f.cmdDOWN.Enabled Or f.cmdEOF.Enabled)
+                          f.cmdUP.PerformClick()
+                          f.cmdEOF.PerformClick()
+                          Assert.Equal(Page(18, 34), f.txtFILE.Text)
+                      End Sub)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PrintSendsTheWholeFileToThePrinter()
         Using w As New WorkFolder()
