@@ -155,10 +155,10 @@ Partial Friend Class FrmPipe
 			CommonDialog1Open.InitialDirectory = Replace(g_path, "\", IO.Path.DirectorySeparatorChar)
 			CommonDialog1Open.Filter = "Pipeflow Input Files (*.hgl)|*.hgl|Dat(a) Files (*.dat)|*.dat|All Files (*.*)|*.*"
 			CommonDialog1Open.FilterIndex = 1
-			' From here on any run-time error in this sub jumps silently to L0, including failures
-			' reading pipe.dna below.
+			' From here on any run-time error in this sub jumps to L0, which reports it. Failures
+			' reading pipe.dna below first close and delete that file.
 			On Error GoTo L0
-			CommonDialog1Open.ShowDialog()
+			If CommonDialog1Open.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
             pipefile = CommonDialog1Open.FileName
         End If
 
@@ -227,6 +227,7 @@ Partial Friend Class FrmPipe
 			pipedat = g_path & "pipe.dna" 
 			' pipe.dna must hold at least nine lines, read in this fixed order. The file is
 			' deleted after reading, so it can be read only once.
+			On Error GoTo L1
 			FileOpen(ifile, pipedat, OpenMode.Input )
             st = LineInput(ifile)
             UnitsValue = st
@@ -251,7 +252,12 @@ Partial Friend Class FrmPipe
 			Me.Hide()
 			FrmPro.Show()
 		End If 
+		Exit Sub
+L1:
+		FileClose(ifile)
+		If fileexists(pipedat) Then Kill(pipedat)
 L0:
+		MsgBox(Err.Description, MsgBoxStyle.Exclamation)
 	End Sub
 
 	Private Sub OptEdit_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OptEdit.CheckedChanged
