@@ -279,11 +279,12 @@ Partial Friend Class FrmPro
     ''' <summary>
     ''' The upstream box is overwritten with zn1 + 1 each time a downstream node is accepted; for
     ''' zn1 = 12 it shows 13 and the label reads (12). zn2 itself changes only when that box is
-    ''' validated.
+    ''' validated, or is cleared to 0 when it no longer lies above zn1.
     ''' </summary>
     Private Sub SetZN2()
         Label4.Text = ":ALLOWABLE VALUES ARE (" & CStr(zn1) & ") TO [9999.99]"
         txtzn2.Text = CStr(zn1 + 1)
+        If zn2 <= zn1 Then zn2 = CDbl(0)
 
     End Sub
 
