@@ -79,7 +79,7 @@ ok32:
 		
 		CommonDialog1Save.Filter = "Pipeflow Input Files (*.hgl)|*.hgl|Dat(a) Files (*.dat)|*.dat|All Files (*.*)|*.*"
 		CommonDialog1Save.FilterIndex = 1 : CommonDialog1Save.FileName = pipefile
-		CommonDialog1Save.ShowDialog()
+		If CommonDialog1Save.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 		
 		' Any error from here jumps to no_file, skipping Hide and Close, so the dialog stays open.
 		On Error GoTo no_file
@@ -114,6 +114,8 @@ ok32:
 			
 		End If 
 ok32: 
+		Exit Sub
 no_file: 
+		MsgBox("Unable to save file: " & Err.Description, 48)
 	End Sub
 End Class

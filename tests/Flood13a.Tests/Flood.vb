@@ -33,30 +33,6 @@ Friend Module Flood
         GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {New KeyPressEventArgs(ChrW(13))})
     End Sub
 
-
-    ' A file dialog answered OK with the given path (the FileDialog behind Mono's dialog form gets the name).
-    Public Sub AnswerFile(d As Form, path As String)
-        For Each fi As FieldInfo In d.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.FlattenHierarchy)
-            Dim fd As FileDialog = TryCast(fi.GetValue(d), FileDialog)
-            If fd IsNot Nothing Then fd.FileName = path
-        Next
-        For Each t As Type In {d.GetType().BaseType}
-            For Each fi As FieldInfo In t.GetFields(BindingFlags.Instance Or BindingFlags.NonPublic)
-                Dim fd As FileDialog = TryCast(fi.GetValue(d), FileDialog)
-                If fd IsNot Nothing Then fd.FileName = path
-            Next
-        Next
-        d.DialogResult = DialogResult.OK
-        d.Close()
-    End Sub
-    Private Function All(c As Control) As IEnumerable(Of Control)
-        Dim l As New List(Of Control)
-        For Each k As Control In c.Controls
-            l.Add(k) : l.AddRange(All(k))
-        Next
-        Return l
-    End Function
-
     ' A new link-node model (Kern, English units) made through FrmCont: FLD03(1) writes the model; FrmPro is shown.
     Public Function NewModel(w As WorkFolder) As String
         fldfile = Path.Combine(w.Path, "m.fld")

@@ -43,23 +43,6 @@ Friend Module Pipe
     End Sub
 
 
-    ' A file dialog answered with the given path (Mono's dialog form: its file-name box, then its Save/Open button).
-    Public Sub AnswerFile(d As Form, path As String)
-        For Each c As Control In All(d)
-            If TypeOf c Is ComboBox Then c.Text = path
-        Next
-        For Each c As Control In All(d)
-            If TypeOf c Is Button AndAlso (c.Text.Contains("Save") OrElse c.Text.Contains("Open")) Then CType(c, Button).PerformClick() : Return
-        Next
-    End Sub
-    Private Function All(c As Control) As List(Of Control)
-        Dim l As New List(Of Control)
-        For Each k As Control In c.Controls
-            l.Add(k) : l.AddRange(All(k))
-        Next
-        Return l
-    End Function
-
     ' FrmPro: nodes, upstream flowline elevation and a process, then Continue.
     Public Sub Link(down As String, up As String, el As String, opt As RadioButton)
         Dim p As FrmPro = Forms.FrmPro

@@ -190,6 +190,9 @@ Public Class PipeTests
             Assert.True(c.optws.Checked)
             Leave(c.txthgl, "106")
             c.continue_Renamed.PerformClick()
+            a.OnDialog = Nothing
+            Forms.FrmSaveAs.Command3.PerformClick()     ' Cancel in the dialog saves nothing, not even to the open file
+            Assert.Equal(Model, File.ReadAllLines(fn))
             a.OnDialog = Sub(d) AnswerFile(d, saved)
             Forms.FrmSaveAs.Command3.PerformClick()
             Assert.Equal("0 10 10 100 50 36 106 1", File.ReadAllLines(saved)(2))

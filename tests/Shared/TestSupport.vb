@@ -1,5 +1,6 @@
 ' Test helpers shared by the suite's test projects (linked into each): a temporary working folder, an answerer for
-' the modal message boxes and dialogs the forms open, leaving a box, and a child run for the paths that end with `End`.
+' the modal message boxes and dialogs the forms open, leaving a box, answering a file dialog, and a child run for the
+' paths that end with `End`.
 Imports System.IO
 Imports System.Reflection
 
@@ -139,5 +140,25 @@ Public Module Boxes
         Dim e As New System.ComponentModel.CancelEventArgs()
         GetType(Control).GetMethod("OnValidating", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {e})
         Return e.Cancel
+    End Function
+
+    ' A file dialog answered with the given path (Mono's dialog form: its file-name box, then its Save/Open button, as
+    ' a user does: closed otherwise, it answers Cancel; it takes a typed full path only when the desktop folder it
+    ' starts in exists).
+    Public Sub AnswerFile(d As Form, path As String)
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
+        For Each c As Control In All(d)
+            If TypeOf c Is ComboBox Then c.Text = path
+        Next
+        For Each c As Control In All(d)
+            If TypeOf c Is Button AndAlso (c.Text.Contains("Save") OrElse c.Text.Contains("Open")) Then CType(c, Button).PerformClick() : Return
+        Next
+    End Sub
+    Private Function All(c As Control) As List(Of Control)
+        Dim l As New List(Of Control)
+        For Each k As Control In c.Controls
+            l.Add(k) : l.AddRange(All(k))
+        Next
+        Return l
     End Function
 End Module
