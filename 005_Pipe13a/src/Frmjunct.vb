@@ -60,7 +60,7 @@ Friend Class Frmjunct
 		End If
 		If xl < 1 Or xl > 100 Then
 			txtxl.Text = ""
-			xl = 1
+			xl = 0
 			Ierr = 1
 		End If
 		If delta < 0 Or delta > 90 Then
@@ -772,6 +772,7 @@ Friend Class Frmjunct
 			If q3 = 0 Then
 				delta3 = 0
 				txtdelta3.Text = CStr(0)
+				txtfl3.Focus()
 			Else
 				If Not IsNumeric(txtdelta3.Text) Then
 					Cancel = True
