@@ -39,11 +39,11 @@ Friend Class Frmwspg
             fname = banfile
             FileOpen(fnum, fname, OpenMode.Input)
             Dim tmp As String
-            Input(fnum, tmp)
+            tmp = LineInput(fnum)
             TxtLine1.Text = tmp
-            Input(fnum, tmp)
+            tmp = LineInput(fnum)
             TxtLine2.Text = tmp
-            Input(fnum, tmp)
+            tmp = LineInput(fnum)
             TxtLine3.Text = tmp
             FileClose(fnum)
         End If

@@ -263,9 +263,10 @@ Public Class PipeTests
     <Fact>
     Public Sub ConvertToWspgNeedsTheStation()
         Using w As WorkFolder = Start(), a As New Answerer()
-            Open(a, Forms.FrmPipe.OptWspg, ModelFile(w))
+            Dim fn As String = ModelFile(w)
+            Open(a, Forms.FrmPipe.OptWspg, fn)
             Dim s As Frmwspg = Forms.Frmwspg
-            s.TxtLine1.Text = "WSPG run" : s.TxtLine2.Text = "Line A" : s.TxtLine3.Text = "2026"
+            s.TxtLine1.Text = "WSPG run, phase 2" : s.TxtLine2.Text = "Line A" : s.TxtLine3.Text = "2026"
             s.Command1.PerformClick()
             Assert.Equal("Incomplete Data", a.Last)
             Leave(s.txtxx, "1000")
@@ -273,6 +274,9 @@ Public Class PipeTests
             Assert.Contains("1234.tmp", w.WaitFor("wordpad.log")(0))
             Assert.Contains("Downstream station: 1000", Work("1234.tmp"))
             Assert.Equal("SO 1000", File.ReadAllLines("m.wsp")(3))
+            Forms.Frmwspg = Nothing     ' the next start of the program reads the banner lines back whole
+            Open(a, Forms.FrmPipe.OptWspg, fn)
+            Assert.Equal({"WSPG run, phase 2", "Line A", "2026"}, {Forms.Frmwspg.TxtLine1.Text, Forms.Frmwspg.TxtLine2.Text, Forms.Frmwspg.TxtLine3.Text})
         End Using
     End Sub
 
