@@ -34,7 +34,10 @@ Friend Class frmfile
 		CommonDialog1Open.FileName = ""
 		'UPGRADE_WARNING: Dir has a new behavior.
 		On Error GoTo L0
-		CommonDialog1Open.ShowDialog()
+		If CommonDialog1Open.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
+			Me.Show()
+			Exit Sub
+		End If
 		pipefile = CommonDialog1Open.FileName
 		If ProcessValue = 1 Then
 			If fileexists(pipefile) Then
