@@ -26,8 +26,8 @@ Friend Class FrmSaveAs
         CommonDialog1Save.Filter = "Floodscx Input Files (*.fld)|*.fld|Dat(a) Files (*.dat)|*.dat|All Files (*.*)|*.*"
         CommonDialog1Save.FilterIndex = 1
 		CommonDialog1Save.FileName = fldfile
-		CommonDialog1Save.ShowDialog()
-		' Any later error jumps to err_, and the sub ends with no message and no screen shown.
+		If CommonDialog1Save.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
+		' Any later error jumps to err_, where its description is shown before the sub ends.
 		On Error GoTo err_
 		Dim FileName, tempfile As String
 		Dim ivals, ifnum As Short
@@ -60,5 +60,6 @@ Friend Class FrmSaveAs
 		If kko = 31 Then Exit Sub
 		Exit Sub
 err_: 
+		MsgBox(Err.Description, MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly)
 	End Sub
 End Class
