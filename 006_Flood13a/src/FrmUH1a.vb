@@ -22,6 +22,7 @@ Friend Class FrmUH1a
 		' FrmUH1 keeps kkuh 3/13 off this page for the factors; FrmUH1c asks for them there.
 		Frame3.Visible = (daopt = 2 And kkuh <> 3 And kkuh <> 13)
 		Frame4.Visible = (xoc = 1)
+		Frame4.Text = "User-entered Precipitation Data " & FrmUH2.DepthUnits() & ", not decreasing"
 		If UnitsValue = 2 Then
 			Txtxl.Tag.Text = "Length of Longest Watercourse (Miles) [0.01 TO 999]"
 			Txtxlca.Tag.Text = "Length along Watercourse to Centroid (Miles)"
@@ -64,12 +65,12 @@ Friend Class FrmUH1a
 			Case "Txtfx3" : Return FrmUH2.Range(t, fx1, 1.0#, "depth-area factor", fx3)
 			Case "Txtfx6" : Return FrmUH2.Range(t, fx3, 1.0#, "depth-area factor", fx6)
 			Case "Txtfx24" : Return FrmUH2.Range(t, fx6, 1.0#, "depth-area factor", fx24)
-			Case "Txtr5" : Return FrmUH2.Range(t, 0.01, 50.0#, "point rainfall", r5)
-			Case "Txtr30" : Return FrmUH2.Range(t, r5, 50.0#, "point rainfall", r30)
-			Case "Txtr1" : Return FrmUH2.Range(t, r30, 50.0#, "point rainfall", r1)
-			Case "Txtr3" : Return FrmUH2.Range(t, r1, 50.0#, "point rainfall", r3)
-			Case "Txtr6" : Return FrmUH2.Range(t, r3, 50.0#, "point rainfall", r6)
-			Case "Txtr24" : Return FrmUH2.Range(t, r6, 50.0#, "point rainfall", r24)
+			Case "Txtr5" : Return FrmUH2.Range(t, 0.01, FrmUH2.DepthTop(), "point rainfall", r5)
+			Case "Txtr30" : Return FrmUH2.Range(t, r5, FrmUH2.DepthTop(), "point rainfall", r30)
+			Case "Txtr1" : Return FrmUH2.Range(t, r30, FrmUH2.DepthTop(), "point rainfall", r1)
+			Case "Txtr3" : Return FrmUH2.Range(t, r1, FrmUH2.DepthTop(), "point rainfall", r3)
+			Case "Txtr6" : Return FrmUH2.Range(t, r3, FrmUH2.DepthTop(), "point rainfall", r6)
+			Case "Txtr24" : Return FrmUH2.Range(t, r6, FrmUH2.DepthTop(), "point rainfall", r24)
 		End Select
 	End Function
 

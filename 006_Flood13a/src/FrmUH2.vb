@@ -88,6 +88,20 @@ Friend Class FrmUH2
 		Return False
 	End Function
 
+	''' <summary>
+	''' Upper limit of the point rainfall depths a user types (xoc 1): 50 inches, or 50 * 25 mm in metric
+	''' units, as FrmUH2a takes its day depths; it converts only the county depths (xoc 2) to mm.
+	''' </summary>
+	Friend Shared Function DepthTop() As Double
+		DepthTop = 50.0#
+		If UnitsValue = 1 Or UnitsValue = 3 Then DepthTop = DepthTop * 25.0#
+	End Function
+
+	''' <summary>Those depths' units and range for a caption: "(Inches) [0.01 TO 50]" or "(mm) [0.01 TO 1250]".</summary>
+	Friend Shared Function DepthUnits() As String
+		Return IIf(DepthTop() = 50.0#, "(Inches)", "(mm)") & " [0.01 TO " & DepthTop() & "]"
+	End Function
+
 	''' <summary>Enter checks the box and moves on; a failed check keeps the focus.</summary>
 	Friend Shared Sub EnterKey(ByVal f As System.Windows.Forms.Form, ByVal t As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs, ByVal ok As Boolean)
 		If ok Then f.SelectNextControl(t, True, True, True, True)

@@ -362,9 +362,9 @@ Friend Class FrmUH2a
         End If
 
 
-        ' UnitsValue 1 or 3 multiplies all ten depths by 25.4, whatever xoc is. The shared
+        ' With xoc 2, UnitsValue 1 or 3 multiplies all ten depths by 25.4. The shared
         ' variables keep the scaled values.
-        If (UnitsValue = 1 Or UnitsValue = 3) Then
+        If (UnitsValue = 1 Or UnitsValue = 3) And xoc = 2 Then
             r5 = r5 * 25.4
             r30 = r30 * 25.4
             r1 = r1 * 25.4
@@ -551,8 +551,8 @@ Friend Class FrmUH2a
             txtslp5.Visible = False
             txtr5d.Visible = False
         End If
-        ' And binds tighter than Or, so this reads kkuh = 2 Or (kkuh = 12 And xoc = 2).
-        If kkuh = 2 Or kkuh = 12 And xoc = 2 Then
+        ' The rainfall boxes are hidden only when kkuh is 2 or 12 and xoc is 2.
+        If (kkuh = 2 Or kkuh = 12) And xoc = 2 Then
             Label14.Visible = False
             Txtr2d.Visible = False
             txtr3d.Visible = False
@@ -1162,7 +1162,7 @@ Friend Class FrmUH2a
                 r2d = CDbl(Txtr2d.Text)
                 ' Focus moves to the next visible day's column, or to OK when this is the last day
                 ' shown.
-                If iday > 2 Then txtslp3.Focus() Else cmmContinue.Focus()
+                If iday > 2 Then txtvsl3.Focus() Else cmmContinue.Focus()
             End If
         End If
 
@@ -1193,7 +1193,7 @@ Friend Class FrmUH2a
             Else
 
                 r3d = CDbl(txtr3d.Text)
-                If iday > 3 Then txtslp4.Focus() Else cmmContinue.Focus()
+                If iday > 3 Then txtvsl4.Focus() Else cmmContinue.Focus()
             End If
         End If
 
@@ -1225,7 +1225,7 @@ Friend Class FrmUH2a
             Else
 
                 r4d = CDbl(txtr4d.Text)
-                If iday > 4 Then txtslp5.Focus() Else cmmContinue.Focus()
+                If iday > 4 Then txtvsl5.Focus() Else cmmContinue.Focus()
             End If
         End If
 

@@ -29,6 +29,7 @@ Friend Class Frmsauh
 		Cboyear.Visible = (xoc = 2) : Cboyear.Tag.Visible = Cboyear.Visible
 		For Each t As System.Windows.Forms.TextBox In New System.Windows.Forms.TextBox() {Txtr5, Txtr30, Txtr1, Txtr3, Txtr6, Txtr24}
 			t.Visible = (xoc = 1) : t.Tag.Visible = t.Visible
+			t.Tag.Text = Split(t.Tag.Text, " (")(0) & " " & FrmUH2.DepthUnits()
 			If xoc = 1 Then t.Top = t.Top - 26 : t.Tag.Top = t.Top + 2
 		Next
 		If ProcessValue = 3 Then
@@ -59,12 +60,12 @@ Friend Class Frmsauh
 			Case "Txtslp" : Return FrmUH2.Range(t, 0.01, 0.99, "low loss fraction", slp)
 			Case "Txttime1" : Return FrmUH2.Range(t, 0.0#, 36.0# * iday - 1.0#, "beginning time", time1)
 			Case "Txttime2" : Return FrmUH2.Range(t, time1, 180.0#, "ending time", time2)
-			Case "Txtr5" : Return FrmUH2.Range(t, 0.01, 50.0#, "point rainfall", r5)
-			Case "Txtr30" : Return FrmUH2.Range(t, r5, 50.0#, "point rainfall", r30)
-			Case "Txtr1" : Return FrmUH2.Range(t, r30, 50.0#, "point rainfall", r1)
-			Case "Txtr3" : Return FrmUH2.Range(t, r1, 50.0#, "point rainfall", r3)
-			Case "Txtr6" : Return FrmUH2.Range(t, r3, 50.0#, "point rainfall", r6)
-			Case "Txtr24" : Return FrmUH2.Range(t, r6, 50.0#, "point rainfall", r24)
+			Case "Txtr5" : Return FrmUH2.Range(t, 0.01, FrmUH2.DepthTop(), "point rainfall", r5)
+			Case "Txtr30" : Return FrmUH2.Range(t, r5, FrmUH2.DepthTop(), "point rainfall", r30)
+			Case "Txtr1" : Return FrmUH2.Range(t, r30, FrmUH2.DepthTop(), "point rainfall", r1)
+			Case "Txtr3" : Return FrmUH2.Range(t, r1, FrmUH2.DepthTop(), "point rainfall", r3)
+			Case "Txtr6" : Return FrmUH2.Range(t, r3, FrmUH2.DepthTop(), "point rainfall", r6)
+			Case "Txtr24" : Return FrmUH2.Range(t, r6, FrmUH2.DepthTop(), "point rainfall", r24)
 		End Select
 	End Function
 

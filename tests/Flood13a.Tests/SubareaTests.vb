@@ -171,6 +171,23 @@ Public Class SubareaTests
         Assert.Empty(a.Messages)
     End Sub
 
+    ' In metric units the depths a user types are millimetres already: the record keeps them as typed.
+    <Fact>
+    Public Sub MetricDepthsOfUserDataAreKept()
+        NewStep(11, days:=2, units:=1)
+        f.FrmUH1.Optlag2.Checked = True : f.FrmUH1.Optsg1.Checked = True : f.FrmUH1.Optda1.Checked = True
+        f.FrmUH1.Optxoc1.Checked = True : f.FrmUH1.Optksoil1.Checked = True : f.FrmUH1.Optitm2.Checked = True
+        f.FrmUH1.CmmJcNext.PerformClick()
+        Assert.True(Put({f.FrmUH1a.Txtr5, f.FrmUH1a.Txtr30, f.FrmUH1a.Txtr1, f.FrmUH1a.Txtr3, f.FrmUH1a.Txtr6, f.FrmUH1a.Txtr24}, "8", "15", "23", "38", "50", "90"))
+        f.FrmUH1a.cmmContinue.PerformClick()
+        Main("1", "20", "0.6", 0, 0)
+        Assert.True(Put({f.FrmUH2a.Txtvsl2, f.FrmUH2a.Txtslp2, f.FrmUH2a.Txtr2d}, "8", "0.4", "120"))
+        f.FrmUH2a.cmmContinue.PerformClick()
+        Dim r As Dictionary(Of String, Double) = Record()
+        Assert.Equal({8, 90, 120}, {r("r5"), r("r24"), r("r2d")})
+        Assert.Empty(a.Messages)
+    End Sub
+
     ' Small Area Unit Hydrograph Method (isub 2): FrmUH1 asks only for the precipitation model; Frmsauh writes the
     ' record, the time of concentration in the lag slot and the precipitation choice in the S-graph slot.
     <Fact>
