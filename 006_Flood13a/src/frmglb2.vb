@@ -9,9 +9,9 @@ Friend Class frmglb2
 	
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		
-		' Only the modes that show all six boxes are checked here. tp1 is never checked on OK and
+		' Only the modes that show the 30-minute to 24-hour boxes are checked here. tp1 is never checked on OK and
 		' relies on its own Validating handler.
-		If (kkuh <> 3 And kkuh <> 5 And kkuh <> 13 And kkuh <> 15) Then
+		If (kkuh <> 3 And kkuh <> 13) Then
 			If (tp2 < 0.01 Or tp3 < 0.01 Or tp4 < 0.01 Or tp5 < 0.01 Or tp6 < 0.01) Then
 				MsgBox("Please enter depth-area adjustment factors", MsgBoxStyle.Exclamation)
 				Exit Sub
@@ -171,16 +171,21 @@ Friend Class frmglb2
 	
 	Private Sub txttp2_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txttp2.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		Dim rmin As Double
 		Cancel = False
 		If (KeyAscii = System.Windows.Forms.Keys.Return) Then
+			rmin = tp1
+			If (kkuh = 5 Or kkuh = 15) Then
+				rmin = 0.5
+			End If
 			If (Not IsNumeric(txttp2.Text)) Then
 				Cancel = True
-			ElseIf (CDbl(txttp2.Text) < tp1 Or CDbl(txttp2.Text) > 1) Then 
+			ElseIf (CDbl(txttp2.Text) < rmin Or CDbl(txttp2.Text) > 1) Then 
 				Cancel = True
 			End If
 			If (Cancel = True) Then
 				Call Beep()
-				MsgBox("enter 30-minute depth-area adjustment factor in range [" & tp1 & " 1.0 ]", MsgBoxStyle.Exclamation)
+				MsgBox("enter 30-minute depth-area adjustment factor in range [" & rmin & " 1.0 ]", MsgBoxStyle.Exclamation)
 			Else
 				tp2 = CDbl(txttp2.Text)
 				txttp3.Focus()

@@ -103,6 +103,16 @@ Public Class EditTests
             Key(g.Txttp1, "0.5") : Key(g.txttp2, "0.6") : Key(g.txttp3, "0.7") : Key(g.Txttp4, "0.8") : Key(g.Txttp5, "0.9") : Key(g.txttp6, "1")
             g.Command1.PerformClick()
             Assert.Contains("   7: 1", Work("1234.tmp"))
+            tp1 = 0 : tp2 = 0 : tp3 = 0 : tp4 = 0 : tp5 = 0 : tp6 = 0 : kkuh = 15     ' no 5-minute box: 0.5 is the floor
+            Forms.Frmedit.Show()
+            EditOption(Function(e) e.optfactor)
+            g = Forms.frmglb2
+            Assert.False(g.Txttp1.Visible)
+            Key(g.txttp2, "0.3")
+            Assert.Equal("enter 30-minute depth-area adjustment factor in range [0.5 1.0 ]", a.Last)
+            g.Command1.PerformClick()
+            Assert.Equal("Please enter depth-area adjustment factors", a.Last)
+            g.Dispose()
             Forms.Frmedit.Show()
             EditOption(Function(e) e.optarea)
             Assert.True(Leave(Forms.frmglb3.txtarea, "0"))
