@@ -16,10 +16,10 @@ Friend Class frmreadnadd
 		Dim freefileint As Short
 		CommonDialog1Open.Filter = "Floodscx Hydrograph Files (*.dna)|*.dna|All Files (*.*)|*.*"
 		CommonDialog1Open.FilterIndex = 1
-		' Any error from here on, such as a failed file write, ends the handler with no message
+		' Any error from here on, such as a failed file write, ends the handler with a message
 		' and skips the routing step.
 		On Error GoTo ErrHandler
-		CommonDialog1Open.ShowDialog()
+		If CommonDialog1Open.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 		dnafile = CommonDialog1Open.FileName
 		If Not fileexists(dnafile) Then
             MsgBox("file does not exist", MsgBoxStyle.Exclamation)
@@ -51,6 +51,7 @@ Friend Class frmreadnadd
         PrintLine(freefileint, xna)
 		' Closing here puts every line on disk before FLD03 runs.
 		FileClose(freefileint)
+		freefileint = 0
         Me.Close()
 		If ProcessValue = 3 Then
 			kk1 = 36
@@ -64,7 +65,10 @@ Friend Class frmreadnadd
 		Else
 			FrmOutput.Show()
 		End If
+		Exit Sub
 ErrHandler:
+		If freefileint <> 0 Then FileClose(freefileint)
+		MsgBox(Err.Description, MsgBoxStyle.Exclamation)
 	End Sub
 	
 	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
