@@ -87,9 +87,12 @@ Partial Class frmuser
 
         time1 = 0.0#
 
-        ' Treats entry number xmm as the last interval, which assumes pairs 2 to xmm were filled
-        ' in order without gaps. Example: xmm = 6 and useri(6) = 120 gives time2 = 12.
-        k = CShort(xmm)
+        ' Uses the highest-numbered positive interval as the last one, even if earlier boxes
+        ' were left empty. Example: last positive entry useri(6) = 120 gives time2 = 12.
+        k = 1
+        For jjj = 2 To 100
+            If useri(jjj) > 0 Then k = jjj
+        Next jjj
         time2 = useri(k) * 0.1
         PrintLine(fnum, time1)
         PrintLine(fnum, time2)
