@@ -24,13 +24,13 @@ Partial Friend Class FrmHele1
 		End If
 		If Kvar <> 5 Then
 			If ProcessValue = 2 Or ProcessValue = 3 Then
-				If ChannelZ1 <= 0 Or ChannelZ1 > 100 Then
+				If ChannelZ1 < 0 Or ChannelZ1 > 100 Then
 					fraChannelFlowTextChannelZ1.Text = ""
 					
 					ChannelZ1 = 0
 					Ierr = 2
 				End If
-				If ChannelZ2 <= 0 Or ChannelZ2 > 100 Then
+				If ChannelZ2 < 0 Or ChannelZ2 > 100 Then
 					fraChannelFlowTextChannelZ2.Text = ""
 					
 					ChannelZ2 = 0
