@@ -118,7 +118,7 @@ Partial Friend Class FrmHele1
             ' ChannelBase holds the pipe diameter, so depth may not exceed it. The diameter check
             ' runs first; if the diameter failed, ChannelBase is now 0 and the depth check fails
             ' as well.
-            If ChannelDepth < 0.1 Or ChannelDepth > ChannelBase Then
+            If ChannelDepth < 0.01 Or ChannelDepth > ChannelBase Then
                 fraPFTextPipeDepth.Text = ""
                 ChannelDepth = 0
                 Ierr = 2
