@@ -117,7 +117,7 @@ Partial Friend Class FrmHele1
 		If ChannelQ < 0.01 Or ChannelQ > 500 Then
 			fraSTFTextStQ.Text = ""
 			ChannelQ = 0
-			Ierr = 2
+			If Ierr = 0 Or Kvar <> 2 Then Ierr = 2
 		End If
 		' Runs after the half-width check, so a half-width just reset to 0 makes every crossfall
 		' distance fail too.
@@ -147,8 +147,8 @@ Partial Friend Class FrmHele1
 		End If
 		
 		' Only depth and total flow set Ierr, and the flow check runs last, so Ierr is 2 when both
-		' fail. Ierr 0 always passes; otherwise the mode's own hidden field may be the one out of
-		' range: with Kvar 2, flow is hidden and Ierr 2 is accepted.
+		' fail, except with Kvar 2, where it stays 1. Ierr 0 always passes; otherwise the mode's own
+		' hidden field may be the one out of range: with Kvar 2, flow is hidden and Ierr 2 is accepted.
 		If Ierr <> 0 Then
 			If Kvar = 1 And Ierr <> 1 Then
 				MsgBox("Incomplete Data", MsgBoxStyle.Exclamation)

@@ -71,6 +71,19 @@ Public Class RuleTests
             Assert.Equal("Incomplete Data", a.Last)
             Assert.False(File.Exists(w.Win(HelePath & "HELE1.ZZZ")))
         End Using
+        ' Street flow from depth (Kvar 2): a depth never entered is incomplete data, though the hidden flow is out of range.
+        Using a As New Answerer(), w As WorkFolder = Start()
+            Dim f As FrmHele1 = Forms.FrmHele1
+            ChannelDepth = 0 : ChannelQ = 0
+            Choose(f.optMetric, f.optNPStreet)
+            f.fraUSTcmdflowst.PerformClick()
+            Fill(f.fraSTFTextStHwidth, "20", f.fraSTFTextStXwidth, "5", f.fraSTFTextStXfalli, "0.02", f.fraSTFTextStXfallo, "0.02",
+                 f.fraSTFTextStSlope, "0.01", f.fraSTFTextStManning, "0.016", f.fraSTFTextStCurb, "0.15",
+                 f.fraSTFTextStGutter, "0.6", f.fraSTFTextStXlip, "0.05", f.fraSTFTextStGhike, "0.05", f.fraSTFTextStIwidth, "2")
+            f.fraSTFCalculateStFlow.PerformClick()
+            Assert.Equal({"Incomplete Data"}, a.Messages)
+            Assert.False(File.Exists(w.Win(HelePath & "HELE1.ZZZ")))
+        End Using
     End Sub
 
     ' Junction page 2: a bad lateral-2 angle (with lateral-2 flow) empties its own box and stops the run.
