@@ -561,11 +561,12 @@ Partial Friend Class FrmHele1
             If Cancel Then
                 Beep()
                 MsgBox("Please enter a number in range [0 to 10000]", MsgBoxStyle.Exclamation)
+                Exit Sub
             Else
                 StCurb = CDbl(fraJ1TextJcQQ3.Text)
             End If
-            ' This runs even when the entry was just rejected, so visibility then follows the last
-            ' accepted StCurb rather than the text in the box.
+            ' This runs only after an accepted entry, so visibility follows the StCurb just
+            ' stored from the text in the box.
             If StCurb = 0 Then
                 ' With Option Strict Off, the string "False" is converted to Boolean at run time.
                 ' Hiding these five boxes also takes them out of the tab path.
