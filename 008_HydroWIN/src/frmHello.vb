@@ -59,12 +59,15 @@ Friend Class frmHello
 
         FileOpen(fnum, "c:\rensavia2013\hydrowin.ini", OpenMode.Input)
         Dim i As Short
-        ' The file must hold at least 28 lines, or LineInput fails past the end of the file.
-        For i = 0 To 27
-            line1 = LineInput(fnum)
-            iniLines(i) = line1
-        Next i
-        FileClose(fnum)
+        Try
+            ' The file must hold at least 28 lines, or LineInput fails past the end of the file.
+            For i = 0 To 27
+                line1 = LineInput(fnum)
+                iniLines(i) = line1
+            Next i
+        Finally
+            FileClose(fnum)
+        End Try
 
         loc = InStr(1, iniLines(2), "=")
         lenLine = Len(iniLines(2))
