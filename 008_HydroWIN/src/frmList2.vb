@@ -70,7 +70,7 @@ Friend Class frmList2
             MakeAESCOM()
             A = Shell(rensaviaPath & ratscxPath & "rwspg113.exe", AppWinStyle.NormalFocus)
             Me.Close()
-        Else
+        ElseIf List1.GetSelected(2) = True Then
             ' This branch writes the file but launches nothing and leaves the form open.
             SoFunky = 3
             MakeAESCOM()
