@@ -49,6 +49,7 @@ Partial Friend Class frmSIMS
 		
 		FileName = rensaviaPath & XX & "AERCZZ.TXT"
 		FileOpen(DXX, FileName, OpenMode.Input, OpenAccess.Read)
+		Try
 		II = 0
 		DataLine = ""
 		' One line is read for each index up to the upper bound, but only line WhereItsAt is
@@ -59,7 +60,9 @@ Partial Friend Class frmSIMS
 				DButton(WhereItsAt) = CInt(DataLine)
 			End If
 		Next II
+		Finally
 		FileClose(DXX)
+		End Try
 		
 	End Sub
 	
@@ -86,6 +89,7 @@ Partial Friend Class frmSIMS
 		DXX = FreeFile
 		FileName = rensaviaPath & XX & "CREAZZ.TXT"
 		FileOpen(DXX, FileName, OpenMode.Input, OpenAccess.Read)
+		Try
 		II = 0
 		DataLine = ""
 		For II = 1 To Button.GetUpperBound(0)
@@ -96,7 +100,9 @@ Partial Friend Class frmSIMS
 				Button(WhereItsAt + 1) = CInt(DataLine)
 			End If
 		Next II
+		Finally
 		FileClose(DXX)
+		End Try
 	End Sub
 	
 	Private Sub CheckMAIN()
@@ -105,6 +111,7 @@ Partial Friend Class frmSIMS
 		DXX = FreeFile
 		FileName = rensaviaPath & XX & "MAINZZ.TXT"
 		FileOpen(DXX, FileName, OpenMode.Input, OpenAccess.Read)
+		Try
 		II = 0
 		DataLine = ""
 		For II = 1 To Button.GetUpperBound(0)
@@ -113,7 +120,9 @@ Partial Friend Class frmSIMS
 				Button(WhereItsAt + 1) = CInt(DataLine)
 			End If
 		Next II
+		Finally
 		FileClose(DXX)
+		End Try
 		
 	End Sub
 	
@@ -424,6 +433,8 @@ ErrHandler:
 			Try
 				FileOpen(PATH, FileName2, OpenMode.Input)
 			Catch
+				MsgBox("HydroWIN Cannot Find Your Data File.  Please Exit SIMS and Check To Be Sure You Have Not Deleted Any RENSAVIA Files.")
+				Exit Sub
 			End Try
 			Input(PATH, happiness)
 			FileClose(PATH)
