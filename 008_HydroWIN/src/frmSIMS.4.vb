@@ -490,7 +490,7 @@ foofaw:
                 End If
             Else
                 CheckCOM2()
-                If FileData = 99 Then
+                If FileData <> 99 Then
                     grey14()
                     step13()
                 Else

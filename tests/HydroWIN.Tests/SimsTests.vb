@@ -179,7 +179,8 @@ Public Class SimsTests
     End Sub
 
     ' Select Program MODE > Start MAINTENANCE: the study picked in frmSELECTXX gets AESCOM.DAT (codes 6, 6), then
-    ' rppro13 and mpdcopy.bat run in turn (each waited for), and SIMS opens on step 01.
+    ' rppro13 and mpdcopy.bat run in turn (each waited for), and SIMS opens on step 01. Step 14 there asks whether to
+    ' change the element types; Yes runs rppro13, whose success marks the step done.
     <Fact>
     Public Sub MaintenanceStartsThroughSelectStudy()
         Using w As New WorkFolder(), a As New Answerer()
@@ -195,6 +196,16 @@ Public Class SimsTests
             Assert.Equal({"AB", "1", "00006.00000", "00006.00000"}.Concat(Enumerable.Repeat("00000.00000", 8)), Install.Lines(w, "hydrosft\ratscx\AESCOM.DAT"))
             Assert.Contains("MAINTENANCE has been initialized.", a.Messages)
             Assert.True(Frm.frmSIMS.Visible AndAlso Frm.frmSIMS.cmdButton01.Enabled)
+            Dim s As frmSIMS = Frm.frmSIMS
+            s.Text1.Text = "CHEAT"
+            Install.Raise(s.Text1, "OnClick", EventArgs.Empty)
+            s.cmdCheat.PerformClick()
+            Install.Write(w, "ABMAINZZ.TXT", Enumerable.Repeat("1", 23).ToArray())
+            a.Answer = DialogResult.Yes
+            s.cmdButton14.PerformClick()
+            Assert.Equal("rppro13.exe", Install.Started(w, 3)(2))
+            Assert.True(s.cmdButton14.Enabled)
+            Assert.DoesNotContain(a.Messages, Function(m) m.StartsWith("HydroWIN Cannot Find"))
         End Using
     End Sub
 
