@@ -216,10 +216,17 @@ Friend Class frmTopo
         FileOpen(intFileNumber, strFileName, OpenMode.Input)
         Input(intFileNumber, strNumber)
         FileClose(intFileNumber)
+        If Err.Number <> 0 Then
+            MsgBox("Could not read the level file: " & strFileName)
+            Me.Close()
+            frmSIMS.Show()
+            Exit Sub
+        End If
         intNumberOfFiles = Val(strNumber)
         ' Counts of 10 or more are rejected and the form closes.
         If intNumberOfFiles >= 10 Then
             MsgBox("Read too many levels: " & CStr(intNumberOfFiles))
+            intNumberOfFiles = 0
             Me.Close()
             frmSIMS.Show()
         End If

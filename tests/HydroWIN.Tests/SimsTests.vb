@@ -319,6 +319,10 @@ Public Class SimsTests
             Assert.Equal("You have completed all levels.", a.Last)
             Assert.False(File.Exists(w.Win(Install.Root & "hydrosft\ratscx\wspgle.vel")))
             Assert.Equal("1", Install.Lines(w, "ABAERCZZ.TXT")(11))
+            Frm.frmTopo.Show()      ' as step 22 shows it, now with no level file: said, and the levels page does not stay
+            Assert.Equal("Could not read the level file: c:\rensavia2013\hydrosft\ratscx\wspgle.vel", a.Last)
+            Assert.False(Frm.frmTopo.Visible)
+            Assert.True(Frm.frmSIMS.Visible)
         End Using
     End Sub
 
