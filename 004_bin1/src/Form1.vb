@@ -17,9 +17,8 @@ Public Class Form1
         OpenFileDialog1.FilterIndex = 1
         On Error GoTo L0
         OpenFileDialog1.InitialDirectory = My.Application.Info.DirectoryPath
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         ' Mid is 1-based and LastIndexOf 0-based, so +2 starts just past the last backslash.
-        ' Cancel gives "" and exits below.
         m_fname = Mid(OpenFileDialog1.FileName, OpenFileDialog1.FileName.LastIndexOf("\") + 2)
         If m_fname = "" Then Exit Sub
         lblFname.Text = m_fname

@@ -198,10 +198,10 @@ L0:
             CommonDialog1Open.InitialDirectory = g_path
             CommonDialog1Open.Filter = "Floodscx Input Files (*.fld)|*.fld|Dat(a) Files (*.dat)|*.dat|All Files (*.*)|*.*"
             CommonDialog1Open.FilterIndex = 1
-            ' From here to the end, any runtime error jumps to L0 and leaves the click with no
-            ' message.
+            ' From here to the end, any runtime error jumps to L0, which shows it and leaves the
+            ' click.
             On Error GoTo L0
-            CommonDialog1Open.ShowDialog()
+            If CommonDialog1Open.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
             fldfile = CommonDialog1Open.FileName
 
         End If
@@ -333,9 +333,11 @@ L0:
 
 
         End If
+        Exit Sub
 
-' Errors after the On Error GoTo L0 land here and end the click silently.
+' Errors after the On Error GoTo L0 land here, and the click ends with their message.
 L0:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation)
     End Sub
 	''' <summary>
 	''' Existing-file options hide the new-file frames. Their settings come from fld03.dna instead.

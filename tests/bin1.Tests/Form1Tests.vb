@@ -33,13 +33,9 @@ Public Class Form1Tests
     End Sub
 
     Private Shared Sub PickAndConvert()
-        Dim a As New Answerer() With {.OnDialog = Sub(d)
-                                                      d.DialogResult = DialogResult.OK
-                                                      d.Close()
-                                                  End Sub}
+        Dim a As New Answerer() With {.OnDialog = Sub(d) AnswerFile(d, Path.Combine(Environment.CurrentDirectory, "run1.dat"))}
         Dim f As New bin1.Form1()
         f.Show()
-        f.OpenFileDialog1.FileName = Path.Combine(Environment.CurrentDirectory, "run1.dat")
         f.btnOpen.PerformClick()
         f.Button1.PerformClick()
     End Sub
