@@ -45,7 +45,7 @@ Friend Class FrmSaveAs
 			ua = 31
 			pipe03(ua, ret)
 			' A ret of 999 means no process links exist, so the main window is shown instead.
-			If ret = 999 Then Beep() : MsgBox("No Process Links Available for Editing", 48) : kko = 0 : FrmPipe.Show() : GoTo ok32
+			If ret = 999 Then Beep() : MsgBox("No Process Links Available for Editing", MsgBoxStyle.Exclamation) : kko = 0 : FrmPipe.Show() : GoTo ok32
 			
             kko = 31 : frmeditorw.Show()
             GoTo ok32
@@ -102,7 +102,7 @@ ok32:
             
             ua = 31
             pipe03(ua, ret)
-            If ret = 999 Then Beep() : MsgBox("No Process Links Available for Editing", 48) : kko = 0 : FrmPipe.Show() : GoTo ok32
+            If ret = 999 Then Beep() : MsgBox("No Process Links Available for Editing", MsgBoxStyle.Exclamation) : kko = 0 : FrmPipe.Show() : GoTo ok32
 			
             kko = 31 : frmeditorw.Show()
             GoTo ok32
@@ -116,6 +116,6 @@ ok32:
 ok32: 
 		Exit Sub
 no_file: 
-		MsgBox("Unable to save file: " & Err.Description, 48)
+		MsgBox("Unable to save file: " & Err.Description, MsgBoxStyle.Exclamation)
 	End Sub
 End Class

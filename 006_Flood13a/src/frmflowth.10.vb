@@ -31,7 +31,7 @@ Partial Friend Class frmflowth
                 ' Style 48 shows the exclamation icon. The box keeps its text and focus, so the
                 ' user can correct the value and press Enter again. The message quotes the same
                 ' lower bound the check used.
-                MsgBox("Please enter basin volume in range [" & bvol(31) & " to 99999.]", 48)
+                MsgBox("Please enter basin volume in range [" & bvol(31) & " to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 ' The value is stored only after both checks pass. A refused entry leaves whatever
                 ' bvol(32) held before.
@@ -67,7 +67,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin depth in range [" & bdepth(32) & " to 1000.]", 48)
+                MsgBox("Please enter basin depth in range [" & bdepth(32) & " to 1000.]", MsgBoxStyle.Exclamation)
             Else
                 ' bdepth(33) becomes the lower bound for the next depth box, Text100.
                 bdepth(33) = CDbl(Text97.Text)
@@ -98,7 +98,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin outflow in range [0. to 99999.]", 48)
+                MsgBox("Please enter basin outflow in range [0. to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 ' Outflow shares index 33 with the depth stored just before it, not with the
                 ' volume box that opened the row.
@@ -131,7 +131,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin volume in range [" & bvol(32) & " to 99999.]", 48)
+                MsgBox("Please enter basin volume in range [" & bvol(32) & " to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 ' bvol(33) becomes the lower bound for the next volume box, Text102.
                 bvol(33) = CDbl(Text99.Text)
@@ -158,7 +158,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin depth in range [" & bdepth(33) & " to 1000.]", 48)
+                MsgBox("Please enter basin depth in range [" & bdepth(33) & " to 1000.]", MsgBoxStyle.Exclamation)
             Else
                 bdepth(34) = CDbl(Text100.Text)
                 Text101.Focus()
@@ -182,7 +182,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin outflow in range [0. to 99999.]", 48)
+                MsgBox("Please enter basin outflow in range [0. to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 bout(34) = CDbl(Text101.Text)
                 Text102.Focus()
@@ -208,7 +208,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin volume in range [" & bvol(33) & " to 99999.]", 48)
+                MsgBox("Please enter basin volume in range [" & bvol(33) & " to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 bvol(34) = CDbl(Text102.Text)
                 Text103.Focus()
@@ -232,7 +232,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin depth in range [" & bdepth(34) & " to 1000.]", 48)
+                MsgBox("Please enter basin depth in range [" & bdepth(34) & " to 1000.]", MsgBoxStyle.Exclamation)
             Else
                 bdepth(35) = CDbl(Text103.Text)
                 Text104.Focus()
@@ -256,7 +256,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin outflow in range [0. to 99999.]", 48)
+                MsgBox("Please enter basin outflow in range [0. to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 bout(35) = CDbl(Text104.Text)
                 Text105.Focus()
@@ -280,7 +280,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin volume in range [" & bvol(34) & " to 99999.]", 48)
+                MsgBox("Please enter basin volume in range [" & bvol(34) & " to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 bvol(35) = CDbl(Text105.Text)
                 Text106.Focus()
@@ -304,7 +304,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin depth in range [" & bdepth(35) & " to 1000.]", 48)
+                MsgBox("Please enter basin depth in range [" & bdepth(35) & " to 1000.]", MsgBoxStyle.Exclamation)
             Else
                 bdepth(36) = CDbl(Text106.Text)
                 Text107.Focus()
@@ -328,7 +328,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin outflow in range [0. to 99999.]", 48)
+                MsgBox("Please enter basin outflow in range [0. to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 bout(36) = CDbl(Text107.Text)
                 Text108.Focus()
@@ -352,7 +352,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin volume in range [" & bvol(35) & " to 99999.]", 48)
+                MsgBox("Please enter basin volume in range [" & bvol(35) & " to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 bvol(36) = CDbl(Text108.Text)
                 Text109.Focus()
@@ -376,7 +376,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin depth in range [" & bdepth(36) & " to 1000.]", 48)
+                MsgBox("Please enter basin depth in range [" & bdepth(36) & " to 1000.]", MsgBoxStyle.Exclamation)
             Else
                 bdepth(37) = CDbl(Text109.Text)
                 Text110.Focus()
@@ -400,7 +400,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin outflow in range [0. to 99999.]", 48)
+                MsgBox("Please enter basin outflow in range [0. to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 bout(37) = CDbl(Text110.Text)
                 Text111.Focus()
@@ -424,7 +424,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin volume in range [" & bvol(36) & " to 99999.]", 48)
+                MsgBox("Please enter basin volume in range [" & bvol(36) & " to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 bvol(37) = CDbl(Text111.Text)
                 Text112.Focus()
@@ -448,7 +448,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin depth in range [" & bdepth(37) & " to 1000.]", 48)
+                MsgBox("Please enter basin depth in range [" & bdepth(37) & " to 1000.]", MsgBoxStyle.Exclamation)
             Else
                 bdepth(38) = CDbl(Text112.Text)
                 Text113.Focus()
@@ -472,7 +472,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin outflow in range [0. to 99999.]", 48)
+                MsgBox("Please enter basin outflow in range [0. to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 bout(38) = CDbl(Text113.Text)
                 Text114.Focus()
@@ -496,7 +496,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin volume in range [" & bvol(37) & " to 99999.]", 48)
+                MsgBox("Please enter basin volume in range [" & bvol(37) & " to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 bvol(38) = CDbl(Text114.Text)
                 Text115.Focus()
@@ -520,7 +520,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin depth in range [" & bdepth(38) & " to 1000.]", 48)
+                MsgBox("Please enter basin depth in range [" & bdepth(38) & " to 1000.]", MsgBoxStyle.Exclamation)
             Else
                 bdepth(39) = CDbl(Text115.Text)
                 Text116.Focus()
@@ -544,7 +544,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin outflow in range [0. to 99999.]", 48)
+                MsgBox("Please enter basin outflow in range [0. to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 bout(39) = CDbl(Text116.Text)
                 Text117.Focus()
@@ -572,7 +572,7 @@ Partial Friend Class frmflowth
             End If
             If Cancel Then
                 Beep()
-                MsgBox("Please enter basin volume in range [" & bvol(38) & " to 99999.]", 48)
+                MsgBox("Please enter basin volume in range [" & bvol(38) & " to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 bvol(39) = CDbl(Text117.Text)
                 Text118.Focus()

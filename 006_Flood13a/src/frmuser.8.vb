@@ -74,7 +74,7 @@ Partial Friend Class frmuser
                 nn = nn + 1
                 Beep()
                 ' 48 is the Exclamation style, the same as the flow-rate warnings.
-                MsgBox("Please enter interval number in range [" & nn & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & nn & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 ' Stored only after passing the check, so the next interval handler reads a bound
                 ' that already satisfies the ordering.
@@ -139,7 +139,7 @@ Partial Friend Class frmuser
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & nn & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & nn & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(10) = CDbl(txtint10.Text)
                 txtf10.Focus()
@@ -201,7 +201,7 @@ Partial Friend Class frmuser
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & nn & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & nn & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(11) = CDbl(txtint11.Text)
                 txtf11.Focus()
@@ -263,7 +263,7 @@ Partial Friend Class frmuser
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & nn & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & nn & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(12) = CDbl(txtint12.Text)
                 txtf12.Focus()
@@ -325,7 +325,7 @@ Partial Friend Class frmuser
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & nn & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & nn & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(13) = CDbl(txtint13.Text)
                 txtf13.Focus()
@@ -387,7 +387,7 @@ Partial Friend Class frmuser
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & nn & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & nn & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(14) = CDbl(txtint14.Text)
                 Txtf14.Focus()
@@ -449,7 +449,7 @@ Partial Friend Class frmuser
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & nn & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & nn & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(15) = CDbl(txtint15.Text)
                 txtf15.Focus()
@@ -511,7 +511,7 @@ Partial Friend Class frmuser
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & nn & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & nn & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(16) = CDbl(txtint16.Text)
                 txtf16.Focus()
@@ -573,7 +573,7 @@ Partial Friend Class frmuser
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & nn & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & nn & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(17) = CDbl(txtint17.Text)
                 txtf17.Focus()
@@ -635,7 +635,7 @@ Partial Friend Class frmuser
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & nn & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & nn & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(18) = CDbl(txtint18.Text)
                 txtf18.Focus()
@@ -698,7 +698,7 @@ Partial Friend Class frmuser
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & nn & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & nn & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(19) = CDbl(txtint19.Text)
                 txtf19.Focus()

@@ -19,7 +19,7 @@ Partial Friend Class frmuser1
             If Cancel Then
                 Beep()
                 ' Style 48 shows the message with an exclamation icon.
-                MsgBox("Please enter flow rate in range [0. to 99999.]", 48)
+                MsgBox("Please enter flow rate in range [0. to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 ' Nothing is stored until the text passes both checks, so userf(70) keeps its
                 ' earlier value after a rejected entry.
@@ -50,7 +50,7 @@ Partial Friend Class frmuser1
                 ' passes. For example, with 74 stored before, the message reads "75 to 440".
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(71) = CDbl(txtint21.Text)
                 txtf21.Focus()
@@ -70,7 +70,7 @@ Partial Friend Class frmuser1
             If Not IsNumeric(txtf21.Text) Then Cancel = 1 Else If CDbl(txtf21.Text) < 0 Or CDbl(txtf21.Text) > 99999 Then Cancel = 1
             If Cancel Then
                 Beep()
-                MsgBox("Please enter flow rate in range [0. to 99999.]", 48)
+                MsgBox("Please enter flow rate in range [0. to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 userf(71) = CDbl(txtf21.Text)
                 txtint22.Focus()
@@ -92,7 +92,7 @@ Partial Friend Class frmuser1
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(72) = CDbl(txtint22.Text)
                 txtf22.Focus()
@@ -111,7 +111,7 @@ Partial Friend Class frmuser1
             If Not IsNumeric(txtf22.Text) Then Cancel = 1 Else If CDbl(txtf22.Text) < 0 Or CDbl(txtf22.Text) > 99999 Then Cancel = 1
             If Cancel Then
                 Beep()
-                MsgBox("Please enter flow rate in range [0. to 99999.]", 48)
+                MsgBox("Please enter flow rate in range [0. to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 userf(72) = CDbl(txtf22.Text)
                 txtint23.Focus()
@@ -133,7 +133,7 @@ Partial Friend Class frmuser1
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(73) = CDbl(txtint23.Text)
                 txtf23.Focus()
@@ -152,7 +152,7 @@ Partial Friend Class frmuser1
             If Not IsNumeric(txtf23.Text) Then Cancel = 1 Else If CDbl(txtf23.Text) < 0 Or CDbl(txtf23.Text) > 99999 Then Cancel = 1
             If Cancel Then
                 Beep()
-                MsgBox("Please enter flow rate in range [0. to 99999.]", 48)
+                MsgBox("Please enter flow rate in range [0. to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 userf(73) = CDbl(txtf23.Text)
                 txtint24.Focus()
@@ -174,7 +174,7 @@ Partial Friend Class frmuser1
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(74) = CDbl(txtint24.Text)
                 txtf24.Focus()
@@ -193,7 +193,7 @@ Partial Friend Class frmuser1
             If Not IsNumeric(txtf24.Text) Then Cancel = 1 Else If CDbl(txtf24.Text) < 0 Or CDbl(txtf24.Text) > 99999 Then Cancel = 1
             If Cancel Then
                 Beep()
-                MsgBox("Please enter flow rate in range [0. to 99999.]", 48)
+                MsgBox("Please enter flow rate in range [0. to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 userf(74) = CDbl(txtf24.Text)
                 txtint25.Focus()
@@ -215,7 +215,7 @@ Partial Friend Class frmuser1
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(75) = CDbl(txtint25.Text)
                 txtf25.Focus()
@@ -234,7 +234,7 @@ Partial Friend Class frmuser1
             If Not IsNumeric(txtf25.Text) Then Cancel = 1 Else If CDbl(txtf25.Text) < 0 Or CDbl(txtf25.Text) > 99999 Then Cancel = 1
             If Cancel Then
                 Beep()
-                MsgBox("Please enter flow rate in range [0. to 99999.]", 48)
+                MsgBox("Please enter flow rate in range [0. to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 userf(75) = CDbl(txtf25.Text)
                 txtint26.Focus()
@@ -256,7 +256,7 @@ Partial Friend Class frmuser1
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(76) = CDbl(txtint26.Text)
                 txtf26.Focus()
@@ -275,7 +275,7 @@ Partial Friend Class frmuser1
             If Not IsNumeric(txtf26.Text) Then Cancel = 1 Else If CDbl(txtf26.Text) < 0 Or CDbl(txtf26.Text) > 99999 Then Cancel = 1
             If Cancel Then
                 Beep()
-                MsgBox("Please enter flow rate in range [0. to 99999.]", 48)
+                MsgBox("Please enter flow rate in range [0. to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 userf(76) = CDbl(txtf26.Text)
                 txtint27.Focus()
@@ -297,7 +297,7 @@ Partial Friend Class frmuser1
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(77) = CDbl(txtint27.Text)
                 txtf27.Focus()
@@ -316,7 +316,7 @@ Partial Friend Class frmuser1
             If Not IsNumeric(txtf27.Text) Then Cancel = 1 Else If CDbl(txtf27.Text) < 0 Or CDbl(txtf27.Text) > 99999 Then Cancel = 1
             If Cancel Then
                 Beep()
-                MsgBox("Please enter flow rate in range [0. to 99999.]", 48)
+                MsgBox("Please enter flow rate in range [0. to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 userf(77) = CDbl(txtf27.Text)
                 txtint28.Focus()
@@ -338,7 +338,7 @@ Partial Friend Class frmuser1
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(78) = CDbl(txtint28.Text)
                 txtf28.Focus()
@@ -357,7 +357,7 @@ Partial Friend Class frmuser1
             If Not IsNumeric(txtf28.Text) Then Cancel = 1 Else If CDbl(txtf28.Text) < 0 Or CDbl(txtf28.Text) > 99999 Then Cancel = 1
             If Cancel Then
                 Beep()
-                MsgBox("Please enter flow rate in range [0. to 99999.]", 48)
+                MsgBox("Please enter flow rate in range [0. to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 userf(78) = CDbl(txtf28.Text)
                 txtint29.Focus()
@@ -379,7 +379,7 @@ Partial Friend Class frmuser1
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(79) = CDbl(txtint29.Text)
                 txtf29.Focus()
@@ -398,7 +398,7 @@ Partial Friend Class frmuser1
             If Not IsNumeric(txtf29.Text) Then Cancel = 1 Else If CDbl(txtf29.Text) < 0 Or CDbl(txtf29.Text) > 99999 Then Cancel = 1
             If Cancel Then
                 Beep()
-                MsgBox("Please enter flow rate in range [0. to 99999.]", 48)
+                MsgBox("Please enter flow rate in range [0. to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 userf(79) = CDbl(txtf29.Text)
                 txtint30.Focus()
@@ -420,7 +420,7 @@ Partial Friend Class frmuser1
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(80) = CDbl(txtint30.Text)
                 txtf30.Focus()
@@ -439,7 +439,7 @@ Partial Friend Class frmuser1
             If Not IsNumeric(txtf30.Text) Then Cancel = 1 Else If CDbl(txtf30.Text) < 0 Or CDbl(txtf30.Text) > 99999 Then Cancel = 1
             If Cancel Then
                 Beep()
-                MsgBox("Please enter flow rate in range [0. to 99999.]", 48)
+                MsgBox("Please enter flow rate in range [0. to 99999.]", MsgBoxStyle.Exclamation)
             Else
                 userf(80) = CDbl(txtf30.Text)
                 txtint31.Focus()
@@ -461,7 +461,7 @@ Partial Friend Class frmuser1
             If Cancel Then
                 nn = nn + 1
                 Beep()
-                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", 48)
+                MsgBox("Please enter interval number in range [" & CStr(nn) & " to 440]", MsgBoxStyle.Exclamation)
             Else
                 useri(81) = CDbl(txtint31.Text)
                 txtf31.Focus()
