@@ -72,7 +72,7 @@ Module Module1
         ' FileExists2 returns 1 only for a file with content, so an empty report is treated like a
         ' missing one.
         If RCode > 0 Then
-            Shell(wordpath & "wordpad " & FileName, 1)
+            Shell(wordpath & "wordpad " & FileName, AppWinStyle.NormalFocus)
         Else
             MsgBox("Error locating results file [" & FileName & "].  Please contact Fabrikam Support.")
         End If

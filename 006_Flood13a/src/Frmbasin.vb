@@ -49,7 +49,7 @@ Friend Class Frmbasin
 			Me.Close()
 			Funcnum = 33
 			FLD03(Funcnum, Status)
-			Shell(wordpath & "wordpad " & g_path & "1234.tmp", 1)
+			Shell(wordpath & "wordpad " & g_path & "1234.tmp", AppWinStyle.NormalFocus)
 		End If
 	End Sub
 

@@ -40,7 +40,7 @@ Friend Class frmglb2
 		kk1 = 33
 		Call FLD03(kk1, kk2)
 		' This opens a fixed temporary file in WordPad, with wordpath put in front of the command.
-		Shell(wordpath & "wordpad " & g_path & "1234.tmp", 1)
+		Shell(wordpath & "wordpad " & g_path & "1234.tmp", AppWinStyle.NormalFocus)
 	End Sub
 
 

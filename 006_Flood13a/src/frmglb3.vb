@@ -35,7 +35,7 @@ Partial Friend Class frmglb3
 		Me.Close()
 		kk1 = 33
 		FLD03(kk1, kk2)
-		Shell(wordpath & "wordpad " & g_path & "1234.tmp", 1)
+		Shell(wordpath & "wordpad " & g_path & "1234.tmp", AppWinStyle.NormalFocus)
 	End Sub
 	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
 		Me.Close()

@@ -233,7 +233,7 @@ Friend Class frmHelp
 		Dim r As Object
 		
 		' Style 2 starts iweb minimized with focus, as the web button does.
-		r = Shell(rensaviaPath & ratscxPath & "iweb.exe www.bookpress.example/RENSAVIA/indexnoflash.html", 2)
+		r = Shell(rensaviaPath & ratscxPath & "iweb.exe www.bookpress.example/RENSAVIA/indexnoflash.html", AppWinStyle.MinimizedFocus)
 		
 	End Sub
 	

@@ -102,7 +102,7 @@ AESerror:
                 If CBIInstalled = 0 Then
                     Message1()
                 ElseIf CBIInstalled = 1 Then
-                    fname = Shell(rensaviaPath & ratscxPath & "ratcbi13.exe", 1)
+                    fname = Shell(rensaviaPath & ratscxPath & "ratcbi13.exe", AppWinStyle.NormalFocus)
                 End If
 
         End Select
@@ -148,7 +148,7 @@ AESerror:
                 ElseIf CH1Installed = 1 Then
                     ' Windows accepts both "/" and "\" as path separators, so the mixed forms in
                     ' these paths resolve the same way.
-                    fname = Shell(rensaviaPath & "hydrosft/ch1/CH113.exe", 1)
+                    fname = Shell(rensaviaPath & "hydrosft/ch1/CH113.exe", AppWinStyle.NormalFocus)
                 End If
 
         End Select
@@ -191,7 +191,7 @@ AESerror:
                 If COSTInstalled = 0 Then
                     Message1()
                 ElseIf COSTInstalled = 1 Then
-                    fname = Shell(rensaviaPath & "hydrosft\ratscx\ratcst13.exe", 1)
+                    fname = Shell(rensaviaPath & "hydrosft\ratscx\ratcst13.exe", AppWinStyle.NormalFocus)
                 End If
 
         End Select
@@ -229,7 +229,7 @@ AESerror:
                 If FLOODSC5Installed = 0 Then
                     Message1()
                 ElseIf FLOODSC5Installed = 1 Then
-                    fname = Shell(rensaviaPath & "hydrosft\floodx\floodscx.exe", 1)
+                    fname = Shell(rensaviaPath & "hydrosft\floodx\floodscx.exe", AppWinStyle.NormalFocus)
                 End If
         End Select
     End Sub
@@ -321,7 +321,7 @@ AESerror:
                 If HELE1Installed = 0 Then
                     Message1()
                 ElseIf HELE1Installed = 1 Then
-                    fname = Shell(rensaviaPath & "hydrosft/hele1/hele113.exe", 1)
+                    fname = Shell(rensaviaPath & "hydrosft/hele1/hele113.exe", AppWinStyle.NormalFocus)
                 End If
 
         End Select
@@ -364,7 +364,7 @@ AESerror:
                 If HELE2Installed = 0 Then
                     Message1()
                 ElseIf HELE2Installed = 1 Then
-                    fname = Shell(rensaviaPath & "hydrosft/hele2/hele213.exe", 1)
+                    fname = Shell(rensaviaPath & "hydrosft/hele2/hele213.exe", AppWinStyle.NormalFocus)
                 End If
 
         End Select
@@ -437,7 +437,7 @@ AESerror:
                 If PIPEFLOWInstalled = 0 Then
                     Message1()
                 ElseIf PIPEFLOWInstalled = 1 Then
-                    fname = Shell(rensaviaPath & "hydrosft/pipeflow/pipeflow.exe", 1)
+                    fname = Shell(rensaviaPath & "hydrosft/pipeflow/pipeflow.exe", AppWinStyle.NormalFocus)
                 End If
         End Select
     End Sub
@@ -478,7 +478,7 @@ AESerror:
                 If PLMInstalled = 0 Then
                     Message1()
                 ElseIf PLMInstalled = 1 Then
-                    fname = Shell(rensaviaPath & ratscxPath & "plm13.exe", 1)
+                    fname = Shell(rensaviaPath & ratscxPath & "plm13.exe", AppWinStyle.NormalFocus)
                 End If
 
         End Select
@@ -518,7 +518,7 @@ AESerror:
                 ElseIf RATSC5Installed = 1 Then
                     ' Window style 3 is AppWinStyle.MaximizedFocus, so RATSCx opens maximized,
                     ' unlike the other modules, which use 1 (normal).
-                    fname = Shell(rensaviaPath & ratscxPath & "ratscx.exe", 3)
+                    fname = Shell(rensaviaPath & ratscxPath & "ratscx.exe", AppWinStyle.MaximizedFocus)
                 End If
         End Select
     End Sub
@@ -561,7 +561,7 @@ AESerror:
                 If SCHEMEInstalled = 0 Then
                     Message1()
                 ElseIf SCHEMEInstalled = 1 Then
-                    fname = Shell(rensaviaPath & ratscxPath & "ratsch13.exe", 1)
+                    fname = Shell(rensaviaPath & ratscxPath & "ratsch13.exe", AppWinStyle.NormalFocus)
                 End If
 
         End Select

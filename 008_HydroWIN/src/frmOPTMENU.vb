@@ -46,7 +46,7 @@ Friend Class frmOPTMENU
 	Private Sub LaunchEXE(ByVal strProgramName As String)
 		Dim pid As Integer
 		Dim sStart As String
-		pid = Shell(strProgramName, 3)
+		pid = Shell(strProgramName, AppWinStyle.MaximizedFocus)
 		If pid <> 0 Then
 			sStart = CStr(Now)
 			WaitForTerm1(pid)
@@ -245,7 +245,7 @@ FileName: Fname = InputBox("Please enter a default path for this MPD", "SIMS Pat
                 FileClose(Fnum)
                 ' Shell returns without waiting, so the status files below are written while
                 ' rppro13.exe may still be running.
-                Ans = Shell((rensaviaPath & ratscxPath & "rppro13.exe"), 1)
+                Ans = Shell((rensaviaPath & ratscxPath & "rppro13.exe"), AppWinStyle.NormalFocus)
                 ' NewList reads place, so the order matters here. The per-study file and the list
                 ' both record 2 (BASELINE ADOPTED) before place is reset to 0 for the global
                 ' STATUS.TXT.
@@ -326,7 +326,7 @@ FileName: Fname = InputBox("Please enter a default path for this MPD", "SIMS Pat
                     PrintLine(Fnum, "00000.00000")
                 Next 
                 FileClose(Fnum)
-                Ans = Shell((rensaviaPath & ratscxPath & "rppro13.exe"), 1)
+                Ans = Shell((rensaviaPath & ratscxPath & "rppro13.exe"), AppWinStyle.NormalFocus)
             ElseIf opt2.Checked = True Then 
                 Fnum = FreeFile()
                 Fname = (rensaviaPath & ratscxPath & "AESCOM.DAT")
@@ -339,7 +339,7 @@ FileName: Fname = InputBox("Please enter a default path for this MPD", "SIMS Pat
                     PrintLine(Fnum, "00000.00000")
                 Next 
                 FileClose(Fnum)
-                Ans = Shell((rensaviaPath & ratscxPath & "rppro13.exe"), 1)
+                Ans = Shell((rensaviaPath & ratscxPath & "rppro13.exe"), AppWinStyle.NormalFocus)
                 ' Rejection sends place back to the stage before the scenario: 0 after creation, 2
                 ' (baseline) after maintenance. Any other IdeasMode leaves place unchanged.
                 If IdeasMode = 0 Then
@@ -436,7 +436,7 @@ FileName: Fname = InputBox("Please enter a default path for this MPD", "SIMS Pat
                     PrintLine(Fnum, "00000.00000")
                 Next 
                 FileClose(Fnum)
-                Ans = Shell((rensaviaPath & ratscxPath & "rppro13.exe"), 1)
+                Ans = Shell((rensaviaPath & ratscxPath & "rppro13.exe"), AppWinStyle.NormalFocus)
                 MsgBox("The SUBSET PROCEDURE is finished.")
                 Me.Text = "Data Base Manager"
             End If

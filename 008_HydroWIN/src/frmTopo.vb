@@ -121,7 +121,7 @@ Friend Class frmTopo
 
         ' With Wait False, Shell returns the process ID at once. Style 3 is maximized with focus.
         ' If Shell raises an error, pid stays 0 and no wait happens.
-        pid = Shell(strProgramName, 3, False)
+        pid = Shell(strProgramName, AppWinStyle.MaximizedFocus, False)
         If Err.Number Then
             msg = "Error:" & CStr(Err.Number) & ":" & Err.Description
             msg = msg & Chr(13) & Chr(10) & "file=" & strProgramName
