@@ -38,13 +38,9 @@ Friend Class Frmwspg
             fnum = FreeFile()
             fname = banfile
             FileOpen(fnum, fname, OpenMode.Input)
-            Dim tmp As String
-            tmp = LineInput(fnum)
-            TxtLine1.Text = tmp
-            tmp = LineInput(fnum)
-            TxtLine2.Text = tmp
-            tmp = LineInput(fnum)
-            TxtLine3.Text = tmp
+            TxtLine1.Text = LineInput(fnum)
+            TxtLine2.Text = LineInput(fnum)
+            TxtLine3.Text = LineInput(fnum)
             FileClose(fnum)
         End If
     End Sub
