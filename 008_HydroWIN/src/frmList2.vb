@@ -7,7 +7,7 @@ Friend Class frmList2
 	
 	''' <summary>
 	''' Overwrites AESCOM.DAT with XX and IdeasMode, plus ten more lines only when IdeasMode is 0.
-	''' Callers set SoFunky first.
+	''' Callers set HydraulicsProgram first.
 	''' </summary>
 	Private Sub MakeAESCOM()
 		Dim X
@@ -19,11 +19,11 @@ Friend Class frmList2
         If IdeasMode = 0 Then
             PrintLine(62, "0.0")
             ' Codes 1 to 3 follow the list item chosen; any other value writes 0.0.
-            If SoFunky = 1 Then
+            If HydraulicsProgram = 1 Then
                 PrintLine(62, "1.0")
-            ElseIf SoFunky = 2 Then
+            ElseIf HydraulicsProgram = 2 Then
                 PrintLine(62, "2.0")
-            ElseIf SoFunky = 3 Then
+            ElseIf HydraulicsProgram = 3 Then
                 PrintLine(62, "3.0")
             Else
                 PrintLine(62, "0.0")
@@ -57,7 +57,7 @@ Friend Class frmList2
     Private Sub List1_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles List1.DoubleClick
         Dim A
         If List1.GetSelected(0) = True Then
-            SoFunky = 1
+            HydraulicsProgram = 1
 
             ' The file is written and closed before Shell, which starts the program without
             ' waiting for it.
@@ -65,14 +65,14 @@ Friend Class frmList2
             A = Shell(rensaviaPath & ratscxPath & "rwspg13.exe", AppWinStyle.NormalFocus)
             Me.Close()
         ElseIf List1.GetSelected(1) = True Then
-            SoFunky = 2
+            HydraulicsProgram = 2
 
             MakeAESCOM()
             A = Shell(rensaviaPath & ratscxPath & "rwspg113.exe", AppWinStyle.NormalFocus)
             Me.Close()
         ElseIf List1.GetSelected(2) = True Then
             ' This branch writes the file but launches nothing and leaves the form open.
-            SoFunky = 3
+            HydraulicsProgram = 3
             MakeAESCOM()
             MsgBox("Warning: This Option Only Creates a Hydraulics Program File.  It Does NOT Connect to the Next Logic Button.", MsgBoxStyle.Information)
         End If

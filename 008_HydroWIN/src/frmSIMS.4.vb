@@ -10,7 +10,7 @@ Partial Friend Class frmSIMS
 
     Private Sub cmdbutton05_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdButton05.Click
 
-        Dim doo, pirate, teamanswer, reset As Object
+        Dim title, question, buttons, answer As Object
 
         ' Any runtime error in this handler ends at foofaw with the data-file message. This
         ' includes Image.FromFile on a missing bitmap or a failed launch. Any step and grey state
@@ -43,17 +43,17 @@ Partial Friend Class frmSIMS
             grey11()
 
             If IdeasMode = 1 Then
-                doo = "HydroWIN"
-                pirate = "Do YOU Wish to Change POST-PROCESSOR Decision Parameters?"
+                title = "HydroWIN"
+                question = "Do YOU Wish to Change POST-PROCESSOR Decision Parameters?"
                 ' 36 is Yes/No buttons with the question icon, and 256 makes No the default, so
                 ' pressing Enter declines. MsgBox returns 6 for Yes and 7 for No.
-                teamanswer = 36 + 256
-                reset = MsgBox(pirate, teamanswer, doo)
+                buttons = 36 + 256
+                answer = MsgBox(question, buttons, title)
                 ' No (7) sets shortcut to 0 and Yes (6) sets it to 1. Outside IdeasMode 1 it is
                 ' always 1. It is set before MakeAESCOM and the launch.
-                If reset = 7 Then
+                If answer = 7 Then
                     shortcut = 0
-                ElseIf reset = 6 Then
+                ElseIf answer = 6 Then
                     shortcut = 1
                 End If
             Else
@@ -132,7 +132,7 @@ foofaw:
 
     Private Sub cmdButton11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdButton11.Click
 
-        Dim doo, pirate, teamanswer, reset As Object
+        Dim title, question, buttons, answer As Object
         Dim stty As Integer
 
         On Error GoTo foofaw
@@ -163,11 +163,11 @@ foofaw:
             ' Yes runs the program and the result is then checked. No keeps the current values and
             ' marks the step done as it stands.
             If IdeasMode = 1 Then
-                doo = "HydroWIN"
-                pirate = "Do YOU Wish to Change the ""Friction Slope"" Values?"
-                teamanswer = 36 + 256
-                reset = MsgBox(pirate, teamanswer, doo)
-                If reset = 6 Then
+                title = "HydroWIN"
+                question = "Do YOU Wish to Change the ""Friction Slope"" Values?"
+                buttons = 36 + 256
+                answer = MsgBox(question, buttons, title)
+                If answer = 6 Then
                     MakeAESCOM()
                     LaunchEXE(rensaviaPath & ratscxPath & "rppro13.exe")
                 Else
@@ -245,7 +245,7 @@ foofaw:
 
     Private Sub cmdButton12_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdButton12.Click
 
-        Dim doo, pirate, teamanswer, reset As Object
+        Dim title, question, buttons, answer As Object
         Dim stty As Integer
 
         On Error GoTo foofaw
@@ -276,11 +276,11 @@ foofaw:
             grey13()
 
             If IdeasMode = 1 Then
-                doo = "HydroWIN"
-                pirate = "Do YOU Wish to Change the Existing Primary Element Flow Capacities?"
-                teamanswer = 36 + 256
-                reset = MsgBox(pirate, teamanswer, doo)
-                If reset = 6 Then
+                title = "HydroWIN"
+                question = "Do YOU Wish to Change the Existing Primary Element Flow Capacities?"
+                buttons = 36 + 256
+                answer = MsgBox(question, buttons, title)
+                If answer = 6 Then
                     MakeAESCOM()
                     LaunchEXE(rensaviaPath & ratscxPath & "rppro13.exe")
                 Else
@@ -435,7 +435,7 @@ foofaw:
 
     Private Sub cmdButton14_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdButton14.Click
 
-        Dim doo, pirate, teamanswer, reset As Object
+        Dim title, question, buttons, answer As Object
         Dim stty As Integer
 
         On Error GoTo foofaw
@@ -466,11 +466,11 @@ foofaw:
             grey15()
 
             If IdeasMode = 1 Then
-                doo = "HydroWIN"
-                pirate = "Do YOU Wish to Change the Planning Primary Element TYPEs (e.g. box, pipe, channel, etc.)?"
-                teamanswer = 36 + 256
-                reset = MsgBox(pirate, teamanswer, doo)
-                If reset = 6 Then
+                title = "HydroWIN"
+                question = "Do YOU Wish to Change the Planning Primary Element TYPEs (e.g. box, pipe, channel, etc.)?"
+                buttons = 36 + 256
+                answer = MsgBox(question, buttons, title)
+                If answer = 6 Then
                     MakeAESCOM()
                     LaunchEXE(rensaviaPath & ratscxPath & "rppro13.exe")
                 Else
@@ -548,7 +548,7 @@ foofaw:
 
     Private Sub cmdbutton15_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdButton15.Click
 
-        Dim doo, pirate, teamanswer, reset As Object
+        Dim title, question, buttons, answer As Object
         Dim stty As Integer
 
         On Error GoTo foofaw
@@ -580,11 +580,11 @@ foofaw:
             grey21()
 
             If IdeasMode = 1 Then
-                doo = "HydroWIN"
-                pirate = "Do YOU Wish to Change the Planning Primary Element Sizings?"
-                teamanswer = 36 + 256
-                reset = MsgBox(pirate, teamanswer, doo)
-                If reset = 6 Then
+                title = "HydroWIN"
+                question = "Do YOU Wish to Change the Planning Primary Element Sizings?"
+                buttons = 36 + 256
+                answer = MsgBox(question, buttons, title)
+                If answer = 6 Then
                     MakeAESCOM()
                     LaunchEXE(rensaviaPath & ratscxPath & "rppro13.exe")
                 Else

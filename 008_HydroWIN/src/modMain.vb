@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 Module modMain
-    Public SoFunky As Short, NumFiles As Short, premature As Short, excitement As Short, happiness As Short, it As Short, ChangeParams As Short, UpdateGIS As Short, ChangeControl As Short
+    Public HydraulicsProgram As Short, NumFiles As Short, premature As Short, excitement As Short, happiness As Short, it As Short, ChangeParams As Short, UpdateGIS As Short, ChangeControl As Short
     Public MyPattern As String
     Public HowMany As Short, HowManyB As Short
     Public locator As Short, locatorB As Short, shortcut As Short
