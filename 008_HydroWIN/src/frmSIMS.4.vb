@@ -47,13 +47,13 @@ Partial Friend Class frmSIMS
                 question = "Do YOU Wish to Change POST-PROCESSOR Decision Parameters?"
                 ' 36 is Yes/No buttons with the question icon, and 256 makes No the default, so
                 ' pressing Enter declines. MsgBox returns 6 for Yes and 7 for No.
-                buttons = 36 + 256
+                buttons = MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2
                 answer = MsgBox(question, buttons, title)
                 ' No (7) sets shortcut to 0 and Yes (6) sets it to 1. Outside IdeasMode 1 it is
                 ' always 1. It is set before MakeAESCOM and the launch.
-                If answer = 7 Then
+                If answer = MsgBoxResult.No Then
                     shortcut = 0
-                ElseIf answer = 6 Then
+                ElseIf answer = MsgBoxResult.Yes Then
                     shortcut = 1
                 End If
             Else
@@ -165,9 +165,9 @@ foofaw:
             If IdeasMode = 1 Then
                 title = "HydroWIN"
                 question = "Do YOU Wish to Change the ""Friction Slope"" Values?"
-                buttons = 36 + 256
+                buttons = MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2
                 answer = MsgBox(question, buttons, title)
-                If answer = 6 Then
+                If answer = MsgBoxResult.Yes Then
                     MakeAESCOM()
                     LaunchEXE(rensaviaPath & ratscxPath & "rppro13.exe")
                 Else
@@ -278,9 +278,9 @@ foofaw:
             If IdeasMode = 1 Then
                 title = "HydroWIN"
                 question = "Do YOU Wish to Change the Existing Primary Element Flow Capacities?"
-                buttons = 36 + 256
+                buttons = MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2
                 answer = MsgBox(question, buttons, title)
-                If answer = 6 Then
+                If answer = MsgBoxResult.Yes Then
                     MakeAESCOM()
                     LaunchEXE(rensaviaPath & ratscxPath & "rppro13.exe")
                 Else
@@ -468,9 +468,9 @@ foofaw:
             If IdeasMode = 1 Then
                 title = "HydroWIN"
                 question = "Do YOU Wish to Change the Planning Primary Element TYPEs (e.g. box, pipe, channel, etc.)?"
-                buttons = 36 + 256
+                buttons = MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2
                 answer = MsgBox(question, buttons, title)
-                If answer = 6 Then
+                If answer = MsgBoxResult.Yes Then
                     MakeAESCOM()
                     LaunchEXE(rensaviaPath & ratscxPath & "rppro13.exe")
                 Else
@@ -582,9 +582,9 @@ foofaw:
             If IdeasMode = 1 Then
                 title = "HydroWIN"
                 question = "Do YOU Wish to Change the Planning Primary Element Sizings?"
-                buttons = 36 + 256
+                buttons = MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2
                 answer = MsgBox(question, buttons, title)
-                If answer = 6 Then
+                If answer = MsgBoxResult.Yes Then
                     MakeAESCOM()
                     LaunchEXE(rensaviaPath & ratscxPath & "rppro13.exe")
                 Else
@@ -661,8 +661,8 @@ foofaw:
 
     Private Sub cmdButton21_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdButton21.Click
 
-        Dim denyagain, sure, answer2 As Object
-        Dim wheretojump2 As Object
+        Dim title, question, buttons As Object
+        Dim answer As Object
 
         On Error GoTo foofaw
 
@@ -711,23 +711,23 @@ foofaw:
                 End If
 
             ElseIf IdeasMode = 1 Then
-                denyagain = "MAINTENANCE Sequence Shortcut Option"
-                sure = "Do YOU Wish to BYPASS Process Buttons 21 and 22?"
-                ' Same Yes/No with question icon and No as default (36 + 256). Enter therefore
+                title = "MAINTENANCE Sequence Shortcut Option"
+                question = "Do YOU Wish to BYPASS Process Buttons 21 and 22?"
+                ' Same Yes/No with question icon and No as default. Enter therefore
                 ' keeps the full sequence rather than bypassing.
-                answer2 = 36 + 256
-                wheretojump2 = MsgBox(sure, answer2, denyagain)
-                ' No (7) means the steps are not bypassed: the user is asked about the program
+                buttons = MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2
+                answer = MsgBox(question, buttons, title)
+                ' No means the steps are not bypassed: the user is asked about the program
                 ' controls and rwspg13.exe is run.
-                If wheretojump2 = 7 Then
+                If answer = MsgBoxResult.No Then
 
-                    denyagain = "MAINTENANCE Change Parameters Option"
-                    sure = "Do YOU Wish to CHANGE the Program Controls?"
-                    wheretojump2 = MsgBox(sure, answer2, denyagain)
-                    ' The Yes/No box returns only 6 or 7, so ChangeParams is always set here.
-                    If wheretojump2 = 7 Then
+                    title = "MAINTENANCE Change Parameters Option"
+                    question = "Do YOU Wish to CHANGE the Program Controls?"
+                    answer = MsgBox(question, buttons, title)
+                    ' The Yes/No box returns only Yes or No, so ChangeParams is always set here.
+                    If answer = MsgBoxResult.No Then
                         ChangeParams = 0
-                    ElseIf wheretojump2 = 6 Then
+                    ElseIf answer = MsgBoxResult.Yes Then
                         ChangeParams = 1
                     End If
 
