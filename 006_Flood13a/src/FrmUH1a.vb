@@ -65,12 +65,7 @@ Friend Class FrmUH1a
 			Case "Txtfx3" : Return FrmUH2.Range(t, fx1, 1.0#, "depth-area factor", fx3)
 			Case "Txtfx6" : Return FrmUH2.Range(t, fx3, 1.0#, "depth-area factor", fx6)
 			Case "Txtfx24" : Return FrmUH2.Range(t, fx6, 1.0#, "depth-area factor", fx24)
-			Case "Txtr5" : Return FrmUH2.Range(t, 0.01, FrmUH2.DepthTop(), "point rainfall", r5)
-			Case "Txtr30" : Return FrmUH2.Range(t, r5, FrmUH2.DepthTop(), "point rainfall", r30)
-			Case "Txtr1" : Return FrmUH2.Range(t, r30, FrmUH2.DepthTop(), "point rainfall", r1)
-			Case "Txtr3" : Return FrmUH2.Range(t, r1, FrmUH2.DepthTop(), "point rainfall", r3)
-			Case "Txtr6" : Return FrmUH2.Range(t, r3, FrmUH2.DepthTop(), "point rainfall", r6)
-			Case "Txtr24" : Return FrmUH2.Range(t, r6, FrmUH2.DepthTop(), "point rainfall", r24)
+			Case "Txtr5", "Txtr30", "Txtr1", "Txtr3", "Txtr6", "Txtr24" : Return FrmUH2.Rainfall(t, FrmUH2.DepthTop())
 		End Select
 	End Function
 

@@ -24,12 +24,7 @@ Friend Class FrmUH1c
 	''' <summary>Range check of one box; each depth and factor must be at least the one before.</summary>
 	Private Function Check(ByVal t As System.Windows.Forms.TextBox) As Boolean
 		Select Case t.Name
-			Case "Txtr5" : Return FrmUH2.Range(t, 0.01, 50.0#, "point rainfall", r5)
-			Case "Txtr30" : Return FrmUH2.Range(t, r5, 50.0#, "point rainfall", r30)
-			Case "Txtr1" : Return FrmUH2.Range(t, r30, 50.0#, "point rainfall", r1)
-			Case "Txtr3" : Return FrmUH2.Range(t, r1, 50.0#, "point rainfall", r3)
-			Case "Txtr6" : Return FrmUH2.Range(t, r3, 50.0#, "point rainfall", r6)
-			Case "Txtr24" : Return FrmUH2.Range(t, r6, 50.0#, "point rainfall", r24)
+			Case "Txtr5", "Txtr30", "Txtr1", "Txtr3", "Txtr6", "Txtr24" : Return FrmUH2.Rainfall(t, 50.0#)
 			Case "Txtfx5" : Return FrmUH2.Range(t, 0.001, 1.0#, "depth-area factor", fx5)
 			Case "Txtfx30" : Return FrmUH2.Range(t, fx5, 1.0#, "depth-area factor", fx30)
 			Case "Txtfx1" : Return FrmUH2.Range(t, fx30, 1.0#, "depth-area factor", fx1)

@@ -88,6 +88,18 @@ Friend Class FrmUH2
 		Return False
 	End Function
 
+	''' <summary>Range check of a point rainfall box, Txtr5 to Txtr24: each depth at least the one before, up to top.</summary>
+	Friend Shared Function Rainfall(ByVal t As System.Windows.Forms.TextBox, ByVal top As Double) As Boolean
+		Select Case t.Name
+			Case "Txtr5" : Return Range(t, 0.01, top, "point rainfall", r5)
+			Case "Txtr30" : Return Range(t, r5, top, "point rainfall", r30)
+			Case "Txtr1" : Return Range(t, r30, top, "point rainfall", r1)
+			Case "Txtr3" : Return Range(t, r1, top, "point rainfall", r3)
+			Case "Txtr6" : Return Range(t, r3, top, "point rainfall", r6)
+			Case "Txtr24" : Return Range(t, r6, top, "point rainfall", r24)
+		End Select
+	End Function
+
 	''' <summary>
 	''' Upper limit of the point rainfall depths a user types (xoc 1): 50 inches, or 50 * 25 mm in metric
 	''' units, as FrmUH2a takes its day depths; it converts only the county depths (xoc 2) to mm.

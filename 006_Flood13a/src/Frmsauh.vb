@@ -60,12 +60,7 @@ Friend Class Frmsauh
 			Case "Txtslp" : Return FrmUH2.Range(t, 0.01, 0.99, "low loss fraction", slp)
 			Case "Txttime1" : Return FrmUH2.Range(t, 0.0#, 36.0# * iday - 1.0#, "beginning time", time1)
 			Case "Txttime2" : Return FrmUH2.Range(t, time1, 180.0#, "ending time", time2)
-			Case "Txtr5" : Return FrmUH2.Range(t, 0.01, FrmUH2.DepthTop(), "point rainfall", r5)
-			Case "Txtr30" : Return FrmUH2.Range(t, r5, FrmUH2.DepthTop(), "point rainfall", r30)
-			Case "Txtr1" : Return FrmUH2.Range(t, r30, FrmUH2.DepthTop(), "point rainfall", r1)
-			Case "Txtr3" : Return FrmUH2.Range(t, r1, FrmUH2.DepthTop(), "point rainfall", r3)
-			Case "Txtr6" : Return FrmUH2.Range(t, r3, FrmUH2.DepthTop(), "point rainfall", r6)
-			Case "Txtr24" : Return FrmUH2.Range(t, r6, FrmUH2.DepthTop(), "point rainfall", r24)
+			Case "Txtr5", "Txtr30", "Txtr1", "Txtr3", "Txtr6", "Txtr24" : Return FrmUH2.Rainfall(t, FrmUH2.DepthTop())
 		End Select
 	End Function
 
