@@ -4,11 +4,9 @@ Imports VB = Microsoft.VisualBasic
 Imports Microsoft.VisualBasic.Compatibility
 Friend Class FrmSavenPrint
 	Inherits System.Windows.Forms.Form
-	Private saveFailed As Boolean
 	
     Private Sub cmmPrint_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmmPrint.Click
-        SaveInputFile()
-        If saveFailed Then Exit Sub
+        If Not SaveInputFile() Then Exit Sub
         Kbanout = 0
         'UPGRADE_WARNING: Unload was upgraded to Close and has a new behavior.
         FrmCH1.Close()
@@ -62,7 +60,8 @@ Friend Class FrmSavenPrint
 		End
 	End Sub
 	
-    Private Sub SaveInputFile()
+    ' False when the save raised an error (its message is shown); a cancelled dialog saves nothing and is not a failure.
+    Private Function SaveInputFile() As Boolean
 
         CommonDialog1.Filter = "CH1 Input Files (*.ch1)|*.ch1|" & "Dat(a) Files (*.dat)|*.dat|" & "All Files (*.*)|*.*"
         CommonDialog1.FilterIndex = 1
@@ -71,10 +70,10 @@ Friend Class FrmSavenPrint
 
         ' Copy results file into file name used by other programs, usually ch2.dat
         ' Open receiving file for output
-        saveFailed = False
+        SaveInputFile = True
         On Error GoTo CMDOK_err
 
-        If CommonDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then Exit Sub
+        If CommonDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then Exit Function
 
 
         ch1file = CommonDialog1.FileName
@@ -88,12 +87,12 @@ Friend Class FrmSavenPrint
         PrintLine(filenum, ch1file)
         FileClose(filenum)
         CH102(4, 0)
-        Exit Sub
+        Exit Function
 CMDOK_err:
-        saveFailed = True
+        SaveInputFile = False
         MsgBox(Err.Description, MsgBoxStyle.Exclamation)
 
-    End Sub
+    End Function
 
     ' Save the input data file only, do not save program or output tables
     Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
