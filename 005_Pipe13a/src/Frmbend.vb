@@ -40,7 +40,7 @@ Partial Friend Class Frmbend
 	Private Sub Frmbend_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		If Kauth <> 0 Then LableDemo.Visible = True
 		CarryOrEdit(txtq, txtd2, BacktoMain)
-		If kko <> 31 And xnt > 0 Then txtxn.Text = CStr(xnt)
+		If kko <> 31 And xnt > 0 Then txtxn.Text = CStr(xnt) : xn = xnt
 		UnitLabels(Me)
 		' Changing a link: every box shows the values Frmchange read back.
 		If kedit = 3 And kko = 31 Then

@@ -260,6 +260,9 @@ Friend Class Frmjunct
 		End If
 		If xnt > 0 Then txtxn1.Text = CStr(xnt)
 		If xnt > 0 Then txtxn2.Text = CStr(xnt)
+		' The two factors follow their boxes, except for a changed link, whose own factors refill
+		' the boxes below.
+		If xnt > 0 And Not (kedit = 3 And kko = 31) Then xn1 = xnt : xn2 = xnt
 
 		If UnitsValue = 0 Then
 			' Controls is indexed by each control's Name. Renaming one of these labels in the

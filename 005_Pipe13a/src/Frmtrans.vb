@@ -85,7 +85,7 @@ Partial Friend Class Frmtrans
 		End If
 		If xl < 1 Or xl > 1000 Then
 			txtxl.Text = ""
-			xl = 1
+			xl = 0
 			Ierr = 1
 		End If
 		If delta < 0 Or delta > 22.66 Then
@@ -228,10 +228,10 @@ Partial Friend Class Frmtrans
 			txtd2.TabStop = False
 			txtd2.ReadOnly = True
 			txtd2.ForeColor = System.Drawing.Color.Red
-			' xnt holds the last accepted friction factor, so both friction boxes start with the
-			' value entered last time.
-			If xnt > 0 Then txtxn1.Text = CStr(xnt)
-			If xnt > 0 Then txtxn2.Text = CStr(xnt)
+			' xnt holds the last accepted friction factor, so both friction boxes, and the two
+			' factors they stand for, start with the value entered last time.
+			If xnt > 0 Then txtxn1.Text = CStr(xnt) : xn1 = xnt
+			If xnt > 0 Then txtxn2.Text = CStr(xnt) : xn2 = xnt
 		End If
 		
 		' Only the unit labels change here; the limits follow UnitsValue in each check.

@@ -71,7 +71,7 @@ Public Class PipeTests
             Accept()
             Link("23", "24", "102", p().opt5)
             Dim j As Frmjunct = Forms.Frmjunct
-            Leave(j.txtq1, "40") : Leave(j.txtd1, "30") : Leave(j.txtxl, "10") : Leave(j.txtdelta1, "45") : Leave(j.txtxn1, ".013") : Leave(j.txtxn2, ".013")
+            Leave(j.txtq1, "40") : Leave(j.txtd1, "30") : Leave(j.txtxl, "10") : Leave(j.txtdelta1, "45") : Leave(j.txtxn1, ".015") : Leave(j.txtxn2, ".013")
             j.continue_Renamed.PerformClick()
             Accept()
             Link("24", "25", "102", p().opt6)
@@ -86,7 +86,9 @@ Public Class PipeTests
             Accept()
             Link("27", "28", "103", p().opt9)
             Dim t As Frmtrans = Forms.Frmtrans
-            Leave(t.txtd1, "42") : Leave(t.txtxn2, ".013") : Leave(t.txtxn1, ".013") : Leave(t.txtxl, "20") : Leave(t.txtdelta, "10")
+            Assert.Equal("0.013", t.txtxn1.Text)
+            Assert.Equal(0.013, xn1)   ' the upstream factor is the last one entered, as its box shows
+            Leave(t.txtd1, "42") : Leave(t.txtxl, "20") : Leave(t.txtdelta, "10")
             t.continue_Renamed.PerformClick()
             Accept()
             Assert.True(Forms.FrmPro.Visible)
@@ -302,6 +304,13 @@ Public Class PipeTests
             r.continue_Renamed.PerformClick()
             Assert.Equal("Incomplete Data", a.Last)
             Assert.True(r.Visible)
+            Dim t As Frmtrans = Forms.Frmtrans
+            t.Show()
+            Leave(t.txtd1, "600") : Leave(t.txtxn1, ".013") : Leave(t.txtxn2, ".013") : Leave(t.txtdelta, "10")
+            t.continue_Renamed.PerformClick()
+            t.continue_Renamed.PerformClick()   ' the length box, emptied, is still refused
+            Assert.Equal({"Incomplete Data", "Incomplete Data"}, a.Messages.Skip(a.Messages.Count - 2))
+            Assert.True(t.Visible)
         End Using
     End Sub
 
