@@ -147,7 +147,7 @@ L0:
 
         ' The link-node module shifts the county code up by 10. For example, Riverside (3) becomes
         ' 13 and Kern (1) becomes 11.
-        If bufh = 2 Then kkuh = kkuh + 10
+        If bufh = 2 And kkuh <> -99 Then kkuh = kkuh + 10
 
         If Optrain1.Checked = True Then irain = 1
         If Optrain2.Checked = True Then irain = 2
@@ -187,8 +187,8 @@ L0:
             dlg1.ShowDialog()
             fldfile = dlg1.FileName
             ' An empty file is created for a new name, so the chosen path exists before the next
-            ' form opens.
-            If (fileexists(fldfile) = False) Then
+            ' form opens. Cancel leaves FileName empty.
+            If fldfile <> "" AndAlso (fileexists(fldfile) = False) Then
                 fnum = FreeFile()
                 FileOpen(fnum, fldfile, OpenMode.Output)
                 FileClose(fnum)

@@ -16,8 +16,8 @@ Public Class StartTests
         End Using
     End Sub
 
-    ' New data file: each missing choice is named; with all made, the file dialog's name goes to FrmCont, whose OK
-    ' writes the model (FLD03 1) and shows FrmPro.
+    ' New data file: each missing choice is named; Cancel in the file dialog stays here; with all made, the file dialog's
+    ' name goes to FrmCont, whose OK writes the model (FLD03 1) and shows FrmPro.
     <Fact>
     Public Sub NewDataFileNeedsEveryChoice()
         Using w = Lay(), a As New Answerer()
@@ -29,6 +29,8 @@ Public Class StartTests
             f.cmmContinue.PerformClick()
             Assert.Equal("Modeling Option is Not Selected ", a.Last)
             f.Optln.Checked = True
+            f.cmmContinue.PerformClick()
+            Assert.Equal("Module is Not Selected ", a.Last)
             f.Optuh1.Checked = True
             f.cmmContinue.PerformClick()
             Assert.Equal("Units of Measurement is Not Selected ", a.Last)
@@ -36,6 +38,9 @@ Public Class StartTests
             f.cmmContinue.PerformClick()
             Assert.Equal("Rainfall Option is Not Selected ", a.Last)
             f.Optrain1.Checked = True
+            f.cmmContinue.PerformClick()   ' the file dialog cancelled: nothing goes on
+            Assert.False(Forms.FrmCont.Visible)
+            Assert.Equal("Rainfall Option is Not Selected ", a.Last)
             Dim name As String = Path.Combine(w.Path, "new.fld")
             a.OnDialog = Sub(d) AnswerFile(d, name)
             f.cmmContinue.PerformClick()
