@@ -16,8 +16,8 @@ Module modDorbeNia
 
         strFile = g_rensaviaPath & "hydrosft\ratscx\aescom3.dat"
         fExists = fileexists(strFile)
-        ' Only -1 stops here; an empty file still goes on to be read.
-        If fExists = -1 Then
+        ' A missing or empty file stops here: it holds no request to read.
+        If fExists <> 1 Then
             MsgBox("Sorry, RENSAVIA Help cannot find its communications file.  Please contact RENSAVIA.")
             End
         End If

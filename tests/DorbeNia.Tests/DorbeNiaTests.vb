@@ -140,6 +140,23 @@ Public Class DorbeNiaTests
         End Using
     End Sub
 
+    ' An empty request file is told as missing, and the program ends (End, so in a child process) without reading it.
+    <Fact>
+    Public Sub EmptyRequestIsReported()
+        Using w As New WorkFolder()
+            w.MakeDir(Ratscx)
+            File.WriteAllText(w.Win(Ratscx & "aescom3.dat"), "")
+            Assert.Equal(0, ChildRun.Run(w.Path, GetType(DorbeNiaTests), NameOf(RunAnswered)))
+        End Using
+    End Sub
+
+    Private Shared Sub RunAnswered()
+        Using a As New Answerer()
+            modDorbeNia.Main()
+        End Using
+        Environment.Exit(3)
+    End Sub
+
     ' Cancel ends the program (End), so it runs in a child process: it returns only if Cancel ended the viewer.
     <Fact>
     Public Sub CancelEndsTheViewer()
