@@ -93,9 +93,9 @@ Friend Class frmADOPT
             Next BQ
         End If
 
+        FileClose(62)
         response = Shell(rensaviaPath & ratscxPath & "rppro13.exe", AppWinStyle.NormalFocus)
 
-        FileClose(62)
 
         ' Reject gives place 2 in Ideas mode and place 0 in Espa mode.
         adopted = 1
@@ -146,9 +146,9 @@ Friend Class frmADOPT
 
         End If
 
+        FileClose(62)
         response = Shell(rensaviaPath & ratscxPath & "rppro13.exe", AppWinStyle.NormalFocus)
 
-        FileClose(62)
 
 
         ' Abandon gives the same places as Reject.

@@ -106,19 +106,23 @@ Friend Class frmSELECTXX
 		ifile = FreeFile
 		'UPGRADE_WARNING: Couldn't resolve default property of object top. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 		top = rensaviaPath & XX & "STATUS.TXT"
-		FileOpen(ifile, top, OpenMode.Input, OpenAccess.Read, OpenShare.Default)
-		'
-		' The data file exists so, st_read it in and extract the
-		' information and store the results in the proper variables
-		'
-		Dim st As String = ""
-		' STATUS.TXT must hold at least two lines. The first two characters of line one replace
-		' XX, and line two must parse as an integer or CInt raises.
-		st = LineInput(ifile)
-		XX = Mid(st, 1, 2)
-		st = LineInput(ifile)
-		place = CInt(st)
-		FileClose(ifile)
+		' A study with no status file has not begun: place 0.
+		place = 0
+		If fileexists(top) = 1 Then
+			FileOpen(ifile, top, OpenMode.Input, OpenAccess.Read, OpenShare.Default)
+			'
+			' The data file exists so, st_read it in and extract the
+			' information and store the results in the proper variables
+			'
+			Dim st As String = ""
+			' STATUS.TXT must hold at least two lines. The first two characters of line one replace
+			' XX, and line two must parse as an integer or CInt raises.
+			st = LineInput(ifile)
+			XX = Mid(st, 1, 2)
+			st = LineInput(ifile)
+			place = CInt(st)
+			FileClose(ifile)
+		End If
 		'
 		' Now, let the user know what they are doing
 		'

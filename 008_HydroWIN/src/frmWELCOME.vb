@@ -74,6 +74,11 @@ Friend Class frmWELCOME
 					response = MsgBox(message, CInt(style), title)
 					If response = 2 Then
 						Dupe = 0
+						' Cancel keeps the old study: nothing is written, and a new ID can be typed.
+						FileClose(fDNum)
+						Text1.Text = "" : Text2.Text = ""
+						Text1.Focus()
+						Exit Sub
 					Else
 						' Dupe = 1 causes the study to be recorded in XXLIST2.TXT below.
 						Dupe = 1

@@ -113,8 +113,9 @@ Public Class SimsTests
         End Using
     End Sub
 
-    ' Cancel on the study ID leaves the welcome screen up with empty boxes, and writes nothing; Cancel on a picked
-    ' study leaves the list up; a study still in creation cannot start maintenance.
+    ' Cancel on the study ID, or on the warning for an ID already listed, leaves the welcome screen up with empty boxes,
+    ' and writes nothing; Cancel on a picked study leaves the list up; a study still in creation, or with no status
+    ' file, cannot start maintenance.
     <Fact>
     Public Sub StudyChoicesCanBeCancelledOrRefused()
         Using w As New WorkFolder(), a As New Answerer(DialogResult.Cancel)
@@ -138,7 +139,42 @@ Public Class SimsTests
             sel.cmdOkay.PerformClick()
             Assert.Equal("Sorry, YOU Cannot Begin MAINTENANCE MODE Until YOU Have Completed CREATION MODE.", a.Last)
             Assert.True(Frm.frmOPTMENU.Visible)
+
+            File.Delete(w.Win(Install.Root & "ABSTATUS.TXT"))   ' a study with no status of its own has not begun
+            place = 2 : IdeasMode = 1
+            a.Messages.Clear()
+            sel = Frm.frmSELECTXX
+            sel.Show()
+            sel.List1.SelectedIndex = 0
+            sel.cmdOkay.PerformClick()
+            Assert.Equal("Sorry, YOU Cannot Begin MAINTENANCE MODE Until YOU Have Completed CREATION MODE.", a.Last)
             Assert.False(File.Exists("standin.log"))
+
+            a.AnswerTo = Function(m) If(m.StartsWith("Warning!"), DialogResult.Cancel, DialogResult.OK)
+            Install.Press(wel.Text1, "a"c)
+            Install.Press(wel.Text2, "b"c)
+            Assert.StartsWith("Warning!  This is a Duplicate Study ID.", a.Last)
+            Assert.True(wel.Visible AndAlso wel.Text1.Text = "" AndAlso wel.Text2.Text = "")
+            Assert.False(File.Exists(w.Win(Install.Root & "ABCREAZZ.TXT")))
+            Assert.Equal({"AB", "1"}, Install.Lines(w, "STATUS.TXT"))
+        End Using
+    End Sub
+
+    ' ADOPT's Reject and Abandon close the signal file before rppro13 starts, so a launch that fails leaves it closed.
+    <Fact>
+    Public Sub RejectAndAbandonCloseTheSignalFileFirst()
+        Using w As New WorkFolder(), a As New Answerer()
+            Install.Lay(w)
+            Study(w, 4)
+            IdeasMode = 1
+            Dim d As frmADOPT = Frm.frmADOPT
+            d.Show()
+            Assert.ThrowsAny(Of Exception)(Sub() d.Command2.PerformClick())
+            Assert.ThrowsAny(Of Exception)(Sub() d.Command3.PerformClick())
+            Install.Program(w, "hydrosft\ratscx\rppro13.exe")
+            d.Command2.PerformClick()
+            Assert.Equal({"AB", "1", "00006.00000", "00005.00000"}, Install.Lines(w, "hydrosft\ratscx\AESCOM.DAT").Take(4))
+            Assert.Equal({"rppro13.exe"}, Install.Started(w))
         End Using
     End Sub
 

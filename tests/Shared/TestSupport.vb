@@ -64,6 +64,8 @@ Public NotInheritable Class Answerer
     Private WithEvents m_timer As New Windows.Forms.Timer With {.Interval = 50}
     Public ReadOnly Messages As New List(Of String)
     Public Property Answer As DialogResult
+    ' When set, the answer to each message box text (in place of Answer).
+    Public Property AnswerTo As Func(Of String, DialogResult)
     Public Property OnDialog As Action(Of Form)
 
     Public Sub New(Optional answer As DialogResult = DialogResult.OK)
@@ -82,7 +84,7 @@ Public NotInheritable Class Answerer
             If f.Modal AndAlso f.Visible Then
                 If f.GetType().Name = "MessageBoxForm" Then
                     Messages.Add(MessageText(f))
-                    f.DialogResult = Answer
+                    f.DialogResult = If(AnswerTo Is Nothing, Answer, AnswerTo(Messages.Last()))
                     f.Close()
                 ElseIf OnDialog IsNot Nothing Then
                     OnDialog.Invoke(f)
