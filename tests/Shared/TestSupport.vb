@@ -84,7 +84,7 @@ Public NotInheritable Class Answerer
             If f.Modal AndAlso f.Visible Then
                 If f.GetType().Name = "MessageBoxForm" Then
                     Messages.Add(MessageText(f))
-                    f.DialogResult = If(AnswerTo Is Nothing, Answer, AnswerTo(Messages.Last()))
+                    f.DialogResult = If(AnswerTo Is Nothing, Answer, AnswerTo(Last))
                     f.Close()
                 ElseIf OnDialog IsNot Nothing Then
                     OnDialog.Invoke(f)
